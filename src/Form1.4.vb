@@ -11,15 +11,6 @@ Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
     ''' <summary>
-    ''' Escapes a value for use only inside a single-quoted MySQL string literal. Backslashes are
-    ''' doubled because MySQL treats them as escape characters in literals by default, and single
-    ''' quotes are doubled so they cannot end the literal.
-    ''' </summary>
-    Private Function EscaparSQL(ByVal valor As String) As String
-        Return Replace(Replace(valor, "\", "\\"), "'", "''")
-    End Function
-
-    ''' <summary>
     ''' Escapes a name for use only inside backtick-quoted identifiers, by doubling any backtick. It
     ''' does not make a value usable as a string literal.
     ''' </summary>

@@ -5,12 +5,6 @@ Imports NBioBSPCOMLib
 Partial Public Class Form1
     Inherits Form
 
-    Private Function textoSql(ByVal valor As String) As String
-        ' Backslashes are doubled first because MySQL treats a backslash as an escape inside
-        ' quoted strings; an input ending in a backslash would otherwise escape the closing quote.
-        Return Replace(Replace(valor, "\", "\\"), "'", "''")
-    End Function
-
     Public Sub SHOWDATAnombrecli(ByVal tipo As String)
 
 

@@ -60,7 +60,7 @@ Partial Public Class Form1
     Public Sub SHOWGRID7idh(ByVal importe1 As Double, ByVal importe2 As Double)
         Dim comando As New MySQLCommand
         comando.Connection = DBCon
-        comando.CommandText = "SELECT N_Serie,N_Ticket,Fecha,Hora,Vendedor,Cliente,N_Articulos,Articulo,Vehiculo,T_cobro,Importe,P_Restados,P_Sumados,T_Operacion,Cerrado FROM ventas where importe between '" & importe1 & "' And '" & importe2 & "'"
+        comando.CommandText = "SELECT N_Serie,N_Ticket,Fecha,Hora,Vendedor,Cliente,N_Articulos,Articulo,Vehiculo,T_cobro,Importe,P_Restados,P_Sumados,T_Operacion,Cerrado FROM ventas where importe between '" & Str(importe1) & "' And '" & Str(importe2) & "'"
         comando.CommandType = CommandType.Text
         comando.Connection = DBCon
         Dim adaptador As New MySQLDataAdapter(comando)

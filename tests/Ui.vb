@@ -1,0 +1,73 @@
+Imports System.Threading
+Imports System.Collections.Generic
+
+''' <summary>
+''' Runs test code on one thread with a message loop, where the program's default form instances
+''' live, and answers its modal dialogs as an operator would: message boxes are recorded and
+''' closed with OK (or Answer), and a form named in OnShow gets its action once shown.
+''' </summary>
+Public Module Ui
+    Public ReadOnly Mensajes As New List(Of String)
+    Public Respuesta As DialogResult = DialogResult.OK
+    Public ReadOnly OnShow As New Dictionary(Of String, Action(Of Form))
+    Private marshal As Control
+    Private ReadOnly atendidos As New HashSet(Of Form)
+    Private ReadOnly listo As New ManualResetEvent(False)
+
+    Private Sub Bucle()
+        marshal = New Control()
+        marshal.CreateControl()
+        Dim reloj As New Windows.Forms.Timer With {.Interval = 100}
+        AddHandler reloj.Tick, AddressOf Atender
+        reloj.Start()
+        listo.Set()
+        Application.Run()
+    End Sub
+
+    Private Sub Atender(ByVal sender As Object, ByVal e As EventArgs)
+        For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
+            If Not f.Visible Then Continue For
+            If f.GetType().Name = "MessageBoxForm" Then
+                Mensajes.Add(MensajeDe(f))
+                f.DialogResult = Respuesta
+                f.Close()
+            ElseIf OnShow.ContainsKey(f.Name) AndAlso atendidos.Add(f) Then
+                ' Posted, so the timer is free to answer the dialogs the action opens.
+                Dim accion = OnShow(f.Name)
+                marshal.BeginInvoke(Sub()
+                                        Try
+                                            accion(f)
+                                        Finally
+                                            atendidos.Remove(f)
+                                        End Try
+                                    End Sub)
+            End If
+        Next
+    End Sub
+
+    Private Function MensajeDe(ByVal f As Form) As String
+        Dim campo = f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+        Return If(campo Is Nothing, f.Text, CStr(campo.GetValue(f)))
+    End Function
+
+    ''' <summary>Runs the action on the program's thread and waits for it.</summary>
+    Public Sub Run(ByVal accion As Action)
+        SyncLock listo
+            If marshal Is Nothing Then
+                Dim hilo As New Thread(AddressOf Bucle) With {.IsBackground = True}
+                hilo.SetApartmentState(ApartmentState.STA)
+                hilo.Start()
+                listo.WaitOne()
+            End If
+        End SyncLock
+        Dim fallo As Exception = Nothing
+        marshal.Invoke(Sub()
+                           Try
+                               accion()
+                           Catch ex As Exception
+                               fallo = ex
+                           End Try
+                       End Sub)
+        If fallo IsNot Nothing Then Throw New Exception(fallo.Message, fallo)
+    End Sub
+End Module
