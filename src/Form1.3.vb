@@ -287,10 +287,9 @@ Partial Public Class Form1
     Private Function CodeSearch7(ByVal xSearch As String) As Boolean
 
         Dim dr As IDataReader
-        ' The guard reads this form's textcompro, not the formap.Textcompro set in UserIdentify7.
-        ' A failed fingerprint match only stops here when both hold "----".
-        If textcompro.Text = "----" Then
-            textcompro2.Text = "Usuario No Identificado"
+        ' The guard reads the formap.Textcompro set in UserIdentify7.
+        If formap.Textcompro.Text = "----" Then
+            formap.Textcompro2.Text = "Usuario No Identificado"
 
             Exit Function
         End If

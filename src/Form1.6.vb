@@ -148,7 +148,7 @@ Partial Public Class Form1
         myReader = Nothing
         ' Index 1 is the first article after the placeholder, so at least one article of this
         ' T_cobro must exist.
-        Form3.Combo4.SelectedIndex = 1
+        If Form3.Combo4.Items.Count > 1 Then Form3.Combo4.SelectedIndex = 1
 
     End Sub
 

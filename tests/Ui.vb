@@ -12,6 +12,7 @@ Public Module Ui
     Public ReadOnly OnShow As New Dictionary(Of String, Action(Of Form))
     Private marshal As Control
     Private ReadOnly atendidos As New HashSet(Of Form)
+    Private fallo As Exception
     Private ReadOnly listo As New ManualResetEvent(False)
 
     Private Sub Bucle()
@@ -37,6 +38,8 @@ Public Module Ui
                 marshal.BeginInvoke(Sub()
                                         Try
                                             accion(f)
+                                        Catch ex As Exception
+                                            fallo = ex
                                         Finally
                                             atendidos.Remove(f)
                                         End Try
@@ -60,7 +63,7 @@ Public Module Ui
                 listo.WaitOne()
             End If
         End SyncLock
-        Dim fallo As Exception = Nothing
+        fallo = Nothing
         marshal.Invoke(Sub()
                            Try
                                accion()
@@ -68,6 +71,6 @@ Public Module Ui
                                fallo = ex
                            End Try
                        End Sub)
-        If fallo IsNot Nothing Then Throw New Exception(fallo.Message, fallo)
+        If fallo IsNot Nothing Then Throw New Exception(fallo.ToString(), fallo)
     End Sub
 End Module

@@ -1,0 +1,84 @@
+Imports NBioBSPCOMLib
+
+''' <summary>Steps through the program's own windows that several tests share.</summary>
+Public Module Pasos
+    Public ReadOnly Property F1 As Form1
+        Get
+            Return MyProject.Forms.Form1
+        End Get
+    End Property
+
+    ''' <summary>A click as the operator makes it, whether or not the window has the focus.</summary>
+    Public Sub Clic(ByVal control As Control)
+        control.GetType().GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(control, {EventArgs.Empty})
+    End Sub
+
+    ''' <summary>A click on the row of the grid whose first cell holds the value.</summary>
+    Public Sub Fila(ByVal grid As DataGridView, ByVal valor As String)
+        Dim r = grid.Rows.Cast(Of DataGridViewRow)().First(Function(x) Trim(CStr(x.Cells(0).Value)) = valor)
+        grid.GetType().GetMethod("OnCellClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(grid, {New DataGridViewCellEventArgs(0, r.Index)})
+    End Sub
+
+    ''' <summary>Runs the action on the window named once it is shown, then hides it.</summary>
+    Public Sub EnVentana(ByVal nombre As String, ByVal accion As Action)
+        Ui.OnShow(nombre) = Sub(f)
+                                Ui.OnShow.Remove(nombre)
+                                Try
+                                    accion()
+                                Finally
+                                    f.Hide()
+                                End Try
+                            End Sub
+    End Sub
+
+    ''' <summary>Alta Clientes with the finger given (Nothing: no finger); returns the code.</summary>
+    Public Function AltaCliente(ByVal nombre As String, ByVal dedo As String) As String
+        Dim codigo As String = Nothing
+        EnVentana("altacliente", Sub()
+                                     Dim a = MyProject.Forms.altacliente
+                                     codigo = a.codalta.Text
+                                     a.nombrealta.Text = nombre
+                                     a.apellidosalta.Text = "Prueba"
+                                     If dedo IsNot Nothing Then
+                                         NBioBSP.NextFinger = dedo
+                                         Clic(a.Button4)
+                                     Else
+                                         a.Button3.Enabled = True
+                                     End If
+                                     Clic(a.Button3)
+                                 End Sub)
+        Ui.Run(Sub() F1.AltaClientesToolStripMenuItem.PerformClick())
+        Return codigo
+    End Function
+
+    ''' <summary>Alta de Empleados with a level and a finger; returns the code.</summary>
+    Public Function AltaEmpleado(ByVal nombre As String, ByVal dedo As String, ByVal nivel As Integer) As String
+        Dim codigo As String = Nothing
+        EnVentana("altaempl", Sub()
+                                  Dim a = MyProject.Forms.altaempl
+                                  codigo = a.codaltae.Text
+                                  a.nombrealtae.Text = nombre
+                                  a.apellidosaltae.Text = "Prueba"
+                                  a.Combo1.SelectedIndex = nivel
+                                  NBioBSP.NextFinger = dedo
+                                  Clic(a.Button4)
+                                  Clic(a.Button3)
+                              End Sub)
+        Ui.Run(Sub() F1.AltaDeEmpleadosToolStripMenuItem.PerformClick())
+        Return codigo
+    End Function
+
+    ''' <summary>Creates an article in the Articulos window.</summary>
+    Public Sub Articulo(ByVal nombre As String, ByVal precio As String, ByVal otorga As String, ByVal resta As String, ByVal enPuntos As Boolean)
+        EnVentana("altaart", Sub()
+                                 Dim a = MyProject.Forms.altaart
+                                 a.nombre.Text = nombre
+                                 a.precio.Text = precio
+                                 a.puntos_otorga.Text = otorga
+                                 a.puntos_resta.Text = resta
+                                 a.option2.Checked = enPuntos
+                                 Clic(a.Button1)
+                             End Sub)
+        Ui.Run(Sub() F1.ArticulosToolStripMenuItem.PerformClick())
+    End Sub
+End Module
