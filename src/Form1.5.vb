@@ -75,7 +75,7 @@ Partial Public Class Form1
 
             myDBCmd.Connection = DBCon
 
-            myDBCmd.CommandText = ("SELECT * FROM ventas where (cliente = '" & textoSql(tipo) & "') and (fecha between '" & fecha1 & "' And '" & fecha2 & "')")
+            myDBCmd.CommandText = ("SELECT * FROM ventas where (cliente = '" & textoSql(tipo) & "') and (fecha between '" & Format(fecha1, "yyyy-MM-dd") & "' And '" & Format(fecha2, "yyyy-MM-dd") & "')")
 
             Try
                 myDR = myDBCmd.ExecuteReader()

@@ -291,7 +291,7 @@ Partial Public Class Form1
             cmd.Connection = DBCon
             ' The dates are turned into text in the current culture's format, and BETWEEN includes
             ' both ends.
-            cmd.CommandText = "SELECT * FROM ventas where (articulo = '" & texto_sql(tipo) & "') and (fecha between '" & fecha1 & "' And '" & fecha2 & "')"
+            cmd.CommandText = "SELECT * FROM ventas where (articulo = '" & texto_sql(tipo) & "') and (fecha between '" & Format(fecha1, "yyyy-MM-dd") & "' And '" & Format(fecha2, "yyyy-MM-dd") & "')"
             Try
                 myReader = cmd.ExecuteReader
             Catch

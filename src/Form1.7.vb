@@ -179,7 +179,7 @@ Partial Public Class Form1
     Public Sub SHOWGRID7sfdh(ByVal tipo As String, ByVal fecha1 As Date, ByVal fecha2 As Date)
         Dim comando As New MySQLCommand
         comando.Connection = DBCon
-        comando.CommandText = "SELECT * FROM SERVICIOS where (cerrado = '" & EscaparSQL(tipo) & "') and (fecha between '" & fecha1 & "' And '" & fecha2 & "')"
+        comando.CommandText = "SELECT * FROM SERVICIOS where (cerrado = '" & EscaparSQL(tipo) & "') and (fecha between '" & Format(fecha1, "yyyy-MM-dd") & "' And '" & Format(fecha2, "yyyy-MM-dd") & "')"
         comando.CommandType = CommandType.Text
         comando.Connection = DBCon
         Dim adaptador As New MySQLDataAdapter(comando)

@@ -299,6 +299,8 @@ Partial Public Class Form1
         SHOWacceso(10)
         Nivelmin = Val(nacceso)
         If nivelusu >= Nivelmin Then
+            ultidart()
+            desglosearticulos.nart.Text = Val(altaart.codart.Text) - 1
             desglosearticulos.ShowDialog()
         Else
             MsgBox("No dispone de suficiente nivel de usuario")

@@ -245,7 +245,7 @@ Public Class altavehiculo
         Button5.Enabled = False
     End Sub
 
-    Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
+    Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click, Button2.Click
         Button3.Enabled = False
         Button5.Enabled = False
         Me.Close()

@@ -68,6 +68,7 @@ Public Class form18
             Else
                 estado = "2"
             End If
+            If check1.Checked Then estado = "1"
             Form1.SHOWGRID7sfdh(estado, CDate(fecha1.Text), CDate(fecha2.Text))
             Form1.SHOWDATA7sfdh(estado, fecha1.Text, fecha2.Text)
         End If

@@ -29,6 +29,7 @@ End Class
 Public Class form12
     Inherits formcodigo
     Public Sub New()
+        Name = "form12"
         Text = "Codigo de Empleado"
     End Sub
     Protected Overrides Sub Poner(ByVal codigo As String)
@@ -42,6 +43,7 @@ End Class
 Public Class form13
     Inherits formcodigo
     Public Sub New()
+        Name = "form13"
         Text = "Codigo de Cliente"
     End Sub
     Protected Overrides Sub Poner(ByVal codigo As String)
@@ -55,6 +57,7 @@ End Class
 Public Class form14
     Inherits formcodigo
     Public Sub New()
+        Name = "form14"
         Text = "Codigo de Empleado"
     End Sub
     Protected Overrides Sub Poner(ByVal codigo As String)
@@ -68,6 +71,7 @@ End Class
 Public Class form15
     Inherits formcodigo
     Public Sub New()
+        Name = "form15"
         Text = "Codigo del Cliente"
     End Sub
     Protected Overrides Sub Poner(ByVal codigo As String)

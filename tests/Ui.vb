@@ -65,12 +65,16 @@ Public Module Ui
         End SyncLock
         fallo = Nothing
         marshal.Invoke(Sub()
+                           ' Mono can leave a hidden dialog disabled after nested modal windows.
+                           For Each f As Form In Application.OpenForms
+                               If Not f.Visible Then f.Enabled = True
+                           Next
                            Try
                                accion()
                            Catch ex As Exception
                                fallo = ex
                            End Try
                        End Sub)
-        If fallo IsNot Nothing Then Throw New Exception(fallo.ToString(), fallo)
+        If fallo IsNot Nothing Then Throw New Exception(String.Join(" | ", Mensajes) & vbLf & fallo.ToString(), fallo)
     End Sub
 End Module
