@@ -1,0 +1,76 @@
+<Collection("App")>
+Public Class ScreensTests
+    Public Sub New(ByVal app As AppFixture)
+    End Sub
+
+    <Fact>
+    Public Sub EmployeesListLoadsSavesAndDeletesWithTheEnrolment()
+        Dim codigo = AltaEmpleado("Juan", "juan-indice", 3)
+        AltaEmpleado("Otro", "otro-indice", 1)
+        EnVentana("empleados", Sub()
+                                   Dim l = MyProject.Forms.empleados
+                                   Fila(l.DataGrid2, codigo)
+                                   Assert.Equal("Juan", l.nombree.Text)
+                                   Assert.Equal("3", l.Combo2.Text)
+                                   Clic(l.Button2)
+                                   l.nombree.Text = "Juanito"
+                                   l.Combo2.SelectedIndex = 4
+                                   Clic(l.Button3)
+                                   Assert.Equal("Juanito", AppFixture.Sql("SELECT nombre FROM empleados WHERE id = " & codigo))
+                                   Assert.Equal(4, AppFixture.Sql("SELECT nivel FROM empleados WHERE id = " & codigo))
+                                   Clic(l.Button2)
+                                   Ui.Respuesta = DialogResult.Yes
+                                   Clic(l.Button5)
+                                   Ui.Respuesta = DialogResult.OK
+                               End Sub)
+        Ui.Run(Sub() F1.ListadoDeEmpleadosToolStripMenuItem.PerformClick())
+        Assert.Null(AppFixture.Sql("SELECT id FROM empleados WHERE id = " & codigo))
+        Assert.DoesNotContain(IO.File.ReadAllLines("c:\infodsp\DSPhubc2.fdb"), Function(l) l.StartsWith(codigo & vbTab))
+    End Sub
+
+    <Fact>
+    Public Sub CardTypeAndShopCreatedInForm17AreFoundByAltaClientes()
+        EnVentana("Form17", Sub()
+                                Dim t = MyProject.Forms.Form17
+                                t.nombre.Text = "Oro" : t.descuento.Text = "15" : t.numero.Text = "42"
+                                Clic(t.Button1)
+                                t.nombrel.Text = "Centro" : t.numerol.Text = "7"
+                                Clic(t.Button2)
+                                Assert.Contains(t.DataGrid1.Rows.Cast(Of DataGridViewRow)(), Function(r) CStr(r.Cells("nombre").Value) = "Oro")
+                            End Sub)
+        Ui.Run(Sub() F1.ToolStripSplitButton3.PerformClick())
+        EnVentana("altacliente", Sub()
+                                     Dim a = MyProject.Forms.altacliente
+                                     a.Text3.Text = "12345678" : a.Text4.Text = "42" : a.Text5.Text = "07"
+                                     Clic(a.Button1)
+                                     Assert.Equal("Oro", a.tipot.Text)
+                                     Assert.Equal("Centro", a.local.Text)
+                                     Assert.Equal("0", a.sin_usar.Text)
+                                 End Sub)
+        Ui.Run(Sub() F1.AltaClientesToolStripMenuItem.PerformClick())
+    End Sub
+
+    <Fact>
+    Public Sub LevelsSavedInForm11DenyAMenuToALowerLevel()
+        EnVentana("forma", Sub()
+                               Ui.OnShow("form11") = Sub(f)
+                                                         Ui.OnShow.Remove("form11")
+                                                         MyProject.Forms.form11.nivel10.SelectedIndex = 5
+                                                         Clic(MyProject.Forms.form11.Button1)
+                                                     End Sub
+                               MyProject.Forms.forma.check2.Checked = True
+                               Clic(MyProject.Forms.forma.Button2)
+                           End Sub)
+        Ui.Run(Sub() F1.AccesosToolStripMenuItem.PerformClick())
+        Assert.Equal("5", AppFixture.Sql("SELECT listado_articulos FROM accesos WHERE id = 1"))
+        Assert.Equal("1", AppFixture.Sql("SELECT valor FROM configuracion WHERE id = 7"))
+        Ui.Run(Sub()
+                   F1.nivel.Text = "0"
+                   F1.ArticulosToolStripMenuItem.PerformClick()
+                   F1.SHOWacc()
+                   Assert.Equal(5, MyProject.Forms.form11.nivel10.SelectedIndex)
+               End Sub)
+        Assert.Equal("No dispone de suficiente nivel de usuario", Ui.Mensajes.Last())
+        AppFixture.Sql("UPDATE accesos SET listado_articulos = '0'")
+    End Sub
+End Class
