@@ -52,7 +52,7 @@ CREATE TABLE ventas (
   n_serie varchar(10) NOT NULL DEFAULT '',
   n_ticket varchar(10) NOT NULL DEFAULT '',
   fecha date NOT NULL DEFAULT '2000-01-01',
-  hora time NOT NULL DEFAULT '00:00:00',
+  hora varchar(8) NOT NULL DEFAULT '00:00:00',
   vendedor varchar(10) NOT NULL DEFAULT '',
   cliente varchar(10) NOT NULL DEFAULT '',
   n_articulos int NOT NULL DEFAULT 0,
@@ -74,7 +74,7 @@ CREATE TABLE servicios (
   n_serie varchar(10) NOT NULL DEFAULT '',
   n_servicio varchar(10) NOT NULL DEFAULT '',
   fecha date NOT NULL DEFAULT '2000-01-01',
-  hora time NOT NULL DEFAULT '00:00:00',
+  hora varchar(8) NOT NULL DEFAULT '00:00:00',
   vendedor varchar(10) NOT NULL DEFAULT '',
   cliente varchar(10) NOT NULL DEFAULT '',
   nombre_cliente varchar(60) NOT NULL DEFAULT '',
@@ -103,7 +103,7 @@ CREATE TABLE tarjetas_utilizadas (
   cliente varchar(60) NOT NULL DEFAULT '',
   vendedor varchar(60) NOT NULL DEFAULT '',
   fecha date NOT NULL DEFAULT '2000-01-01',
-  hora time NOT NULL DEFAULT '00:00:00',
+  hora varchar(8) NOT NULL DEFAULT '00:00:00',
   ticket varchar(10) NOT NULL DEFAULT '',
   sesion varchar(10) NOT NULL DEFAULT ''
 ) ENGINE=InnoDB;
@@ -129,7 +129,7 @@ CREATE TABLE arqueos (
   puntos_regalado double NOT NULL DEFAULT 0,
   puntos_restados double NOT NULL DEFAULT 0,
   fecha date NOT NULL DEFAULT '2000-01-01',
-  hora time NOT NULL DEFAULT '00:00:00',
+  hora varchar(8) NOT NULL DEFAULT '00:00:00',
   tarjetas_promocion_utilizadas int NOT NULL DEFAULT 0,
   numero_de_ventas int NOT NULL DEFAULT 0,
   total_venta_efectivo double NOT NULL DEFAULT 0

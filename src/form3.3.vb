@@ -52,6 +52,7 @@ Partial Public Class form3
         Form1.UPDATE_CONFIGURACION(nticket.Text, 4)
         Form1.UPDATE_CONFIGURACION(0, 5)
 
+        option1.Checked = True
         tipo = "Metalico"
         Form1.SHOWDATA5("Metalico")
 

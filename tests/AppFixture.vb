@@ -26,7 +26,10 @@ Public Class AppFixture
                                     f.Close()
                                 End Sub
         Ui.OnShow("crearbd") = Sub(f) MyProject.Forms.crearbd.Button1.PerformClick()
-        Ui.Run(Sub() F1.Show())
+        Ui.Run(Sub()
+                   DialogosMono.Iniciar()
+                   F1.Show()
+               End Sub)
         Ui.OnShow.Clear()
     End Sub
 

@@ -11,6 +11,7 @@ Public Module Pasos
     ''' <summary>A click as the operator makes it, whether or not the window has the focus.</summary>
     Public Sub Clic(ByVal control As Control)
         control.GetType().GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(control, {EventArgs.Empty})
+        Application.DoEvents()
     End Sub
 
     ''' <summary>A click on the row of the grid whose first cell holds the value.</summary>

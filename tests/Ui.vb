@@ -65,10 +65,6 @@ Public Module Ui
         End SyncLock
         fallo = Nothing
         marshal.Invoke(Sub()
-                           ' Mono can leave a hidden dialog disabled after nested modal windows.
-                           For Each f As Form In Application.OpenForms
-                               If Not f.Visible Then f.Enabled = True
-                           Next
                            Try
                                accion()
                            Catch ex As Exception

@@ -1,0 +1,116 @@
+<Collection("App")>
+Public Class SalesTests
+    Public Sub New(ByVal app As AppFixture)
+    End Sub
+
+    Private Shared Sub Codigo(ByVal ventana As String, ByVal valor As String)
+        Ui.OnShow(ventana) = Sub(f)
+                                 Ui.OnShow.Remove(ventana)
+                                 CType(f, formcodigo).codigo.Text = valor
+                                 Clic(CType(f, formcodigo).Button1)
+                             End Sub
+    End Sub
+
+    ''' <summary>A sale in the sale window, employee and client typed by code.</summary>
+    Private Shared Sub Venta(ByVal emp As String, ByVal cli As String, ByVal puntos As Boolean, ByVal articulo As String, ByVal cantidad As Integer)
+        EnVentana("form3", Sub()
+                               Dim v = MyProject.Forms.form3
+                               v.option3.Checked = False
+                               Codigo("form12", emp)
+                               Clic(v.isButton3)
+                               Assert.True(v.Enabled, "tras form12")
+                               Codigo("form13", cli)
+                               Clic(v.isButton7)
+                               Assert.True(v.Enabled, "tras form13")
+                               If puntos Then v.option2.Checked = True Else v.option1.Checked = True
+                               v.Combo1.SelectedItem = articulo
+                               v.Combo2.SelectedIndex = cantidad
+                               Clic(v.Button9)
+                           End Sub)
+        Ui.Run(Sub() Clic(F1.Button2))
+    End Sub
+
+    <Fact>
+    Public Sub SalesByCodeUpdatePointsAndTooFewPointsAreRefused()
+        Dim emp = AltaEmpleado("Caja", "caja-indice", 1)
+        Dim cli = AltaCliente("Pilar", Nothing)
+        Articulo("Encerado", "12,5", "10", "0", False)
+        Articulo("Regalo", "0", "0", "30", True)
+        Venta(emp, cli, False, "Encerado", 2)
+        Ui.Run(Sub() Assert.True(MyProject.Forms.form3.Enabled, "form3 " & Application.OpenForms.Cast(Of Form)().Count(Function(x) x Is MyProject.Forms.form3) & " " & String.Join("|", Ui.Mensajes)))
+        Assert.Equal(20.0, AppFixture.Sql("SELECT puntos FROM usuarios WHERE id = " & cli))
+        Assert.Equal(25.0, AppFixture.Sql("SELECT importe FROM ventas WHERE cliente = '" & cli & "' AND t_cobro = 'Metalico'"))
+        Venta(emp, cli, True, "Regalo", 1)
+        Assert.Contains("El Cliente no dispone de suficientes puntos", Ui.Mensajes)
+        Assert.Equal(20.0, AppFixture.Sql("SELECT puntos FROM usuarios WHERE id = " & cli))
+        AppFixture.Sql("UPDATE usuarios SET puntos = 40 WHERE id = " & cli)
+        Venta(emp, cli, True, "Regalo", 1)
+        Assert.Equal(10.0, AppFixture.Sql("SELECT puntos FROM usuarios WHERE id = " & cli))
+    End Sub
+
+    <Fact>
+    Public Sub UnknownCodeShowsDashes()
+        Ui.Mensajes.Clear()
+        EnVentana("form3", Sub()
+                               Codigo("form12", "99999")
+                               Clic(MyProject.Forms.form3.isButton3)
+                               Assert.Equal("----", MyProject.Forms.form3.codemp.Text)
+                               Assert.Equal("Usuario No Identificado", MyProject.Forms.form3.nemp.Text)
+                           End Sub)
+        Articulo("Aspirado", "3", "1", "0", False)
+        Ui.Run(Sub() Clic(F1.Button2))
+        Assert.Contains("Empleado no encontrado", Ui.Mensajes, StringComparer.Ordinal)
+    End Sub
+
+    <Fact>
+    Public Sub AmountAndPaymentKindSearchesListExactlyTheMatchingSales()
+        Dim emp = AltaEmpleado("Busca", "busca-indice", 1)
+        Dim cli = AltaCliente("Ines", Nothing)
+        Articulo("Pulido", "777", "0", "0", False)
+        Venta(emp, cli, False, "Pulido", 1)
+        EnVentana("form5", Sub()
+                               Dim f = MyProject.Forms.form5
+                               f.importe1.Text = "776,5"
+                               f.importe2.Text = "777"
+                               Clic(f.Button3)
+                               Dim filas = CType(f.DataGrid1.DataSource, DataView)
+                               Assert.Equal(1, filas.Count)
+                               Assert.Equal(cli, filas(0)("Cliente"))
+                           End Sub)
+        Ui.Run(Sub() F1.BusquedaVentasPorImporteToolStripMenuItem.PerformClick())
+        EnVentana("form16", Sub()
+                                Dim f = MyProject.Forms.form16
+                                f.Combo1.SelectedItem = "Metalico"
+                                Clic(f.Button3)
+                                Dim filas = CType(f.DataGrid1.DataSource, DataView).Cast(Of DataRowView)()
+                                Assert.Equal(CLng(AppFixture.Sql("SELECT COUNT(*) FROM ventas WHERE t_cobro = 'Metalico'")), filas.Count())
+                                Assert.All(filas, Sub(r) Assert.Equal("Metalico", r("T_cobro")))
+                                f.DataGrid1.Refresh()
+                                Clic(f.Button1)
+                            End Sub)
+        Ui.Run(Sub() F1.BusquedaVentasPorTipoDeCobroToolStripMenuItem.PerformClick())
+        Dim informe = IO.Directory.GetFiles(".", "c:\Informes\Informe*.csv").Single()
+        Assert.Contains(IO.File.ReadAllLines(informe), Function(l) l.Contains("Pulido") OrElse l.Contains(";777;"))
+    End Sub
+
+    <Fact>
+    Public Sub ClientSearchByNameAndSurname()
+        Dim cli = AltaCliente("Zacarias", Nothing)
+        EnVentana("form3", Sub()
+                               Ui.OnShow("form19") = Sub(f)
+                                                         Ui.OnShow.Remove("form19")
+                                                         Dim b = MyProject.Forms.form19
+                                                         b.nombre.Text = "Zaca"
+                                                         Clic(b.Button1)
+                                                         Assert.Equal(cli, CStr(b.DataGrid1.Rows(0).Cells(0).Value))
+                                                         b.nombre.Text = "Prueb"
+                                                         Clic(b.Button2)
+                                                         Assert.Contains(b.DataGrid1.Rows.Cast(Of DataGridViewRow)(), Function(r) CStr(r.Cells(0).Value) = cli)
+                                                         Clic(b.Button3)
+                                                     End Sub
+                               Clic(MyProject.Forms.form3.isButton4)
+                           End Sub)
+        Articulo("Secado", "2", "0", "0", False)
+        Ui.Run(Sub() Clic(F1.Button2))
+    End Sub
+End Class
