@@ -68,10 +68,11 @@ Public Class SalesTests
         Dim cli = AltaCliente("Ines", Nothing)
         Articulo("Pulido", "777", "0", "0", False)
         Venta(emp, cli, False, "Pulido", 1)
+        Dim importe = CDbl(AppFixture.Sql("SELECT importe FROM ventas WHERE cliente = '" & cli & "'"))
         EnVentana("form5", Sub()
                                Dim f = MyProject.Forms.form5
-                               f.importe1.Text = "776,5"
-                               f.importe2.Text = "777"
+                               f.importe1.Text = Replace(CStr(importe - 0.5), ".", ",")
+                               f.importe2.Text = CStr(importe)
                                Clic(f.Button3)
                                Dim filas = CType(f.DataGrid1.DataSource, DataView)
                                Assert.Equal(1, filas.Count)
@@ -90,7 +91,7 @@ Public Class SalesTests
                             End Sub)
         Ui.Run(Sub() F1.BusquedaVentasPorTipoDeCobroToolStripMenuItem.PerformClick())
         Dim informe = IO.Directory.GetFiles(".", "c:\Informes\Informe*.csv").Single()
-        Assert.Contains(IO.File.ReadAllLines(informe), Function(l) l.Contains("Pulido") OrElse l.Contains(";777;"))
+        Assert.Contains(IO.File.ReadAllLines(informe), Function(l) l.Contains(";" & importe & ";"))
     End Sub
 
     <Fact>
