@@ -74,3 +74,33 @@ Public Class ScreensTests
         AppFixture.Sql("UPDATE accesos SET listado_articulos = '0'")
     End Sub
 End Class
+
+<Collection("App")>
+Public Class OptionsTests
+    Public Sub New(ByVal app As AppFixture)
+    End Sub
+
+    <Fact>
+    Public Sub OpcionesHideTheCodeButtonsAndCompanyDataShowsInTheSaleWindow()
+        EnVentana("form22", Sub()
+                                Dim o = MyProject.Forms.form22
+                                o.Check1.Checked = False
+                                EnVentana("form21", Sub()
+                                                        Dim d = MyProject.Forms.form21
+                                                        d.nempresa.Text = "Lavados Sol"
+                                                        d.Nif.Text = "B123"
+                                                        Clic(d.Button1)
+                                                    End Sub)
+                                Clic(o.Button1)
+                            End Sub)
+        Ui.Run(Sub() F1.OpcionesToolStripMenuItem.PerformClick())
+        Articulo("Abrillantado", "4", "0", "0", False)
+        EnVentana("form3", Sub()
+                               Assert.False(MyProject.Forms.form3.isButton3.Visible)
+                               Assert.True(MyProject.Forms.form3.isButton7.Visible)
+                               Assert.Equal("Lavados Sol", MyProject.Forms.form3.nempresa.Text)
+                           End Sub)
+        Ui.Run(Sub() Clic(F1.Button2))
+        AppFixture.Sql("UPDATE configuracion SET valor = '1' WHERE id = 12")
+    End Sub
+End Class
