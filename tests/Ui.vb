@@ -32,9 +32,10 @@ Public Module Ui
                 Mensajes.Add(MensajeDe(f))
                 f.DialogResult = Respuesta
                 f.Close()
-            ElseIf OnShow.ContainsKey(f.Name) AndAlso atendidos.Add(f) Then
+            ElseIf (OnShow.ContainsKey(f.Name) OrElse OnShow.ContainsKey(f.Text)) AndAlso atendidos.Add(f) Then
                 ' Posted, so the timer is free to answer the dialogs the action opens.
-                Dim accion = OnShow(f.Name)
+                ' A window without a name (InputBox) is found by its title.
+                Dim accion = If(OnShow.ContainsKey(f.Name), OnShow(f.Name), OnShow(f.Text))
                 marshal.BeginInvoke(Sub()
                                         Try
                                             accion(f)

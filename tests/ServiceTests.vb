@@ -1,0 +1,80 @@
+<Collection("App")>
+Public Class ServiceTests
+    Public Sub New(ByVal app As AppFixture)
+    End Sub
+
+    Private Shared Sub Codigo(ByVal ventana As String, ByVal valor As String)
+        Ui.OnShow(ventana) = Sub(f)
+                                 Ui.OnShow.Remove(ventana)
+                                 CType(f, formcodigo).codigo.Text = valor
+                                 Clic(CType(f, formcodigo).Button1)
+                             End Sub
+    End Sub
+
+    ''' <summary>A new service in the sale window, employee and client by code; returns its id.</summary>
+    Private Shared Function NuevoServicio(ByVal emp As String, ByVal cli As String) As String
+        EnVentana("form3", Sub()
+                               Dim v = MyProject.Forms.form3
+                               Clic(v.Button11)
+                               Codigo("form14", emp)
+                               Clic(v.isButton9)
+                               Codigo("form15", cli)
+                               Clic(v.isButton11)
+                               v.Combo4.SelectedItem = "Limpieza"
+                               v.Combo5.SelectedIndex = 2
+                               Clic(v.regnserv)
+                           End Sub)
+        Ui.Run(Sub() Clic(F1.Button2))
+        Return CStr(AppFixture.Sql("SELECT MAX(id) FROM servicios"))
+    End Function
+
+    Private Shared Sub EnServicio(ByVal id As String, ByVal accion As Action(Of form3))
+        EnVentana("form3", Sub()
+                               Dim v = MyProject.Forms.form3
+                               Fila(v.DataGrid1, id)
+                               accion(v)
+                           End Sub)
+        Ui.Run(Sub() Clic(F1.Button2))
+    End Sub
+
+    <Fact>
+    Public Sub ServiceIsSavedFinishedAsASaleAndCancelledWithAReason()
+        Dim emp = AltaEmpleado("Taller", "taller-indice", 1)
+        Dim cli = AltaCliente("Marta", Nothing)
+        Articulo("Limpieza", "8", "5", "0", False)
+        Dim id = NuevoServicio(emp, cli)
+        Assert.Equal(16.0, AppFixture.Sql("SELECT importe FROM servicios WHERE id = " & id))
+        EnServicio(id, Sub(v)
+                           Assert.Equal("Marta", v.ncli2.Text)
+                           v.Text10.Text = "Llaves en recepcion"
+                           Clic(v.guarser)
+                       End Sub)
+        Assert.Equal("Llaves en recepcion", AppFixture.Sql("SELECT observaciones FROM servicios WHERE id = " & id))
+        EnServicio(id, Sub(v) Clic(v.finser))
+        Assert.Equal(1, AppFixture.Sql("SELECT cerrado FROM servicios WHERE id = " & id))
+        Assert.Equal(16.0, AppFixture.Sql("SELECT importe FROM ventas WHERE t_operacion = 'Servicio-" & id & "'"))
+        Assert.Equal(10.0, AppFixture.Sql("SELECT puntos FROM usuarios WHERE id = " & cli))
+        Dim otro = NuevoServicio(emp, cli)
+        Ui.OnShow("Incidencia de Servicio") = Sub(f)
+                                                  Ui.OnShow.Remove("Incidencia de Servicio")
+                                                  f.Controls.OfType(Of TextBox)().First().Text = "Cliente ausente"
+                                                  f.AcceptButton.PerformClick()
+                                              End Sub
+        EnServicio(otro, Sub(v) Clic(v.aser))
+        Assert.Equal(2, AppFixture.Sql("SELECT cerrado FROM servicios WHERE id = " & otro))
+        Assert.Equal("Cliente ausente", AppFixture.Sql("SELECT incidencia FROM servicios WHERE id = " & otro))
+    End Sub
+
+    <Fact>
+    Public Sub OpenServicesGetTheirDelayInMinutes()
+        Dim emp = AltaEmpleado("Retraso", "retraso-indice", 1)
+        Dim cli = AltaCliente("Paco", Nothing)
+        Articulo("Limpieza", "8", "5", "0", False)
+        Dim id = NuevoServicio(emp, cli)
+        AppFixture.Sql("UPDATE servicios SET hora = '" & Format(Now.AddMinutes(-90), "HH:mm:ss") & "', fecha = '" & Format(Now.AddMinutes(-90), "yyyy-MM-dd") & "' WHERE id = " & id)
+        EnVentana("form3", Sub()
+                           End Sub)
+        Ui.Run(Sub() Clic(F1.Button2))
+        Assert.InRange(CInt(AppFixture.Sql("SELECT t_retraso FROM servicios WHERE id = " & id)), 89, 91)
+    End Sub
+End Class
