@@ -10,8 +10,8 @@ Public Class form7
     End Sub
 
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
-        ' Holds the list position as text, not the entry itself; with nothing selected it is "-1".
-        Dim Cliente As String = Combo1.SelectedIndex
+        ' The code at the start of the entry "id - nombre"; the placeholder gives 0.
+        Dim Cliente As String = Val(Combo1.Text)
         Form1.SHOWGRID7c(Cliente)
     End Sub
 End Class

@@ -16,8 +16,8 @@ Public Class form8
     End Sub
 
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
-        ' Passes the list position, not the item text; with nothing chosen this is "-1".
-        Dim id_art As String = Combo1.SelectedIndex
+        ' Passes the code at the start of the entry "id - nombre"; the placeholder gives 0.
+        Dim id_art As String = Val(Combo1.Text)
 
         Call Form1.SHOWGRID7a(id_art)
     End Sub

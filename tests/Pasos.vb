@@ -82,4 +82,48 @@ Public Module Pasos
                              End Sub)
         Ui.Run(Sub() F1.ArticulosToolStripMenuItem.PerformClick())
     End Sub
+    Public Sub Codigo(ByVal ventana As String, ByVal valor As String)
+        Ui.OnShow(ventana) = Sub(f)
+                                 Ui.OnShow.Remove(ventana)
+                                 CType(f, formcodigo).codigo.Text = valor
+                                 Clic(CType(f, formcodigo).Button1)
+                             End Sub
+    End Sub
+
+    ''' <summary>A sale in the sale window, employee and client typed by code.</summary>
+    Public Sub Venta(ByVal emp As String, ByVal cli As String, ByVal puntos As Boolean, ByVal articulo As String, ByVal cantidad As Integer)
+        EnVentana("form3", Sub()
+                               Dim v = MyProject.Forms.form3
+                               v.option3.Checked = False
+                               Codigo("form12", emp)
+                               Clic(v.isButton3)
+                               Assert.True(v.Enabled, "tras form12")
+                               Codigo("form13", cli)
+                               Clic(v.isButton7)
+                               Assert.True(v.Enabled, "tras form13")
+                               If puntos Then v.option2.Checked = True Else v.option1.Checked = True
+                               v.Combo1.SelectedItem = articulo
+                               v.Combo2.SelectedIndex = cantidad
+                               Clic(v.Button9)
+                           End Sub)
+        Ui.Run(Sub() Clic(F1.Button2))
+    End Sub
+
+    ''' <summary>A new service in the sale window, employee and client by code; returns its id.</summary>
+    Public Function NuevoServicio(ByVal emp As String, ByVal cli As String) As String
+        EnVentana("form3", Sub()
+                               Dim v = MyProject.Forms.form3
+                               Clic(v.Button11)
+                               Codigo("form14", emp)
+                               Clic(v.isButton9)
+                               Codigo("form15", cli)
+                               Clic(v.isButton11)
+                               v.Combo4.SelectedItem = "Limpieza"
+                               v.Combo5.SelectedIndex = 2
+                               Clic(v.regnserv)
+                           End Sub)
+        Ui.Run(Sub() Clic(F1.Button2))
+        Return CStr(AppFixture.Sql("SELECT MAX(id) FROM servicios"))
+    End Function
+
 End Module

@@ -3,33 +3,6 @@ Public Class SalesTests
     Public Sub New(ByVal app As AppFixture)
     End Sub
 
-    Private Shared Sub Codigo(ByVal ventana As String, ByVal valor As String)
-        Ui.OnShow(ventana) = Sub(f)
-                                 Ui.OnShow.Remove(ventana)
-                                 CType(f, formcodigo).codigo.Text = valor
-                                 Clic(CType(f, formcodigo).Button1)
-                             End Sub
-    End Sub
-
-    ''' <summary>A sale in the sale window, employee and client typed by code.</summary>
-    Private Shared Sub Venta(ByVal emp As String, ByVal cli As String, ByVal puntos As Boolean, ByVal articulo As String, ByVal cantidad As Integer)
-        EnVentana("form3", Sub()
-                               Dim v = MyProject.Forms.form3
-                               v.option3.Checked = False
-                               Codigo("form12", emp)
-                               Clic(v.isButton3)
-                               Assert.True(v.Enabled, "tras form12")
-                               Codigo("form13", cli)
-                               Clic(v.isButton7)
-                               Assert.True(v.Enabled, "tras form13")
-                               If puntos Then v.option2.Checked = True Else v.option1.Checked = True
-                               v.Combo1.SelectedItem = articulo
-                               v.Combo2.SelectedIndex = cantidad
-                               Clic(v.Button9)
-                           End Sub)
-        Ui.Run(Sub() Clic(F1.Button2))
-    End Sub
-
     <Fact>
     Public Sub SalesByCodeUpdatePointsAndTooFewPointsAreRefused()
         Dim emp = AltaEmpleado("Caja", "caja-indice", 1)

@@ -3,31 +3,6 @@ Public Class ServiceTests
     Public Sub New(ByVal app As AppFixture)
     End Sub
 
-    Private Shared Sub Codigo(ByVal ventana As String, ByVal valor As String)
-        Ui.OnShow(ventana) = Sub(f)
-                                 Ui.OnShow.Remove(ventana)
-                                 CType(f, formcodigo).codigo.Text = valor
-                                 Clic(CType(f, formcodigo).Button1)
-                             End Sub
-    End Sub
-
-    ''' <summary>A new service in the sale window, employee and client by code; returns its id.</summary>
-    Private Shared Function NuevoServicio(ByVal emp As String, ByVal cli As String) As String
-        EnVentana("form3", Sub()
-                               Dim v = MyProject.Forms.form3
-                               Clic(v.Button11)
-                               Codigo("form14", emp)
-                               Clic(v.isButton9)
-                               Codigo("form15", cli)
-                               Clic(v.isButton11)
-                               v.Combo4.SelectedItem = "Limpieza"
-                               v.Combo5.SelectedIndex = 2
-                               Clic(v.regnserv)
-                           End Sub)
-        Ui.Run(Sub() Clic(F1.Button2))
-        Return CStr(AppFixture.Sql("SELECT MAX(id) FROM servicios"))
-    End Function
-
     Private Shared Sub EnServicio(ByVal id As String, ByVal accion As Action(Of form3))
         EnVentana("form3", Sub()
                                Dim v = MyProject.Forms.form3
