@@ -73,6 +73,39 @@ Public Class ScreensTests
         Assert.Equal("No dispone de suficiente nivel de usuario", Ui.Mensajes.Last())
         AppFixture.Sql("UPDATE accesos SET listado_articulos = '0'")
     End Sub
+
+    <Fact>
+    Public Sub AccesosChecksWriteTheirConfiguration()
+        EnVentana("forma", Sub()
+                               Dim a = MyProject.Forms.forma
+                               a.check1.Checked = True
+                               a.check3.Checked = True
+                               Assert.Equal("1", AppFixture.Sql("SELECT valor FROM configuracion WHERE id = 6"))
+                               Assert.Equal("1", AppFixture.Sql("SELECT valor FROM configuracion WHERE id = 10"))
+                               a.check1.Checked = False
+                               a.check2.Checked = False
+                               Assert.False(a.Button2.Enabled)
+                               Clic(a.Button1)
+                           End Sub)
+        Ui.Run(Sub() F1.AccesosToolStripMenuItem.PerformClick())
+        Assert.Equal("0", AppFixture.Sql("SELECT valor FROM configuracion WHERE id = 6"))
+        Assert.Equal("0", AppFixture.Sql("SELECT valor FROM configuracion WHERE id = 7"))
+    End Sub
+
+    <Fact>
+    Public Sub ListadoDeClientesSavesAChangedClient()
+        Dim codigo = AltaCliente("Cambia", Nothing)
+        EnVentana("usuarios", Sub()
+                                  Dim u = MyProject.Forms.usuarios
+                                  Fila(u.DataGrid1, codigo)
+                                  Clic(u.Button2)
+                                  u.telefono.Text = "600111222"
+                                  Clic(u.Button3)
+                                  Assert.False(u.Button3.Enabled)
+                              End Sub)
+        Ui.Run(Sub() F1.ListadoDeClientesToolStripMenuItem.PerformClick())
+        Assert.Equal("600111222", AppFixture.Sql("SELECT telefono FROM usuarios WHERE id = " & codigo))
+    End Sub
 End Class
 
 <Collection("App")>

@@ -1,0 +1,99 @@
+<Collection("App")>
+Public Class CardsVehiclesTests
+    Public Sub New(ByVal app As AppFixture)
+    End Sub
+
+    <Fact>
+    Public Sub AltaClientesVehiclesAreAddedLoadedModifiedAndDeleted()
+        Dim codigo As String = Nothing
+        EnVentana("altacliente", Sub()
+                                     Dim a = MyProject.Forms.altacliente
+                                     codigo = a.codalta.Text
+                                     EnVentana("altavehiculo", Sub()
+                                                                   Dim v = MyProject.Forms.altavehiculo
+                                                                   v.Combo1.Text = "Seat" : v.Text1.Text = "Ibiza" : v.Text2.Text = "1234ABC"
+                                                                   Clic(v.Button1)
+                                                                   v.Combo1.Text = "Volvo" : v.Text1.Text = "V40" : v.Text2.Text = "5678DEF"
+                                                                   Clic(v.Button1)
+                                                                   Fila(v.DataGrid1, "1")
+                                                                   Assert.Equal("Ibiza", v.cmodelo.Text)
+                                                                   Clic(v.Modificar)
+                                                                   v.cmatricula.Text = "9999ZZZ"
+                                                                   Clic(v.Button3)
+                                                                   Fila(v.DataGrid1, "2")
+                                                                   Clic(v.Modificar)
+                                                                   Ui.Respuesta = DialogResult.Yes
+                                                                   Clic(v.Button5)
+                                                                   Ui.Respuesta = DialogResult.OK
+                                                                   Clic(v.Button2)
+                                                               End Sub)
+                                     Clic(a.Button2)
+                                     a.nombrealta.Text = "Coches"
+                                     a.apellidosalta.Text = "Prueba"
+                                     a.Button3.Enabled = True
+                                     Clic(a.Button3)
+                                 End Sub)
+        Ui.Run(Sub() F1.AltaClientesToolStripMenuItem.PerformClick())
+        Assert.Equal("9999ZZZ", AppFixture.Sql("SELECT GROUP_CONCAT(matricula) FROM tv" & codigo))
+        Assert.Equal("Coches", AppFixture.Sql("SELECT nombre FROM usuarios WHERE id = " & codigo))
+    End Sub
+
+    <Fact>
+    Public Sub DuplicateClientCodeIsRefused()
+        Dim codigo = AltaCliente("Unico", Nothing)
+        EnVentana("altacliente", Sub()
+                                     Dim a = MyProject.Forms.altacliente
+                                     a.codalta.Text = codigo
+                                     a.nombrealta.Text = "Repetido"
+                                     a.apellidosalta.Text = "Prueba"
+                                     a.Button3.Enabled = True
+                                     Clic(a.Button3)
+                                 End Sub)
+        Ui.Run(Sub() F1.AltaClientesToolStripMenuItem.PerformClick())
+        Assert.Equal("Duplicate Record ", Ui.Mensajes.Last())
+        Assert.Equal(0L, AppFixture.Sql("SELECT COUNT(*) FROM usuarios WHERE nombre = 'Repetido'"))
+    End Sub
+
+    Private Shared Sub VentaConTarjeta(ByVal emp As String, ByVal cli As String, ByVal numero As String, ByVal tipo As String, ByVal local As String, ByVal credito As Boolean)
+        EnVentana("form3", Sub()
+                               Dim v = MyProject.Forms.form3
+                               v.option3.Checked = False
+                               Codigo("form12", emp)
+                               Clic(v.isButton3)
+                               Codigo("form13", cli)
+                               Clic(v.isButton7)
+                               If credito Then v.option5.Checked = True Else v.option1.Checked = True
+                               v.Combo1.SelectedItem = "Llantas"
+                               v.Combo2.SelectedIndex = 1
+                               Clic(v.isButton12)
+                               v.Numeroini.Text = numero : v.tipot.Text = tipo : v.locali.Text = local
+                               Clic(v.isButton14)
+                               Clic(v.Button9)
+                           End Sub)
+        Ui.Run(Sub() Clic(F1.Button2))
+    End Sub
+
+    <Fact>
+    Public Sub SaleWithPromotionCardRecordsItOnceAndUnknownCardsGiveNoDiscount()
+        Dim emp = AltaEmpleado("Tarjetas", "tarjetas-indice", 1)
+        Dim cli = AltaCliente("Carmen", Nothing)
+        Articulo("Llantas", "40", "4", "0", False)
+        AppFixture.Sql("INSERT INTO tipos_tarjeta (nombre, descuento, numero) VALUES ('Plata', 10, 43)")
+        AppFixture.Sql("INSERT INTO asociacion_local (nombre, numero) VALUES ('Norte', 8)")
+        VentaConTarjeta(emp, cli, "11111111", "43", "08", True)
+        Assert.Equal(10.0, AppFixture.Sql("SELECT descuento FROM tarjetas_utilizadas WHERE numero = '111111114308'"))
+        Assert.Equal("Tarjeta Credito", AppFixture.Sql("SELECT t_cobro FROM ventas WHERE numero_tarjeta = '111111114308'"))
+        Assert.Equal(4.0, AppFixture.Sql("SELECT puntos FROM usuarios WHERE id = " & cli))
+        VentaConTarjeta(emp, cli, "11111111", "43", "08", False)
+        Assert.Contains("La tarjeta ya fue utilizada", Ui.Mensajes)
+        VentaConTarjeta(emp, cli, "22222222", "99", "08", False)
+        Assert.Equal(0L, AppFixture.Sql("SELECT COUNT(*) FROM tarjetas_utilizadas WHERE numero = '222222229908'"))
+        EnVentana("altacliente", Sub()
+                                     Dim a = MyProject.Forms.altacliente
+                                     a.Text3.Text = "11111111" : a.Text4.Text = "43" : a.Text5.Text = "08"
+                                     Clic(a.Button1)
+                                     Assert.Equal("1", a.sin_usar.Text)
+                                 End Sub)
+        Ui.Run(Sub() F1.AltaClientesToolStripMenuItem.PerformClick())
+    End Sub
+End Class
