@@ -9,5 +9,6 @@ DATA=${JALRENOR_DATA:-$HOME/jalrenor}
 mkdir -p "$DATA"
 printf '%s\n' "${JALRENOR_DB_PASSWORD:-jalrenor}" > "$DATA/c:\\infodsp\\PMR.DP"
 . ./display.sh
+. ./printer.sh
 cd "$DATA"
 exec mono "$OLDPWD/build/QUABEVIA1.exe"

@@ -4,4 +4,5 @@ set -e
 cd "$(dirname "$0")"
 ./db-start.sh
 . ./display.sh
+. ./printer.sh
 DOTNET_CLI_UI_LANGUAGE=en dotnet test tests "$@"

@@ -91,10 +91,11 @@ Public Module Pasos
     End Sub
 
     ''' <summary>A sale in the sale window, employee and client typed by code.</summary>
-    Public Sub Venta(ByVal emp As String, ByVal cli As String, ByVal puntos As Boolean, ByVal articulo As String, ByVal cantidad As Integer)
+    Public Sub Venta(ByVal emp As String, ByVal cli As String, ByVal puntos As Boolean, ByVal articulo As String, ByVal cantidad As Integer, Optional ByVal imprimir As Boolean = False)
         EnVentana("form3", Sub()
                                Dim v = MyProject.Forms.form3
-                               v.option3.Checked = False
+                               v.option3.Checked = imprimir
+                               v.option4.Checked = Not imprimir
                                Codigo("form12", emp)
                                Clic(v.isButton3)
                                Assert.True(v.Enabled, "tras form12")
@@ -125,5 +126,14 @@ Public Module Pasos
         Ui.Run(Sub() Clic(F1.Button2))
         Return CStr(AppFixture.Sql("SELECT MAX(id) FROM servicios"))
     End Function
+
+    Public Sub EnServicio(ByVal id As String, ByVal accion As Action(Of form3))
+        EnVentana("form3", Sub()
+                               Dim v = MyProject.Forms.form3
+                               Fila(v.DataGrid1, id)
+                               accion(v)
+                           End Sub)
+        Ui.Run(Sub() Clic(F1.Button2))
+    End Sub
 
 End Module

@@ -3,15 +3,6 @@ Public Class ServiceTests
     Public Sub New(ByVal app As AppFixture)
     End Sub
 
-    Private Shared Sub EnServicio(ByVal id As String, ByVal accion As Action(Of form3))
-        EnVentana("form3", Sub()
-                               Dim v = MyProject.Forms.form3
-                               Fila(v.DataGrid1, id)
-                               accion(v)
-                           End Sub)
-        Ui.Run(Sub() Clic(F1.Button2))
-    End Sub
-
     <Fact>
     Public Sub ServiceIsSavedFinishedAsASaleAndCancelledWithAReason()
         Dim emp = AltaEmpleado("Taller", "taller-indice", 1)
