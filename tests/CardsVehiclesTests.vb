@@ -26,6 +26,7 @@ Public Class CardsVehiclesTests
                                                                    Clic(v.Button5)
                                                                    Ui.Respuesta = DialogResult.OK
                                                                    Clic(v.Button2)
+                                                                   Assert.False(v.Visible)
                                                                End Sub)
                                      Clic(a.Button2)
                                      a.nombrealta.Text = "Coches"
