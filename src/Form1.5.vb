@@ -305,7 +305,7 @@ Partial Public Class Form1
         End With
 
     End Sub
-    Private Sub cmdSaveDB_Click2()
+    Sub cmdSaveDB_Click2()
 
         Dim New_Store As String
         New_Store = ""

@@ -62,7 +62,7 @@ Public Class empleados
             ' The employees' fingerprint file is loaded, the enrolment removed and the file saved.
             Form1.cmdLoadDB_Click2()
             NSDK.NSDK_DelUser(code.Text)
-            NSDK.NSDK_SaveDB("c:\infodsp\DSPhubc2.fdb")
+            Form1.cmdSaveDB_Click2()
             Form1.showgrid3()
             Button3.Enabled = False
             Button5.Enabled = False

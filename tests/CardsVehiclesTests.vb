@@ -55,25 +55,6 @@ Public Class CardsVehiclesTests
         Assert.Equal(0L, AppFixture.Sql("SELECT COUNT(*) FROM usuarios WHERE nombre = 'Repetido'"))
     End Sub
 
-    Private Shared Sub VentaConTarjeta(ByVal emp As String, ByVal cli As String, ByVal numero As String, ByVal tipo As String, ByVal local As String, ByVal credito As Boolean)
-        EnVentana("form3", Sub()
-                               Dim v = MyProject.Forms.form3
-                               v.option3.Checked = False
-                               Codigo("form12", emp)
-                               Clic(v.isButton3)
-                               Codigo("form13", cli)
-                               Clic(v.isButton7)
-                               If credito Then v.option5.Checked = True Else v.option1.Checked = True
-                               v.Combo1.SelectedItem = "Llantas"
-                               v.Combo2.SelectedIndex = 1
-                               Clic(v.isButton12)
-                               v.Numeroini.Text = numero : v.tipot.Text = tipo : v.locali.Text = local
-                               Clic(v.isButton14)
-                               Clic(v.Button9)
-                           End Sub)
-        Ui.Run(Sub() Clic(F1.Button2))
-    End Sub
-
     <Fact>
     Public Sub SaleWithPromotionCardRecordsItOnceAndUnknownCardsGiveNoDiscount()
         Dim emp = AltaEmpleado("Tarjetas", "tarjetas-indice", 1)
@@ -81,13 +62,13 @@ Public Class CardsVehiclesTests
         Articulo("Llantas", "40", "4", "0", False)
         AppFixture.Sql("INSERT INTO tipos_tarjeta (nombre, descuento, numero) VALUES ('Plata', 10, 43)")
         AppFixture.Sql("INSERT INTO asociacion_local (nombre, numero) VALUES ('Norte', 8)")
-        VentaConTarjeta(emp, cli, "11111111", "43", "08", True)
+        Venta(emp, cli, False, "Llantas", 1, credito:=True, tarjeta:={"11111111", "43", "08"})
         Assert.Equal(10.0, AppFixture.Sql("SELECT descuento FROM tarjetas_utilizadas WHERE numero = '111111114308'"))
         Assert.Equal("Tarjeta Credito", AppFixture.Sql("SELECT t_cobro FROM ventas WHERE numero_tarjeta = '111111114308'"))
         Assert.Equal(4.0, AppFixture.Sql("SELECT puntos FROM usuarios WHERE id = " & cli))
-        VentaConTarjeta(emp, cli, "11111111", "43", "08", False)
+        Venta(emp, cli, False, "Llantas", 1, tarjeta:={"11111111", "43", "08"})
         Assert.Contains("La tarjeta ya fue utilizada", Ui.Mensajes)
-        VentaConTarjeta(emp, cli, "22222222", "99", "08", False)
+        Venta(emp, cli, False, "Llantas", 1, tarjeta:={"22222222", "99", "08"})
         Assert.Equal(0L, AppFixture.Sql("SELECT COUNT(*) FROM tarjetas_utilizadas WHERE numero = '222222229908'"))
         EnVentana("altacliente", Sub()
                                      Dim a = MyProject.Forms.altacliente

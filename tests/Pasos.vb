@@ -91,7 +91,7 @@ Public Module Pasos
     End Sub
 
     ''' <summary>A sale in the sale window, employee and client typed by code.</summary>
-    Public Sub Venta(ByVal emp As String, ByVal cli As String, ByVal puntos As Boolean, ByVal articulo As String, ByVal cantidad As Integer, Optional ByVal imprimir As Boolean = False)
+    Public Sub Venta(ByVal emp As String, ByVal cli As String, ByVal puntos As Boolean, ByVal articulo As String, ByVal cantidad As Integer, Optional ByVal imprimir As Boolean = False, Optional ByVal credito As Boolean = False, Optional ByVal tarjeta As String() = Nothing)
         EnVentana("form3", Sub()
                                Dim v = MyProject.Forms.form3
                                v.option3.Checked = imprimir
@@ -102,9 +102,20 @@ Public Module Pasos
                                Codigo("form13", cli)
                                Clic(v.isButton7)
                                Assert.True(v.Enabled, "tras form13")
-                               If puntos Then v.option2.Checked = True Else v.option1.Checked = True
+                               If puntos Then
+                                   v.option2.Checked = True
+                               ElseIf credito Then
+                                   v.option5.Checked = True
+                               Else
+                                   v.option1.Checked = True
+                               End If
                                v.Combo1.SelectedItem = articulo
                                v.Combo2.SelectedIndex = cantidad
+                               If tarjeta IsNot Nothing Then
+                                   Clic(v.isButton12)
+                                   v.Numeroini.Text = tarjeta(0) : v.tipot.Text = tarjeta(1) : v.locali.Text = tarjeta(2)
+                                   Clic(v.isButton14)
+                               End If
                                Clic(v.Button9)
                            End Sub)
         Ui.Run(Sub() Clic(F1.Button2))
