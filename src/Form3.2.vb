@@ -18,6 +18,7 @@ Partial Public Class form3
     Sub imprimir_Servicio()
 
         Dim pr As New Printing.PrintDocument
+        AddHandler pr.PrintPage, AddressOf ImpresionMono.Ajustar
         AddHandler pr.PrintPage, AddressOf prt_PrintPage
         pr.Print()
 
@@ -29,6 +30,7 @@ Partial Public Class form3
     Sub imprimir_ticket()
 
         Dim pr As New Printing.PrintDocument
+        AddHandler pr.PrintPage, AddressOf ImpresionMono.Ajustar
         AddHandler pr.PrintPage, AddressOf prt_Printticket
         pr.Print()
 

@@ -31,11 +31,13 @@ Public Class PrintTests
         Dim ticket = Impreso(Sub() Venta(emp, cli, False, "Cristales", 3, True))
         Assert.Contains("Factura", ticket)
         Assert.Contains("Olga", ticket)
-        Assert.Matches("Cristales\s+3\s+21\s", ticket)
+        Assert.Matches("Cristales\s+3\s+21\s+0\s+6\s+0\s+0\s+63\s", ticket)
+        Assert.Matches("TOTAL IMPORTE\s+63\s", ticket)
         Dim id = NuevoServicio(emp, cli)
         Dim hoja = Impreso(Sub() EnServicio(id, Sub(v) Clic(v.isButton17)))
         Assert.Contains("Hoja de Servicio", hoja)
         Assert.Contains("Olga", hoja)
-        Assert.Matches("Limpieza\s+2\s", hoja)
+        Assert.Matches("Limpieza\s+2\s+10\s+16\s", hoja)
+        Assert.Matches("TOTAL IMPORTE\s+16\s", hoja)
     End Sub
 End Class
