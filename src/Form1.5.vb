@@ -281,7 +281,7 @@ Partial Public Class Form1
                     cmdSaveDB_Click2()
                     ' Values map by position, so nLAVADOS receives nivele (0) and nivel receives
                     ' Combo1's text.
-                    strSQL = ("INSERT INTO empleados(nombre,telefono,fechaalta,EMAIL,ANACIMIENTO, PUNTOS,SALDO, nLAVADOS,ACTIVO ,nivel) values('" & textoSql(.nombrealtae.Text) & "','" & textoSql(.telefonoaltae.Text) & "','" & textoSql(.fechaaltae.Text) & "','" & textoSql(.emailaltae.Text) & "','" & textoSql(.ANACIMIENTOALTAe.Text) & "','" & textoSql(.puntose.Text) & "','" & textoSql(.saldoe.Text) & "','" & nivele & "','" & activoe & "','" & textoSql(.Combo1.Text) & "')")
+                    strSQL = ("INSERT INTO empleados(nombre,apellidos,telefono,fechaalta,EMAIL,ANACIMIENTO, PUNTOS,SALDO, nLAVADOS,ACTIVO ,nivel) values('" & textoSql(.nombrealtae.Text) & "','" & textoSql(.apellidosaltae.Text) & "','" & textoSql(.telefonoaltae.Text) & "','" & textoSql(.fechaaltae.Text) & "','" & textoSql(.emailaltae.Text) & "','" & textoSql(.ANACIMIENTOALTAe.Text) & "','" & textoSql(.puntose.Text) & "','" & textoSql(.saldoe.Text) & "','" & nivele & "','" & activoe & "','" & textoSql(.Combo1.Text) & "')")
                     MyDBCmd = New MySQLDriverCS.MySQLCommand()
                     MyDBCmd.CommandText = strSQL
                     MyDBCmd.CommandType = CommandType.Text
@@ -351,8 +351,8 @@ Partial Public Class Form1
             Do While myDR.Read()
                 .nventas.Text = (Val(.nventas.Text) + 1)
                 ' Cash and card rows add their amount to their own total and their earned points
-                ' to tpr. "Puntos" rows add only redeemed points to tpr. Any other T_cobro value
-                ' is counted in nventas and nothing else. tpc is reset here but never summed.
+                ' to tpr. "Puntos" rows add their redeemed points to tpc. Any other T_cobro value
+                ' is counted in nventas and nothing else.
                 Select Case myDR.Item("T_cobro")
                     Case "Metalico"
                         .tmetalico.Text = (CDbl(.tmetalico.Text) + CDbl(myDR.Item("importe")))
@@ -361,7 +361,7 @@ Partial Public Class Form1
                         .ttc.Text = (CDbl(.ttc.Text) + CDbl(myDR.Item("importe")))
                         .tpr.Text = (CDbl(.tpr.Text) + CDbl(myDR.Item("P_sumados")))
                     Case "Puntos"
-                        .tpr.Text = (CDbl(.tpr.Text) + CDbl(myDR.Item("p_restados")))
+                        .tpc.Text = (CDbl(.tpc.Text) + CDbl(myDR.Item("p_restados")))
                 End Select
 
 
@@ -481,7 +481,7 @@ Partial Public Class Form1
                         .ttc.Text = (CDbl(.ttc.Text) + CDbl(myDR.Item("importe")))
                         .tpr.Text = (CDbl(.tpr.Text) + CDbl(myDR.Item("P_sumados")))
                     Case "Puntos"
-                        .tpr.Text = (CDbl(.tpr.Text) + CDbl(myDR.Item("p_restados")))
+                        .tpc.Text = (CDbl(.tpc.Text) + CDbl(myDR.Item("p_restados")))
                 End Select
 
 

@@ -146,8 +146,8 @@ Partial Public Class Form1
         End While
         myReader.Close()
         myReader = Nothing
-        ' Index 1 is the first article after the placeholder, so at least one article of this
-        ' T_cobro must exist.
+        ' Index 1 is the first article after the placeholder, chosen when one of this T_cobro
+        ' exists.
         If Form3.Combo4.Items.Count > 1 Then Form3.Combo4.SelectedIndex = 1
 
     End Sub
@@ -289,8 +289,7 @@ Partial Public Class Form1
             Dim cmd As MySQLCommand
             cmd = New MySQLCommand
             cmd.Connection = DBCon
-            ' The dates are turned into text in the current culture's format, and BETWEEN includes
-            ' both ends.
+            ' The dates are sent as yyyy-MM-dd, and BETWEEN includes both ends.
             cmd.CommandText = "SELECT * FROM ventas where (articulo = '" & texto_sql(tipo) & "') and (fecha between '" & Format(fecha1, "yyyy-MM-dd") & "' And '" & Format(fecha2, "yyyy-MM-dd") & "')"
             Try
                 myReader = cmd.ExecuteReader

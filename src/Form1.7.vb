@@ -349,6 +349,9 @@ Partial Public Class Form1
     ''' </summary>
     Public Sub Guardar_servicio_anulado(ByVal ccli As String, ByVal nomcli As String, ByVal nart As String, ByVal nomart As String, ByVal cart As String, ByVal nomvehi As String, ByVal tcobro As String, ByVal importe As String, ByVal pres As String,
                                         ByVal psum As String, ByVal direc As String, ByVal obser As String, ByVal tele As String, ByVal empleado As String, ByVal retraso As String, ByVal incidencia As String, ByVal id As String)
+        importe = Replace(importe, ",", ".")
+        pres = Replace(pres, ",", ".")
+        psum = Replace(psum, ",", ".")
         Dim consulta As String
         consulta = "update servicios set cliente= '" & EscaparSQL(ccli) & "', nombre_cliente = '" & EscaparSQL(nomcli) & "', n_articulos =' " & EscaparSQL(nart) & "', nombre_articulo= '" & EscaparSQL(nomart) & "', articulo= '" & EscaparSQL(cart) & "', vehiculo= '" & EscaparSQL(nomvehi) & "', t_cobro = '" & EscaparSQL(tcobro) & "', importe = '" & EscaparSQL(importe) & "', P_restados = '" _
        & EscaparSQL(pres) & "', p_sumados = '" & EscaparSQL(psum) & "', direccion = '" & EscaparSQL(direc) & "', observaciones = '" & EscaparSQL(obser) & "', telefono = '" & EscaparSQL(tele) & "', empleado = '" & EscaparSQL(empleado) & "', t_retraso = '" & EscaparSQL(retraso) & "', incidencia = '" & EscaparSQL(incidencia) & "', cerrado = '2' Where ID = '" & EscaparSQL(id) & "'"
@@ -364,6 +367,9 @@ Partial Public Class Form1
     ''' written.
     ''' </summary>
     Public Sub fin_servicio(ByVal ccli As String, ByVal nomcli As String, ByVal nart As String, ByVal nomart As String, ByVal cart As String, ByVal nomvehi As String, ByVal tcobro As String, ByVal importe As String, ByVal pres As String, ByVal psum As String, ByVal direc As String, ByVal obser As String, ByVal tele As String, ByVal empleado As String, ByVal retraso As String, ByVal id As String, ByVal cerrado As String)
+        importe = Replace(importe, ",", ".")
+        pres = Replace(pres, ",", ".")
+        psum = Replace(psum, ",", ".")
         Dim consulta As String
         consulta = "update servicios set cliente= '" & EscaparSQL(ccli) & "', nombre_cliente = '" & EscaparSQL(nomcli) & "', n_articulos =' " & EscaparSQL(nart) & "', nombre_articulo= '" & EscaparSQL(nomart) & "', articulo= '" & EscaparSQL(cart) & "', vehiculo= '" & EscaparSQL(nomvehi) & "', t_cobro = '" & EscaparSQL(tcobro) & "', importe = '" & EscaparSQL(importe) & "', P_restados = '" _
        & EscaparSQL(pres) & "', p_sumados = '" & EscaparSQL(psum) & "', direccion = '" & EscaparSQL(direc) & "', observaciones = '" & EscaparSQL(obser) & "', telefono = '" & EscaparSQL(tele) & "', empleado = '" & EscaparSQL(empleado) & "', t_retraso = '" & EscaparSQL(retraso) & "', cerrado = '" & EscaparSQL(cerrado) & "' Where ID = '" & EscaparSQL(id) & "'"
@@ -378,6 +384,9 @@ Partial Public Class Form1
     ''' Saves edits to a service without touching cerrado, so the service keeps its current state.
     ''' </summary>
     Public Sub Guardar_servicio(ByVal ccli As String, ByVal nomcli As String, ByVal nart As String, ByVal nomart As String, ByVal cart As String, ByVal nomvehi As String, ByVal tcobro As String, ByVal importe As String, ByVal pres As String, ByVal psum As String, ByVal direc As String, ByVal obser As String, ByVal tele As String, ByVal empleado As String, ByVal retraso As String, ByVal id As String)
+        importe = Replace(importe, ",", ".")
+        pres = Replace(pres, ",", ".")
+        psum = Replace(psum, ",", ".")
         Dim consulta As String
         consulta = "update servicios set cliente= '" & EscaparSQL(ccli) & "', nombre_cliente = '" & EscaparSQL(nomcli) & "', n_articulos =' " & EscaparSQL(nart) & "', nombre_articulo= '" & EscaparSQL(nomart) & "', vehiculo= '" & EscaparSQL(nomvehi) & "', t_cobro = '" & EscaparSQL(tcobro) & "', importe = '" & EscaparSQL(importe) & "', P_restados = '" _
        & EscaparSQL(pres) & "', p_sumados = '" & EscaparSQL(psum) & "', direccion = '" & EscaparSQL(direc) & "', observaciones = '" & EscaparSQL(obser) & "', telefono = '" & EscaparSQL(tele) & "', empleado = '" & EscaparSQL(empleado) & "', t_retraso = '" & EscaparSQL(retraso) & "' Where ID = '" & EscaparSQL(id) & "'"

@@ -78,8 +78,10 @@ Partial Public Class Form1
                               ByVal emp As String, _
                               ByVal t_retraso As Integer)
 
-        ' The service is stored open (cerrado = '0'). Amounts are not changed from comma to dot
-        ' here, so the caller's decimal format reaches the table as given.
+        ' The service is stored open (cerrado = '0'). Decimal commas become dots, as in cerrar_ticket.
+        Impo = Strings.Replace(Impo, ",", ".")
+        Pr = Strings.Replace(Pr, ",", ".")
+        Ps = Strings.Replace(Ps, ",", ".")
         Dim sqlString As String = "INSERT INTO servicios(n_serie,n_servicio,fecha,hora,vendedor, cliente,nombre_cliente ,n_articulos,nombre_articulo,vehiculo, T_cobro,importe , P_restados,P_sumados,direccion, observaciones, telefono, empleado,T_retraso,cerrado) values('" & TextoSql(nsesion) & "','" & TextoSql(nservicio) & "','" & TextoSql(fecha) & "','" & TextoSql(hora) & "','" & TextoSql(Cven) & "','" & TextoSql(ccli) & "','" & TextoSql(ncliente) & "','" & TextoSql(nart) & "','" & TextoSql(narticulo) & "','" & TextoSql(nveh) & "','" & TextoSql(TipoC) & "','" & TextoSql(Impo) & "','" & TextoSql(Pr) & "','" & TextoSql(Ps) & "','" & TextoSql(direcc) & "','" & TextoSql(obs) & "','" & TextoSql(tel) & "','" & TextoSql(emp) & "','" & t_retraso & "','0')"
         Dim sqlComand2 As New MySQLCommand()
         sqlComand2.CommandText = sqlString
@@ -437,7 +439,7 @@ silleg1:
         Dim reader As IDataReader
         Dim estador As Integer
         sqlCommand.Connection = DBCon
-        sqlCommand.CommandText = "SELECT * FROM usuarios "
+        sqlCommand.CommandText = "SELECT AUTO_INCREMENT - 1 AS id FROM information_schema.TABLES WHERE TABLE_SCHEMA = DATABASE() AND TABLE_NAME = 'usuarios'"
 
 
         ' Execute the SELECT statement
@@ -447,8 +449,8 @@ silleg1:
             MsgBox("Error")
             Exit Sub
         End Try
-        ' Keeps the id of the last row returned, not the largest one. Ids 1 to 7 in that order
-        ' give 8, and an empty table gives 1. Val turns an id that is not a number into 0.
+        ' The next code is the id the table gives the next insert (AUTO_INCREMENT), so a deleted
+        ' client's code is not shown again. An empty table gives 1.
         While reader.Read
 
             estador = Val(reader("id"))
@@ -470,7 +472,7 @@ silleg1:
         Dim reader As IDataReader
         Dim estador As Integer
         sqlCommand.Connection = DBCon
-        sqlCommand.CommandText = "SELECT * FROM empleados "
+        sqlCommand.CommandText = "SELECT AUTO_INCREMENT - 1 AS id FROM information_schema.TABLES WHERE TABLE_SCHEMA = DATABASE() AND TABLE_NAME = 'empleados'"
 
 
         ' Execute the SELECT statement
@@ -480,7 +482,7 @@ silleg1:
             MsgBox("Error")
             Exit Sub
         End Try
-        ' Same rule as ultid, for empleados: the next code is the last row's id plus one.
+        ' Same rule as ultid, for empleados.
         While reader.Read
 
             estador = Val(reader("id"))

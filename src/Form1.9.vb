@@ -420,7 +420,7 @@ Partial Public Class Form1
             While rs.Read
                 .nventas.Text = Val(.nventas.Text) + 1
                 ' Cash and card sales add importe to their own total and add P_sumados to tpr,
-                ' while points sales add only p_restados to tpr. For example, cash sales of 10.5
+                ' while points sales add p_restados to tpc. For example, cash sales of 10.5
                 ' and 4 earning 1 and 0 points give tmetalico 14.5 and tpr 1. CDbl throws on a
                 ' DBNull column.
                 Select Case rs("T_cobro")
@@ -433,7 +433,7 @@ Partial Public Class Form1
                         .ttc.Text = CDbl(.ttc.Text) + CDbl(rs("importe"))
                         .tpr.Text = CDbl(.tpr.Text) + CDbl(rs("P_sumados"))
                     Case "Puntos"
-                        .tpr.Text = CDbl(.tpr.Text) + CDbl(rs("p_restados"))
+                        .tpc.Text = CDbl(.tpc.Text) + CDbl(rs("p_restados"))
                 End Select
             End While
             rs.Close()

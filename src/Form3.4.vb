@@ -184,17 +184,16 @@ Partial Public Class form3
                 MsgBox("El Cliente no dispone de suficientes puntos")
                 Exit Sub
             End If
-            Form1.act_puntos_usuario(codcli2.Text, CStr(ACTUALIZAR))
         Else
             ' For any other payment, the earned points are added: 120 + 30 = 150.
             ACTUALIZAR = CStr(CDbl(puntos2.Text) + CDbl(Label69.Text))
-            Form1.act_puntos_usuario(codcli2.Text, CStr(ACTUALIZAR))
         End If
         ' Ticket reference text, for example "Servicio-57".
         Dim ocs As String = "Servicio-" & nservicio.Text
         Dim loco As Integer = MsgBox("¿ Esta seguro de querer finalizar este servicio ?", MsgBoxStyle.OkCancel, _
    "JALRENOR - Finalizar Servicio Sesion")
         If loco = vbOK Then
+            Form1.act_puntos_usuario(codcli2.Text, CStr(ACTUALIZAR))
             guarser.Enabled = False
             finser.Enabled = False
             Dim stato As Integer = 0
@@ -236,7 +235,7 @@ Partial Public Class form3
 
         'and multiply;
         If Val(precio2.Text) <> 0 Then
-            Label64.Text = Val(precio2.Text) * Val(Combo5.Text)
+            Label64.Text = precio2.Text * Val(Combo5.Text)
             Label69.Text = Val(po2.Tag) * Val(Combo5.Text)
         Else
             Label64.Text = 0
@@ -264,7 +263,7 @@ Partial Public Class form3
         ' "--" and "0" mean no price. Amount = price × quantity, for example 12.5 × 3 = 37.5.
         ' Earned points = po2 × quantity.
         If precio2.Text <> "0" And precio2.Text <> "--" Then
-            Label64.Text = Val(precio2.Text) * Val(Combo5.Text)
+            Label64.Text = precio2.Text * Val(Combo5.Text)
             Label69.Text = Val(po2.Text) * Val(Combo5.Text)
         Else
             Label64.Text = 0

@@ -39,29 +39,29 @@ Partial Class form19
         '
         Me.nombre.Location = New System.Drawing.Point(130, 12)
         Me.nombre.Name = "nombre"
-        Me.nombre.Size = New System.Drawing.Size(160, 20)
+        Me.nombre.Size = New System.Drawing.Size(150, 20)
         '
         'Button1
         '
-        Me.Button1.Location = New System.Drawing.Point(300, 10)
+        Me.Button1.Location = New System.Drawing.Point(288, 10)
         Me.Button1.Name = "Button1"
-        Me.Button1.Size = New System.Drawing.Size(110, 23)
+        Me.Button1.Size = New System.Drawing.Size(140, 23)
         Me.Button1.Text = "Buscar por Nombre"
         Me.Button1.UseVisualStyleBackColor = True
         '
         'Button2
         '
-        Me.Button2.Location = New System.Drawing.Point(415, 10)
+        Me.Button2.Location = New System.Drawing.Point(433, 10)
         Me.Button2.Name = "Button2"
-        Me.Button2.Size = New System.Drawing.Size(110, 23)
+        Me.Button2.Size = New System.Drawing.Size(140, 23)
         Me.Button2.Text = "Buscar por Apellidos"
         Me.Button2.UseVisualStyleBackColor = True
         '
         'Button3
         '
-        Me.Button3.Location = New System.Drawing.Point(575, 10)
+        Me.Button3.Location = New System.Drawing.Point(580, 10)
         Me.Button3.Name = "Button3"
-        Me.Button3.Size = New System.Drawing.Size(110, 23)
+        Me.Button3.Size = New System.Drawing.Size(107, 23)
         Me.Button3.Text = "Cerrar"
         Me.Button3.UseVisualStyleBackColor = True
         '

@@ -73,7 +73,7 @@ Partial Public Class form3
     Private Sub Combo3_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Combo3.SelectedIndexChanged
         Dim a As String = Combo3.Text
 
-        If Combo3.Text <> "Seleccione Vehiculo" Then
+        If Combo3.Text <> "Seleccione vehiculo" Then
             nomveh.Text = Combo3.Text
             nomveh.ForeColor = Color.DarkGreen
         Else

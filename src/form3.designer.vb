@@ -1997,7 +1997,7 @@ Partial Class form3
         Me.text3.Name = "text3"
         Me.text3.Size = New System.Drawing.Size(13, 13)
         Me.text3.TabIndex = 8
-        Me.text3.Text = "--"
+        Me.text3.Text = ""
         '
         'Label99
         '
@@ -2015,7 +2015,7 @@ Partial Class form3
         Me.text4.Name = "text4"
         Me.text4.Size = New System.Drawing.Size(13, 13)
         Me.text4.TabIndex = 6
-        Me.text4.Text = "--"
+        Me.text4.Text = ""
         '
         'Label97
         '
@@ -2033,7 +2033,7 @@ Partial Class form3
         Me.text8.Name = "text8"
         Me.text8.Size = New System.Drawing.Size(13, 13)
         Me.text8.TabIndex = 4
-        Me.text8.Text = "--"
+        Me.text8.Text = ""
         '
         'Label95
         '
@@ -2051,7 +2051,7 @@ Partial Class form3
         Me.text2.Name = "text2"
         Me.text2.Size = New System.Drawing.Size(57, 13)
         Me.text2.TabIndex = 2
-        Me.text2.Text = "xxxxxxxxxx"
+        Me.text2.Text = ""
         '
         'Label93
         '

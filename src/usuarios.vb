@@ -312,6 +312,7 @@ Public Class usuarios
             command2.ExecuteNonQuery()
 
             ' Removes the fingerprint enrolment stored under the same code as the customer ID.
+            Form1.cmdLoadDB_Click()
             NSDK.NSDK_DelUser(cod.Text)
 
             Form1.cmdSaveDB_Click()

@@ -1,10 +1,12 @@
+Imports NBioBSPCOMLib
+
 <Collection("App")>
 Public Class CardsVehiclesTests
     Public Sub New(ByVal app As AppFixture)
     End Sub
 
     <Fact>
-    Public Sub AltaClientesVehiclesAreAddedLoadedModifiedAndDeleted()
+    Public Sub AltaClientesVehiclesAreAddedLoadedModifiedAndDeletedAndOfferedInTheSale()
         Dim codigo As String = Nothing
         EnVentana("altacliente", Sub()
                                      Dim a = MyProject.Forms.altacliente
@@ -31,12 +33,23 @@ Public Class CardsVehiclesTests
                                      Clic(a.Button2)
                                      a.nombrealta.Text = "Coches"
                                      a.apellidosalta.Text = "Prueba"
-                                     a.Button3.Enabled = True
+                                     NBioBSP.NextFinger = "coches-indice"
+                                     Clic(a.Button4)
                                      Clic(a.Button3)
                                  End Sub)
         Ui.Run(Sub() F1.AltaClientesToolStripMenuItem.PerformClick())
         Assert.Equal("9999ZZZ", AppFixture.Sql("SELECT GROUP_CONCAT(matricula) FROM tv" & codigo))
         Assert.Equal("Coches", AppFixture.Sql("SELECT nombre FROM usuarios WHERE id = " & codigo))
+        Articulo("Antiniebla", "20", "2", "0", False)
+        EnVentana("form3", Sub()
+                               Dim v = MyProject.Forms.form3
+                               Pasos.Codigo("form13", codigo)
+                               Clic(v.isButton7)
+                               Assert.EndsWith("9999ZZZ", v.nomveh.Text)
+                               v.Combo3.SelectedIndex = 0
+                               Assert.Equal("(vacio)", v.nomveh.Text)
+                           End Sub)
+        Ui.Run(Sub() Clic(F1.Button2))
     End Sub
 
     <Fact>
@@ -47,7 +60,8 @@ Public Class CardsVehiclesTests
                                      a.codalta.Text = codigo
                                      a.nombrealta.Text = "Repetido"
                                      a.apellidosalta.Text = "Prueba"
-                                     a.Button3.Enabled = True
+                                     NBioBSP.NextFinger = "repetido-indice"
+                                     Clic(a.Button4)
                                      Clic(a.Button3)
                                  End Sub)
         Ui.Run(Sub() F1.AltaClientesToolStripMenuItem.PerformClick())
@@ -60,20 +74,35 @@ Public Class CardsVehiclesTests
         Dim emp = AltaEmpleado("Tarjetas", "tarjetas-indice", 1)
         Dim cli = AltaCliente("Carmen", Nothing)
         Articulo("Llantas", "40", "4", "0", False)
-        AppFixture.Sql("INSERT INTO tipos_tarjeta (nombre, descuento, numero) VALUES ('Plata', 10, 43)")
-        AppFixture.Sql("INSERT INTO asociacion_local (nombre, numero) VALUES ('Norte', 8)")
+        ' A sale window as the program first shows it records no card when none is entered.
+        Ui.Run(Sub() MyProject.Forms.form3 = Nothing)
+        Dim usadas = AppFixture.Sql("SELECT COUNT(*) FROM tarjetas_utilizadas")
+        Venta(emp, cli, False, "Llantas", 1)
+        Assert.Equal(usadas, AppFixture.Sql("SELECT COUNT(*) FROM tarjetas_utilizadas"))
+        EnVentana("Form17", Sub()
+                                Dim t = MyProject.Forms.Form17
+                                t.nombre.Text = "Plata" : t.descuento.Text = "10" : t.numero.Text = "43"
+                                Clic(t.Button1)
+                                t.nombrel.Text = "Norte" : t.numerol.Text = "8"
+                                Clic(t.Button2)
+                                Assert.Contains(t.DataGrid1.Rows.Cast(Of DataGridViewRow)(), Function(r) CStr(r.Cells("nombre").Value) = "Plata")
+                            End Sub)
+        Ui.Run(Sub() F1.ToolStripSplitButton3.PerformClick())
         Venta(emp, cli, False, "Llantas", 1, credito:=True, tarjeta:={"11111111", "43", "08"})
         Assert.Equal(10.0, AppFixture.Sql("SELECT descuento FROM tarjetas_utilizadas WHERE numero = '111111114308'"))
         Assert.Equal("Tarjeta Credito", AppFixture.Sql("SELECT t_cobro FROM ventas WHERE numero_tarjeta = '111111114308'"))
-        Assert.Equal(4.0, AppFixture.Sql("SELECT puntos FROM usuarios WHERE id = " & cli))
+        Assert.Equal(8.0, AppFixture.Sql("SELECT puntos FROM usuarios WHERE id = " & cli))
         Venta(emp, cli, False, "Llantas", 1, tarjeta:={"11111111", "43", "08"})
         Assert.Contains("La tarjeta ya fue utilizada", Ui.Mensajes)
         Venta(emp, cli, False, "Llantas", 1, tarjeta:={"22222222", "99", "08"})
         Assert.Equal(0L, AppFixture.Sql("SELECT COUNT(*) FROM tarjetas_utilizadas WHERE numero = '222222229908'"))
         EnVentana("altacliente", Sub()
                                      Dim a = MyProject.Forms.altacliente
+                                     a.Check1.Checked = True
                                      a.Text3.Text = "11111111" : a.Text4.Text = "43" : a.Text5.Text = "08"
                                      Clic(a.Button1)
+                                     Assert.Equal("Plata", a.tipot.Text)
+                                     Assert.Equal("Norte", a.local.Text)
                                      Assert.Equal("1", a.sin_usar.Text)
                                  End Sub)
         Ui.Run(Sub() F1.AltaClientesToolStripMenuItem.PerformClick())

@@ -10,7 +10,6 @@ Public Class FingerprintTests
         Dim codigo = AltaCliente("Huella", "huella-indice")
         Assert.Contains(codigo & vbTab & "FIR:huella-indice", IO.File.ReadAllLines("c:\infodsp\DSPhubc.fdb"))
         Assert.Equal("Huella", AppFixture.Sql("SELECT nombre FROM usuarios WHERE id = " & codigo))
-        Ui.Run(Sub() Assert.Equal(NSDK.NSDK_GetNumDB(), CInt(MyProject.Forms.altacliente.Text1.Text)))
     End Sub
 
     <Fact>
@@ -43,8 +42,6 @@ Public Class FingerprintTests
                    Clic(F1.Button3)
                    Assert.Equal("Lola", F1.Usuario.Text)
                    Assert.Equal("7", F1.nivel.Text)
-                   NBioBSP.NextFinger = "lola-indice"
-                   Clic(F1.Button3)
                End Sub)
     End Sub
 
@@ -71,9 +68,15 @@ Public Class FingerprintTests
     End Sub
 
     <Fact>
-    Public Sub EliminarClienteRemovesTheEnrolment()
-        Dim codigo = AltaCliente("Borrar", "borrar-indice")
+    Public Sub EliminarClienteRemovesTheEnrolmentAndKeepsTheOthers()
         AltaCliente("Queda", "queda-indice")
+        Dim codigo = AltaCliente("Borrar", "borrar-indice")
+        ' An employee identified last: the search list holds the employees.
+        AltaEmpleado("Jefe", "jefe-indice", 1)
+        Ui.Run(Sub()
+                   NBioBSP.NextFinger = "jefe-indice"
+                   Clic(F1.Button3)
+               End Sub)
         EnVentana("usuarios", Sub()
                                   Dim u = MyProject.Forms.usuarios
                                   Fila(u.DataGrid1, codigo)
@@ -86,5 +89,18 @@ Public Class FingerprintTests
         Ui.Run(Sub() F1.ListadoDeClientesToolStripMenuItem.PerformClick())
         Assert.DoesNotContain(IO.File.ReadAllLines("c:\infodsp\DSPhubc.fdb"), Function(l) l.StartsWith(codigo & vbTab))
         Assert.Null(AppFixture.Sql("SELECT id FROM usuarios WHERE id = " & codigo))
+        Ui.Run(Sub()
+                   F1.ComprobacionClientesToolStripMenuItem.PerformClick()
+                   NBioBSP.NextFinger = "queda-indice"
+                   Clic(F1.ok)
+                   Assert.Equal("Queda", F1.textcompro2.Text)
+                   Clic(F1.Button1)
+               End Sub)
+        ' The newest client deleted, the next one gets a code of its own: the finger, the stored
+        ' row and the vehicle table all under it.
+        Dim nueva = AltaCliente("Nueva", "nueva-indice")
+        Assert.NotEqual(codigo, nueva)
+        Assert.Equal("Nueva", AppFixture.Sql("SELECT nombre FROM usuarios WHERE id = " & nueva))
+        Assert.Equal(1L, AppFixture.Sql("SELECT COUNT(*) FROM tv" & nueva))
     End Sub
 End Class

@@ -8,8 +8,15 @@ Public Module Pasos
         End Get
     End Property
 
-    ''' <summary>A click as the operator makes it, whether or not the window has the focus.</summary>
+    ''' <summary>A click as the operator makes it, whether or not the window has the focus; only on a control shown and enabled.</summary>
     Public Sub Clic(ByVal control As Control)
+        ' A window that a dialog left disabled is enabled again once idle (DialogosMono).
+        For i = 1 To 50
+            If control.Visible AndAlso control.Enabled Then Exit For
+            Application.DoEvents()
+            Threading.Thread.Sleep(20)
+        Next
+        Assert.True(control.Visible AndAlso control.Enabled, control.Name & " no se puede pulsar")
         control.GetType().GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(control, {EventArgs.Empty})
         Application.DoEvents()
     End Sub
@@ -32,7 +39,7 @@ Public Module Pasos
                             End Sub
     End Sub
 
-    ''' <summary>Alta Clientes with the finger given (Nothing: no finger); returns the code.</summary>
+    ''' <summary>Alta Clientes with the finger given (Nothing: one of its own) and one vehicle; returns the code.</summary>
     Public Function AltaCliente(ByVal nombre As String, ByVal dedo As String) As String
         Dim codigo As String = Nothing
         EnVentana("altacliente", Sub()
@@ -40,17 +47,28 @@ Public Module Pasos
                                      codigo = a.codalta.Text
                                      a.nombrealta.Text = nombre
                                      a.apellidosalta.Text = "Prueba"
-                                     If dedo IsNot Nothing Then
-                                         NBioBSP.NextFinger = dedo
-                                         Clic(a.Button4)
-                                     Else
-                                         a.Button3.Enabled = True
-                                     End If
+                                     Vehiculos(a, {"Seat", "Ibiza", "M" & codigo})
+                                     NBioBSP.NextFinger = If(dedo, nombre & "-" & codigo)
+                                     Clic(a.Button4)
                                      Clic(a.Button3)
                                  End Sub)
         Ui.Run(Sub() F1.AltaClientesToolStripMenuItem.PerformClick())
         Return codigo
     End Function
+
+    ''' <summary>Alta Clientes' "Añadir Vehiculo": adds each vehicle (marca, modelo, matricula), then Finalizar.</summary>
+    Public Sub Vehiculos(ByVal a As altacliente, ParamArray vehiculos As String()())
+        EnVentana("altavehiculo", Sub()
+                                      Dim v = MyProject.Forms.altavehiculo
+                                      For Each x In vehiculos
+                                          v.Combo1.Text = x(0) : v.Text1.Text = x(1) : v.Text2.Text = x(2)
+                                          Clic(v.Button1)
+                                      Next
+                                      Clic(v.Button2)
+                                      Assert.False(v.Visible)
+                                  End Sub)
+        Clic(a.Button2)
+    End Sub
 
     ''' <summary>Alta de Empleados with a level and a finger; returns the code.</summary>
     Public Function AltaEmpleado(ByVal nombre As String, ByVal dedo As String, ByVal nivel As Integer) As String
@@ -122,7 +140,7 @@ Public Module Pasos
     End Sub
 
     ''' <summary>A new service in the sale window, employee and client by code; returns its id.</summary>
-    Public Function NuevoServicio(ByVal emp As String, ByVal cli As String) As String
+    Public Function NuevoServicio(ByVal emp As String, ByVal cli As String, Optional ByVal articulo As String = "Limpieza") As String
         EnVentana("form3", Sub()
                                Dim v = MyProject.Forms.form3
                                Clic(v.Button11)
@@ -130,7 +148,10 @@ Public Module Pasos
                                Clic(v.isButton9)
                                Codigo("form15", cli)
                                Clic(v.isButton11)
-                               v.Combo4.SelectedItem = "Limpieza"
+                               ' The payment kind chosen again loads the articles created since.
+                               v.option8.Checked = True
+                               v.option7.Checked = True
+                               v.Combo4.SelectedItem = articulo
                                v.Combo5.SelectedIndex = 2
                                Clic(v.regnserv)
                            End Sub)

@@ -19,13 +19,17 @@ Public Class ReportsTests
         Dim emp = AltaEmpleado("Informe", "informe-indice", 1)
         Dim cli = AltaCliente("Nuria", Nothing)
         Articulo("Tapiceria", "30", "3", "0", False)
+        Articulo("Ambientador", "0", "0", "2", True)
         Venta(emp, cli, False, "Tapiceria", 1)
+        Venta(emp, cli, True, "Ambientador", 1)
         Dim art = CStr(AppFixture.Sql("SELECT id FROM articulos WHERE nombre = 'Tapiceria'"))
         EnVentana("form9", Sub()
                                Dim f = MyProject.Forms.form9
                                Assert.Equal(Cuenta("ventas WHERE fecha = CURDATE()"), Vista(f.DataGrid1).Count)
                                Assert.Equal(CStr(Cuenta("ventas WHERE fecha = CURDATE()")), f.nventas.Text)
                                Assert.Equal(CDbl(AppFixture.Sql("SELECT SUM(importe) FROM ventas WHERE fecha = CURDATE() AND t_cobro = 'Metalico'")), CDbl(f.tmetalico.Text))
+                               Assert.Equal(CDbl(AppFixture.Sql("SELECT SUM(p_sumados) FROM ventas WHERE fecha = CURDATE() AND t_cobro <> 'Puntos'")), CDbl(f.tpr.Text))
+                               Assert.Equal(CDbl(AppFixture.Sql("SELECT SUM(p_restados) FROM ventas WHERE fecha = CURDATE() AND t_cobro = 'Puntos'")), CDbl(f.tpc.Text))
                            End Sub)
         Ui.Run(Sub() F1.VentasDelDiaToolStripMenuItem.PerformClick())
         EnVentana("form4", Sub()
@@ -40,14 +44,14 @@ Public Class ReportsTests
                                Dim f = MyProject.Forms.form7
                                f.Combo1.SelectedItem = cli & " - Nuria"
                                Clic(f.Button3)
-                               Assert.Equal(cli, Vista(f.DataGrid1).Cast(Of DataRowView)().Single()("Cliente"))
+                               Assert.Equal(Cuenta("ventas WHERE cliente = '" & cli & "'"), Vista(f.DataGrid1).Count)
                            End Sub)
         Ui.Run(Sub() F1.BusquedaVentasPorClienteToolStripMenuItem.PerformClick())
         EnVentana("form6", Sub()
                                Dim f = MyProject.Forms.form6
                                f.Combo1.SelectedItem = emp & " - Informe"
                                Clic(f.Button3)
-                               Assert.Equal(emp, Vista(f.DataGrid1).Cast(Of DataRowView)().Single()("Vendedor"))
+                               Assert.Equal(Cuenta("ventas WHERE vendedor = '" & emp & "'"), Vista(f.DataGrid1).Count)
                            End Sub)
         Ui.Run(Sub() F1.BusquedaVentasPorEmpleadoToolStripMenuItem.PerformClick())
         EnVentana("form8", Sub()

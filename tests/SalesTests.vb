@@ -16,7 +16,7 @@ Public Class SalesTests
         Venta(emp, cli, True, "Regalo", 1)
         Assert.Contains("El Cliente no dispone de suficientes puntos", Ui.Mensajes)
         Assert.Equal(20.0, AppFixture.Sql("SELECT puntos FROM usuarios WHERE id = " & cli))
-        AppFixture.Sql("UPDATE usuarios SET puntos = 40 WHERE id = " & cli)
+        Venta(emp, cli, False, "Encerado", 2)
         Venta(emp, cli, True, "Regalo", 1)
         Assert.Equal(10.0, AppFixture.Sql("SELECT puntos FROM usuarios WHERE id = " & cli))
     End Sub

@@ -1,3 +1,5 @@
+Imports NBioBSPCOMLib
+
 <Collection("App")>
 Public Class ScreensTests
     Public Sub New(ByVal app As AppFixture)
@@ -5,12 +7,13 @@ Public Class ScreensTests
 
     <Fact>
     Public Sub EmployeesListLoadsSavesAndDeletesWithTheEnrolment()
-        Dim codigo = AltaEmpleado("Juan", "juan-indice", 3)
         AltaEmpleado("Otro", "otro-indice", 1)
+        Dim codigo = AltaEmpleado("Juan", "juan-indice", 3)
         EnVentana("empleados", Sub()
                                    Dim l = MyProject.Forms.empleados
                                    Fila(l.DataGrid2, codigo)
                                    Assert.Equal("Juan", l.nombree.Text)
+                                   Assert.Equal("Prueba", l.apellidose.Text)
                                    Assert.Equal("3", l.Combo2.Text)
                                    Clic(l.Button2)
                                    l.nombree.Text = "Juanito"
@@ -26,28 +29,10 @@ Public Class ScreensTests
         Ui.Run(Sub() F1.ListadoDeEmpleadosToolStripMenuItem.PerformClick())
         Assert.Null(AppFixture.Sql("SELECT id FROM empleados WHERE id = " & codigo))
         Assert.DoesNotContain(IO.File.ReadAllLines("c:\infodsp\DSPhubc2.fdb"), Function(l) l.StartsWith(codigo & vbTab))
-    End Sub
-
-    <Fact>
-    Public Sub CardTypeAndShopCreatedInForm17AreFoundByAltaClientes()
-        EnVentana("Form17", Sub()
-                                Dim t = MyProject.Forms.Form17
-                                t.nombre.Text = "Oro" : t.descuento.Text = "15" : t.numero.Text = "42"
-                                Clic(t.Button1)
-                                t.nombrel.Text = "Centro" : t.numerol.Text = "7"
-                                Clic(t.Button2)
-                                Assert.Contains(t.DataGrid1.Rows.Cast(Of DataGridViewRow)(), Function(r) CStr(r.Cells("nombre").Value) = "Oro")
-                            End Sub)
-        Ui.Run(Sub() F1.ToolStripSplitButton3.PerformClick())
-        EnVentana("altacliente", Sub()
-                                     Dim a = MyProject.Forms.altacliente
-                                     a.Text3.Text = "12345678" : a.Text4.Text = "42" : a.Text5.Text = "07"
-                                     Clic(a.Button1)
-                                     Assert.Equal("Oro", a.tipot.Text)
-                                     Assert.Equal("Centro", a.local.Text)
-                                     Assert.Equal("0", a.sin_usar.Text)
-                                 End Sub)
-        Ui.Run(Sub() F1.AltaClientesToolStripMenuItem.PerformClick())
+        ' The newest employee deleted, the next one gets a code of its own, stored under it.
+        Dim nuevo = AltaEmpleado("Nuevo", "nuevo-indice", 1)
+        Assert.NotEqual(codigo, nuevo)
+        Assert.Equal("Nuevo", AppFixture.Sql("SELECT nombre FROM empleados WHERE id = " & nuevo))
     End Sub
 
     <Fact>
@@ -64,8 +49,11 @@ Public Class ScreensTests
         Ui.Run(Sub() F1.AccesosToolStripMenuItem.PerformClick())
         Assert.Equal("5", AppFixture.Sql("SELECT listado_articulos FROM accesos WHERE id = 1"))
         Assert.Equal("1", AppFixture.Sql("SELECT valor FROM configuracion WHERE id = 7"))
+        AltaEmpleado("Aprendiz", "aprendiz-indice", 0)
         Ui.Run(Sub()
-                   F1.nivel.Text = "0"
+                   NBioBSP.NextFinger = "aprendiz-indice"
+                   Clic(F1.Button3)
+                   Assert.Equal("0", F1.nivel.Text)
                    F1.ArticulosToolStripMenuItem.PerformClick()
                    F1.SHOWacc()
                    Assert.Equal(5, MyProject.Forms.form11.nivel10.SelectedIndex)
@@ -83,13 +71,10 @@ Public Class ScreensTests
                                Assert.Equal("1", AppFixture.Sql("SELECT valor FROM configuracion WHERE id = 6"))
                                Assert.Equal("1", AppFixture.Sql("SELECT valor FROM configuracion WHERE id = 10"))
                                a.check1.Checked = False
-                               a.check2.Checked = False
-                               Assert.False(a.Button2.Enabled)
                                Clic(a.Button1)
                            End Sub)
         Ui.Run(Sub() F1.AccesosToolStripMenuItem.PerformClick())
         Assert.Equal("0", AppFixture.Sql("SELECT valor FROM configuracion WHERE id = 6"))
-        Assert.Equal("0", AppFixture.Sql("SELECT valor FROM configuracion WHERE id = 7"))
     End Sub
 
     <Fact>

@@ -7,20 +7,27 @@ Public Class ServiceTests
     Public Sub ServiceIsSavedFinishedAsASaleAndCancelledWithAReason()
         Dim emp = AltaEmpleado("Taller", "taller-indice", 1)
         Dim cli = AltaCliente("Marta", Nothing)
-        Articulo("Limpieza", "8", "5", "0", False)
-        Dim id = NuevoServicio(emp, cli)
-        Assert.Equal(16.0, AppFixture.Sql("SELECT importe FROM servicios WHERE id = " & id))
+        Articulo("Vapor", "8,25", "5", "0", False)
+        Dim id = NuevoServicio(emp, cli, "Vapor")
+        Assert.Equal(16.5, AppFixture.Sql("SELECT importe FROM servicios WHERE id = " & id))
         EnServicio(id, Sub(v)
                            Assert.Equal("Marta", v.ncli2.Text)
                            v.Text10.Text = "Llaves en recepcion"
                            Clic(v.guarser)
                        End Sub)
         Assert.Equal("Llaves en recepcion", AppFixture.Sql("SELECT observaciones FROM servicios WHERE id = " & id))
+        Assert.Equal(16.5, AppFixture.Sql("SELECT importe FROM servicios WHERE id = " & id))
+        Ui.Respuesta = DialogResult.Cancel
+        EnServicio(id, Sub(v) Clic(v.finser))
+        Ui.Respuesta = DialogResult.OK
+        Assert.Equal(0, AppFixture.Sql("SELECT cerrado FROM servicios WHERE id = " & id))
+        Assert.Equal(0.0, AppFixture.Sql("SELECT puntos FROM usuarios WHERE id = " & cli))
         EnServicio(id, Sub(v) Clic(v.finser))
         Assert.Equal(1, AppFixture.Sql("SELECT cerrado FROM servicios WHERE id = " & id))
-        Assert.Equal(16.0, AppFixture.Sql("SELECT importe FROM ventas WHERE t_operacion = 'Servicio-" & id & "'"))
+        Assert.Equal(16.5, AppFixture.Sql("SELECT importe FROM servicios WHERE id = " & id))
+        Assert.Equal(16.5, AppFixture.Sql("SELECT importe FROM ventas WHERE t_operacion = 'Servicio-" & id & "'"))
         Assert.Equal(10.0, AppFixture.Sql("SELECT puntos FROM usuarios WHERE id = " & cli))
-        Dim otro = NuevoServicio(emp, cli)
+        Dim otro = NuevoServicio(emp, cli, "Vapor")
         Ui.OnShow("Incidencia de Servicio") = Sub(f)
                                                   Ui.OnShow.Remove("Incidencia de Servicio")
                                                   f.Controls.OfType(Of TextBox)().First().Text = "Cliente ausente"
@@ -29,6 +36,7 @@ Public Class ServiceTests
         EnServicio(otro, Sub(v) Clic(v.aser))
         Assert.Equal(2, AppFixture.Sql("SELECT cerrado FROM servicios WHERE id = " & otro))
         Assert.Equal("Cliente ausente", AppFixture.Sql("SELECT incidencia FROM servicios WHERE id = " & otro))
+        Assert.Equal(16.5, AppFixture.Sql("SELECT importe FROM servicios WHERE id = " & otro))
     End Sub
 
     <Fact>

@@ -54,8 +54,9 @@ Public Module Ui
         Return If(campo Is Nothing, f.Text, CStr(campo.GetValue(f)))
     End Function
 
-    ''' <summary>Runs the action on the program's thread and waits for it.</summary>
-    Public Sub Run(ByVal accion As Action)
+    ''' <summary>Runs the action on the program's thread and waits for it; fails on an "Error" box unless one is expected.</summary>
+    Public Sub Run(ByVal accion As Action, Optional ByVal errorEsperado As Boolean = False)
+        Dim antes = Mensajes.Count
         SyncLock listo
             If marshal Is Nothing Then
                 Dim hilo As New Thread(AddressOf Bucle) With {.IsBackground = True}
@@ -73,5 +74,7 @@ Public Module Ui
                            End Try
                        End Sub)
         If fallo IsNot Nothing Then Throw New Exception(String.Join(" | ", Mensajes) & vbLf & fallo.ToString(), fallo)
+        Dim errores = Mensajes.Skip(antes).Where(Function(m) m.StartsWith("Error")).ToList()
+        If Not errorEsperado Then Assert.Empty(errores)
     End Sub
 End Module

@@ -9,20 +9,17 @@ Namespace NBioBSPCOMLib
     Public Class NBioBSP
         ''' <summary>A test may set the next finger here; the capture then asks nothing.</summary>
         Public Shared Property NextFinger As String
-        Public Property IsOpen As Boolean
 
         Public Sub OpenDevice()
-            IsOpen = True
         End Sub
         Public Sub CloseDevice()
-            IsOpen = False
         End Sub
 
         ''' <summary>Returns the record of the finger on the sensor, or "" when none.</summary>
         Public Function Capture() As String
             Dim dedo As String = NextFinger
             NextFinger = Nothing
-            If dedo Is Nothing Then dedo = Microsoft.VisualBasic.Interaction.InputBox("Coloque el dedo en el lector: escriba el nombre del dedo", "Lector de huellas")
+            If dedo Is Nothing Then dedo = Microsoft.VisualBasic.Interaction.InputBox("Escriba el nombre del dedo", "Lector de huellas")
             dedo = If(dedo, "").Trim()
             If dedo = "" Then Return ""
             Return "FIR:" & dedo.ToLowerInvariant()
