@@ -10,12 +10,6 @@ Public Module Pasos
 
     ''' <summary>A click as the operator makes it, whether or not the window has the focus; only on a control shown and enabled.</summary>
     Public Sub Clic(ByVal control As Control)
-        ' A window that a dialog left disabled is enabled again once idle (DialogosMono).
-        For i = 1 To 50
-            If control.Visible AndAlso control.Enabled Then Exit For
-            Application.DoEvents()
-            Threading.Thread.Sleep(20)
-        Next
         Assert.True(control.Visible AndAlso control.Enabled, control.Name & " no se puede pulsar")
         control.GetType().GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(control, {EventArgs.Empty})
         Application.DoEvents()

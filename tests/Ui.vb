@@ -16,13 +16,20 @@ Public Module Ui
     Private ReadOnly listo As New ManualResetEvent(False)
 
     Private Sub Bucle()
-        marshal = New Control()
-        marshal.CreateControl()
-        Dim reloj As New Windows.Forms.Timer With {.Interval = 100}
-        AddHandler reloj.Tick, AddressOf Atender
-        reloj.Start()
-        listo.Set()
-        Application.Run()
+        Try
+            marshal = New Control()
+            marshal.CreateControl()
+            Dim reloj As New Windows.Forms.Timer With {.Interval = 100}
+            AddHandler reloj.Tick, AddressOf Atender
+            reloj.Start()
+            listo.Set()
+            Application.Run()
+        Catch ex As Exception When marshal Is Nothing OrElse Not marshal.IsHandleCreated
+            ' No display: the waiting test fails instead of waiting for ever.
+            marshal = Nothing
+            fallo = ex
+            listo.Set()
+        End Try
     End Sub
 
     Private Sub Atender(ByVal sender As Object, ByVal e As EventArgs)
@@ -65,6 +72,14 @@ Public Module Ui
                 listo.WaitOne()
             End If
         End SyncLock
+        If marshal Is Nothing Then Throw New Exception("Sin pantalla", fallo)
+        ' Waits for the program to be idle, when DialogosMono enables again the windows that a
+        ' closed dialog left disabled, as they are when the operator goes on.
+        Dim ocioso As New ManualResetEvent(False)
+        Dim avisar As EventHandler = Sub() ocioso.Set()
+        marshal.Invoke(Sub() AddHandler Application.Idle, avisar)
+        ocioso.WaitOne(5000)
+        marshal.Invoke(Sub() RemoveHandler Application.Idle, avisar)
         fallo = Nothing
         marshal.Invoke(Sub()
                            Try
@@ -74,7 +89,6 @@ Public Module Ui
                            End Try
                        End Sub)
         If fallo IsNot Nothing Then Throw New Exception(String.Join(" | ", Mensajes) & vbLf & fallo.ToString(), fallo)
-        Dim errores = Mensajes.Skip(antes).Where(Function(m) m.StartsWith("Error")).ToList()
-        If Not errorEsperado Then Assert.Empty(errores)
+        If Not errorEsperado Then Assert.DoesNotContain(Mensajes.Skip(antes), Function(m) m.StartsWith("Error"))
     End Sub
 End Module
