@@ -41,7 +41,7 @@ Public Module Pasos
                                      codigo = a.codalta.Text
                                      a.nombrealta.Text = nombre
                                      a.apellidosalta.Text = "Prueba"
-                                     Vehiculos(a, {"Seat", "Ibiza", "M" & codigo})
+                                     Vehiculo(a, "Seat", "Ibiza", "M" & codigo)
                                      NBioBSP.NextFinger = If(dedo, nombre & "-" & codigo)
                                      Clic(a.Button4)
                                      Clic(a.Button3)
@@ -50,14 +50,12 @@ Public Module Pasos
         Return codigo
     End Function
 
-    ''' <summary>Alta Clientes' "Añadir Vehiculo": adds each vehicle (marca, modelo, matricula), then Finalizar.</summary>
-    Public Sub Vehiculos(ByVal a As altacliente, ParamArray vehiculos As String()())
+    ''' <summary>Alta Clientes' "Añadir Vehiculo": adds the vehicle, then Finalizar.</summary>
+    Public Sub Vehiculo(ByVal a As altacliente, ByVal marca As String, ByVal modelo As String, ByVal matricula As String)
         EnVentana("altavehiculo", Sub()
                                       Dim v = MyProject.Forms.altavehiculo
-                                      For Each x In vehiculos
-                                          v.Combo1.Text = x(0) : v.Text1.Text = x(1) : v.Text2.Text = x(2)
-                                          Clic(v.Button1)
-                                      Next
+                                      v.Combo1.Text = marca : v.Text1.Text = modelo : v.Text2.Text = matricula
+                                      Clic(v.Button1)
                                       Clic(v.Button2)
                                       Assert.False(v.Visible)
                                   End Sub)
