@@ -6,7 +6,7 @@ Partial Public Class Form1
 
     Public Sub llenararticulos()
         form8.Combo1.Items.Clear()
-        form8.Combo1.Items.Add("Escoga Cliente")
+        form8.Combo1.Items.Add("Escoga Articulo")
         Dim myDataReader As IDataReader
         Dim myCommand As New MySQLCommand()
         myCommand.Connection = DBCon

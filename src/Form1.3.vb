@@ -8,7 +8,7 @@ Partial Public Class Form1
 
     Private Sub AltaClientesToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles AltaClientesToolStripMenuItem.Click
         nivelusu = Int(nivel.Text)
-        SHOWacceso(2)
+        SHOWacceso(1)
         ' Val turns a non-numeric access value into 0, which lets every user level pass.
         Nivelmin = Val(nacceso)
         ' A user whose level equals the minimum is allowed in.
@@ -32,9 +32,10 @@ Partial Public Class Form1
         Try
             dr = mycmd.ExecuteReader()
         Catch
-            ' After a failed query nacceso is left unchanged, and the caller still compares
-            ' against it.
+            ' After a failed query nacceso is set to a level no user has, so the caller's
+            ' comparison refuses the menu.
             MsgBox("Error " & Err.Description)
+            nacceso = CStr(Integer.MaxValue)
             Exit Sub
         End Try
         ' Every row is read and each one overwrites nacceso, so the last row wins. If the table is

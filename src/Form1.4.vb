@@ -314,7 +314,7 @@ Partial Public Class Form1
     Public Sub Mod_datos_vehiculo(ByVal marca As String, ByVal modelo As String, ByVal matricula As String, ByVal tabla As String, ByVal id As Integer)
 
         ' Assign command text.
-        Dim strSQLcreateTable As String = "update `" & EscaparIdentificador(tabla) & "` set marca= '" & EscaparSQL(marca) & "', modelo = '" & EscaparSQL(modelo) & " ', matricula = '" & EscaparSQL(matricula) & "' Where ID = '" & id & "'"
+        Dim strSQLcreateTable As String = "update `" & EscaparIdentificador(tabla) & "` set marca= '" & EscaparSQL(marca) & "', modelo = '" & EscaparSQL(modelo) & "', matricula = '" & EscaparSQL(matricula) & "' Where ID = '" & id & "'"
         Dim MySQLCommand As MySQLCommand
 
         ' Assign command to commandText.

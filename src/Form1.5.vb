@@ -90,8 +90,8 @@ Partial Public Class Form1
             ' leave nvendidos "2" and importe "15.5". With no rows, all three stay "0".
             Do While myDR.Read()
                 .nvendidos.Text = (Val(.nvendidos.Text) + 1)
-                .importe.Text = Val(.importe.Text) + myDR.Item("importe")
-                .puntos.Text = Val(.puntos.Text) + myDR.Item("p_restados")
+                .importe.Text = CDbl(.importe.Text) + myDR.Item("importe")
+                .puntos.Text = CDbl(.puntos.Text) + myDR.Item("p_restados")
 
             Loop
 
@@ -437,7 +437,7 @@ Partial Public Class Form1
             If form3.Combo3.Items.Count > 1 Then
                 form3.Combo3.SelectedIndex = 1
             End If
-            form3.nomcli = form3.ncli
+            form3.nomcli.Text = form3.ncli.Text
             form3.nomcli.ForeColor = Color.DarkGreen
         End If
 

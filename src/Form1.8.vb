@@ -141,8 +141,9 @@ Partial Public Class Form1
                       ByVal impor As String, _
                       ByVal Descuento As String)
 
-        ' Importe and both point fields are changed from comma to dot, but Descuento is not.
+        ' Importe, both point fields and Descuento are changed from comma to dot.
         impor = Strings.Replace(impor, ",", ".")
+        Descuento = Strings.Replace(Descuento, ",", ".")
         Ps = Strings.Replace(Ps, ",", ".")
         Pr = Strings.Replace(Pr, ",", ".")
 
@@ -344,9 +345,9 @@ silleg1:
 
                     UPDATE_CONFIGURACION(versionbdnec, 11)
 
-                ' Version 1.02 gets only Direccion; unlike 1.01 it is not given NIF.
+                ' Version 1.02 already has Direccion, so it gets only NIF.
                 Case "1.02"
-                    Dim sqlString As String = "ALTER TABLE `JALRENOR`.`USUARIOS` ADD COLUMN `Direccion` varchar(160);"
+                    Dim sqlString As String = "ALTER TABLE `JALRENOR`.`USUARIOS` ADD COLUMN `NIF` varchar(30);"
                     Dim sqlComand As New MySQLCommand()
                     sqlComand.CommandText = sqlString
                     sqlComand.CommandType = CommandType.Text
@@ -623,7 +624,7 @@ silleg1:
 
     Private Sub ListadoDeClientesToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListadoDeClientesToolStripMenuItem.Click
 
-        SHOWacceso(3)
+        SHOWacceso(2)
         ' Val turns a level that is not a number into 0, and that lets every user level pass.
         Nivelmin = Val(nacceso)
         If nivelusu >= Nivelmin Then

@@ -236,7 +236,7 @@ Partial Public Class Form1
 
     Private Sub ComprobacionEmpleadosToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ComprobacionEmpleadosToolStripMenuItem.Click
         nivelusu = nivel.Text
-        SHOWacceso(7)
+        SHOWacceso(8)
         Nivelmin = Val(nacceso)
         If nivelusu >= Nivelmin Then
             textcompro.Text = ""
@@ -528,7 +528,7 @@ Partial Public Class Form1
     End Sub
     Sub llenarempleados()
         form6.Combo1.Items.Clear()
-        form6.Combo1.Items.Add("Escoga Cliente")
+        form6.Combo1.Items.Add("Escoga Empleado")
 
         Dim rs As IDataReader
         Dim command As New MySQLCommand

@@ -309,7 +309,7 @@ Partial Public Class form3
         ElseIf Combo6.Text = "Seleccione vehiculo" Then
             MsgBox("Seleccione vehiculo")
         Else
-            Dim fechaact As String = Format(Now, "dd/MM/yyyy hh:mm")
+            Dim fechaact As String = Format(Now, "dd/MM/yyyy HH:mm")
             Dim tiempo As Integer = DateDiff("n", Label63.Text, fechaact)
             ' Minutes from the start time in Label63 to now. DateDiff "n" counts minute boundaries
             ' crossed, so 10:05:50 to 10:06:10 counts as 1. Label63 must hold a parseable date or
@@ -347,7 +347,7 @@ Partial Public Class form3
     End Sub
 
     Private Sub Timer3_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer3.Tick
-        Dim tiempo2 As String = Format(Now, "dd/MM/yyyy hh:mm:ss")
+        Dim tiempo2 As String = Format(Now, "dd/MM/yyyy HH:mm:ss")
 
 
         ' Shows the whole minutes since the start time in Label63, refreshed on each tick.

@@ -15,6 +15,7 @@ Partial Public Class form3
                 MsgBox(ex.Message.ToString)
                 corecto = False
             End Try
+            If Not corecto Then Exit Sub
             Dim comando_servicio As New MySQLDriverCS.MySQLCommand
             comando_servicio.Connection = conec
             ' Val turns the grid value into a number, so only a numeric literal goes into the
@@ -66,7 +67,7 @@ Partial Public Class form3
             End While
             conec.Close()
             frame3.Visible = True
-            If codcli2.Text <> "" Or codcli2.Text <> "--" Then
+            If codcli2.Text <> "" And codcli2.Text <> "--" Then
                 'buscar 
                 Form1.CodeSearch6(codcli2.Text)
             End If
@@ -90,6 +91,7 @@ Partial Public Class form3
                 MsgBox(ex.Message.ToString)
                 corecto = False
             End Try
+            If Not corecto Then Exit Sub
             Dim comando_servicio As New MySQLDriverCS.MySQLCommand
             comando_servicio.Connection = conec
             comando_servicio.CommandText = "SELECT * FROM servicios WHERE `ID`='" & Str(Val(ID)) & "';"
@@ -130,7 +132,7 @@ Partial Public Class form3
             End While
             conec.Close()
             frame3.Visible = True
-            If codcli2.Text <> "" Or codcli2.Text <> "--" Then
+            If codcli2.Text <> "" And codcli2.Text <> "--" Then
                 'buscar 
                 Form1.CodeSearch6(codcli2.Text)
             End If
@@ -200,7 +202,7 @@ Partial Public Class form3
             Form1.fin_servicio(codcli2.Text, ncli2.Text, Combo5.Text, Combo4.Text, codart2.Text, Combo6.Text, tipo2, Label64.Text, Label66.Text, Label69.Text, Text9.Text, Text10.Text, Text1.Text, Text11.Text, stato, nservicio.Text, "1")
 
             Dim fecha2 As String = Format(Now.Now, "yyyy/MM/dd")
-            Dim hora2 As String = Format(Now.Now, "hh:mm:ss")
+            Dim hora2 As String = Format(Now.Now, "HH:mm:ss")
             Form1.cerrar_ticket_servicio(nsesion.Text, nticket.Text, fecha2, hora2, codemp2.Text, codcli2.Text, Combo5.Text, codart2.Text, Combo6.Text, tipo2, Label64.Text, Label66.Text, Label69.Text, ocs)
 
             ' aqui actualiza los datos de la sesion
@@ -298,7 +300,7 @@ Partial Public Class form3
             totalefectivo.Text = CStr(CDbl(vmetalico.Text) + CDbl(vtarjeta.Text))
             'guarda el arqueo
             Dim fecha2 As String = Format(Now.Now, "yyyy/MM/dd")
-            Dim hora2 As String = Format(Now.Now, "hh:mm:ss")
+            Dim hora2 As String = Format(Now.Now, "HH:mm:ss")
             Form1.Guardar_arqueo(vmetalico.Text, vtarjeta.Text, vpuntos.Text, pregalados.Text, prestados.Text, fecha2, hora2, tarjetas.Text, nventas.Text, totalefectivo.Text)
             'aqui actualiza los datos de la sesion
             nsesion.Text = Val(nsesion.Text) + 1
@@ -321,8 +323,8 @@ Partial Public Class form3
     End Sub
 
     Private Sub isButton14_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles isButton14.Click
-        ' Any error is skipped and the next line runs. A non-numeric locali makes CInt fail
-        ' silently, and frame4 is still hidden.
+        ' Any error is skipped and the next line runs. Val turns a non-numeric locali into 0, a
+        ' shop that is not found.
         On Error Resume Next
         'BUSCAR SI LA TARJETA YA SE UTILIZO
 
@@ -345,7 +347,7 @@ Partial Public Class form3
 
         Form1.buscar_tipo_tarjeta(Val(tipot.Text))
 
-        Form1.buscar_asociacion_local(CInt(locali.Text))
+        Form1.buscar_asociacion_local(CInt(Val(locali.Text)))
         frame4.Visible = False
     End Sub
 

@@ -46,7 +46,7 @@ Public Class altacliente
         ' defaults it is "000000000000".
         num_t = Text3.Text & Text4.Text & Text5.Text
         Call Form1.buscar_TARJETAS_UTILIZADAS_alta(num_t)
-        z = Nothing
+        z = Val(sin_usar.Text) > 0
         If z = True Then
             MsgBox("La tarjeta ya fue utilizada")
             Exit Sub

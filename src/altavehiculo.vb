@@ -238,8 +238,8 @@ Public Class altavehiculo
     End Sub
 
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
-        ' A row must be loaded first, because CInt throws when id is empty or not numeric.
-        Form1.Mod_datos_vehiculo(cmarca.Text, cmodelo.Text, cmatricula.Text, ref.Text, CInt(id.Text))
+        ' With no row loaded, id is empty: Val makes it 0 and no vehicle is changed.
+        Form1.Mod_datos_vehiculo(cmarca.Text, cmodelo.Text, cmatricula.Text, ref.Text, CInt(Val(id.Text)))
         Form1.showgrid2()
         Button3.Enabled = False
         Button5.Enabled = False

@@ -55,7 +55,7 @@ Public Class form18
 
     ''' <summary>
     ''' Check3 lists every service; otherwise check4 sends state "2" and any other choice sends "0".
-    ''' CDate needs both boxes filled, so a date must be picked in each calendar first.
+    ''' CDate needs both boxes filled, so without a date in each calendar it asks for them.
     ''' </summary>
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
         If check3.Checked = True Then
@@ -69,6 +69,7 @@ Public Class form18
                 estado = "2"
             End If
             If check1.Checked Then estado = "1"
+            If fecha1.Text = "" Or fecha2.Text = "" Then MsgBox("Seleccione las fechas") : Exit Sub
             Form1.SHOWGRID7sfdh(estado, CDate(fecha1.Text), CDate(fecha2.Text))
             Form1.SHOWDATA7sfdh(estado, fecha1.Text, fecha2.Text)
         End If

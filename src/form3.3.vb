@@ -270,7 +270,7 @@ Partial Public Class form3
 
                             re = "Venta"
                             fech = Format(Now, "yyyy/MM/dd")
-                            hora = Format(Now, "hh:mm:ss")
+                            hora = Format(Now, "HH:mm:ss")
 
                             Form1.cerrar_ticket(nsesion.Text, nticket.Text, fech, hora, codemp.Text, codcli.Text, Combo2.Text, codart.Text, nomveh.Text, tipo, costepuntost.Text, puntosregalo.Text, re, text2.Text, text4.Text, text8.Text, costepreciot.Text, text3.Text)
 
@@ -401,6 +401,7 @@ Partial Public Class form3
             MsgBox(ex.Message.ToString())
             conectado = False
         End Try
+        If Not conectado Then Exit Sub
         Dim command As New MySQLCommand
         command.Connection = connection
         command.CommandText = "SELECT * FROM servicios WHERE `ID`='" & Str(id) & "';"
@@ -443,7 +444,7 @@ Partial Public Class form3
         connection.Close()
         frame3.Visible = True
 
-        If Not codcli2.Text = "" Or Not codcli2.Text = "--" Then
+        If Not codcli2.Text = "" And Not codcli2.Text = "--" Then
             Form1.CodeSearch6(codcli2.Text)
         End If
 
@@ -468,6 +469,7 @@ Partial Public Class form3
             MsgBox(ex.Message.ToString())
             conectado = False
         End Try
+        If Not conectado Then Exit Sub
         Dim command As New MySQLCommand
         command.Connection = connection
         command.CommandText = "SELECT * FROM servicios WHERE `ID`='" & Str(id) & "';"
@@ -510,7 +512,7 @@ Partial Public Class form3
         connection.Close()
         frame3.Visible = True
 
-        If Not codcli2.Text = "" Or Not codcli2.Text = "--" Then
+        If Not codcli2.Text = "" And Not codcli2.Text = "--" Then
             Form1.CodeSearch6(codcli2.Text)
         End If
 

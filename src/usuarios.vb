@@ -36,6 +36,7 @@ Public Class usuarios
                 MsgBox(myConnectionException.Message.ToString)
                 mConnectionOk = False
             End Try
+            If Not mConnectionOk Then Exit Sub
 
             Dim command As MySQLCommand = New MySQLCommand
             command.Connection = mDBCon
@@ -101,6 +102,7 @@ Public Class usuarios
                 MsgBox(myConnectionException.Message.ToString)
                 mConnectionOk = False
             End Try
+            If Not mConnectionOk Then Exit Sub
 
             Dim command As MySQLCommand = New MySQLCommand
             command.Connection = mDBCon
@@ -157,6 +159,7 @@ Public Class usuarios
                 MsgBox(myConnectionException.Message.ToString)
                 mConnectionOk = False
             End Try
+            If Not mConnectionOk Then Exit Sub
 
             Dim command As MySQLCommand = New MySQLCommand
             command.Connection = mDBCon
@@ -214,6 +217,7 @@ Public Class usuarios
                 MsgBox(myConnectionException.Message.ToString)
                 mConnectionOk = False
             End Try
+            If Not mConnectionOk Then Exit Sub
 
             Dim command As MySQLCommand = New MySQLCommand
             command.Connection = mDBCon

@@ -13,6 +13,9 @@ Public Class CardsVehiclesTests
                                      codigo = a.codalta.Text
                                      EnVentana("altavehiculo", Sub()
                                                                    Dim v = MyProject.Forms.altavehiculo
+                                                                   ' Guardar with no row loaded changes nothing.
+                                                                   Clic(v.Modificar)
+                                                                   Clic(v.Button3)
                                                                    v.Combo1.Text = "Seat" : v.Text1.Text = "Ibiza" : v.Text2.Text = "1234ABC"
                                                                    Clic(v.Button1)
                                                                    v.Combo1.Text = "Volvo" : v.Text1.Text = "V40" : v.Text2.Text = "5678DEF"
@@ -81,7 +84,7 @@ Public Class CardsVehiclesTests
         Assert.Equal(usadas, AppFixture.Sql("SELECT COUNT(*) FROM tarjetas_utilizadas"))
         EnVentana("Form17", Sub()
                                 Dim t = MyProject.Forms.Form17
-                                t.nombre.Text = "Plata" : t.descuento.Text = "10" : t.numero.Text = "43"
+                                t.nombre.Text = "Plata" : t.descuento.Text = "7,5" : t.numero.Text = "43"
                                 Clic(t.Button1)
                                 t.nombrel.Text = "Norte" : t.numerol.Text = "8"
                                 Clic(t.Button2)
@@ -89,7 +92,8 @@ Public Class CardsVehiclesTests
                             End Sub)
         Ui.Run(Sub() F1.ToolStripSplitButton3.PerformClick())
         Venta(emp, cli, False, "Llantas", 1, credito:=True, tarjeta:={"11111111", "43", "08"})
-        Assert.Equal(10.0, AppFixture.Sql("SELECT descuento FROM tarjetas_utilizadas WHERE numero = '111111114308'"))
+        Assert.Equal(7.5, AppFixture.Sql("SELECT descuento FROM tarjetas_utilizadas WHERE numero = '111111114308'"))
+        Assert.Equal(7.5, AppFixture.Sql("SELECT descuento FROM ventas WHERE numero_tarjeta = '111111114308'"))
         Assert.Equal("Tarjeta Credito", AppFixture.Sql("SELECT t_cobro FROM ventas WHERE numero_tarjeta = '111111114308'"))
         Assert.Equal(8.0, AppFixture.Sql("SELECT puntos FROM usuarios WHERE id = " & cli))
         Venta(emp, cli, False, "Llantas", 1, tarjeta:={"11111111", "43", "08"})
@@ -101,9 +105,13 @@ Public Class CardsVehiclesTests
                                      a.Check1.Checked = True
                                      a.Text3.Text = "11111111" : a.Text4.Text = "43" : a.Text5.Text = "08"
                                      Clic(a.Button1)
+                                     Assert.Equal("1", a.sin_usar.Text)
+                                     Assert.Equal("La tarjeta ya fue utilizada", Ui.Mensajes.Last())
+                                     a.Text3.Text = "33333333"
+                                     Clic(a.Button1)
                                      Assert.Equal("Plata", a.tipot.Text)
                                      Assert.Equal("Norte", a.local.Text)
-                                     Assert.Equal("1", a.sin_usar.Text)
+                                     Assert.Equal("0", a.sin_usar.Text)
                                  End Sub)
         Ui.Run(Sub() F1.AltaClientesToolStripMenuItem.PerformClick())
     End Sub

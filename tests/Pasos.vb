@@ -15,10 +15,10 @@ Public Module Pasos
         Application.DoEvents()
     End Sub
 
-    ''' <summary>A click on the row of the grid whose first cell holds the value.</summary>
-    Public Sub Fila(ByVal grid As DataGridView, ByVal valor As String)
+    ''' <summary>A click (or the event named) on the row of the grid whose first cell holds the value.</summary>
+    Public Sub Fila(ByVal grid As DataGridView, ByVal valor As String, Optional ByVal evento As String = "OnCellClick")
         Dim r = grid.Rows.Cast(Of DataGridViewRow)().First(Function(x) Trim(CStr(x.Cells(0).Value)) = valor)
-        grid.GetType().GetMethod("OnCellClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(grid, {New DataGridViewCellEventArgs(0, r.Index)})
+        grid.GetType().GetMethod(evento, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(grid, {New DataGridViewCellEventArgs(0, r.Index)})
     End Sub
 
     ''' <summary>Runs the action on the window named once it is shown, then hides it.</summary>

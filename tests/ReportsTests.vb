@@ -93,6 +93,10 @@ Public Class ReportsTests
         Dim casos = New Dictionary(Of String, String) From {{"check3", "1=1"}, {"check2", "cerrado = 0"}, {"check1", "cerrado = 1"}, {"check4", "cerrado = 2"}}
         EnVentana("form18", Sub()
                                 Dim f = MyProject.Forms.form18
+                                f.fecha1.Text = ""
+                                f.check2.Checked = True
+                                Clic(f.Button3)
+                                Assert.Equal("Seleccione las fechas", Ui.Mensajes.Last())
                                 f.fecha1.Text = Hoy
                                 f.fecha2.Text = Hoy
                                 For Each caso In casos
@@ -110,10 +114,12 @@ Public Class ReportsTests
     Public Sub BreakdownsByClientAndArticleCoverExactlyTheDates()
         Dim emp = AltaEmpleado("Desglose", "desglose-indice", 1)
         Dim cli = AltaCliente("Elena", Nothing)
-        Articulo("Faros", "20", "2", "0", False)
+        Articulo("Faros", "20,25", "2", "0", False)
         Venta(emp, cli, False, "Faros", 2)
         Venta(emp, cli, False, "Faros", 1)
         AppFixture.Sql("UPDATE ventas SET fecha = DATE_SUB(CURDATE(), INTERVAL 3 DAY) WHERE cliente = '" & cli & "' AND n_articulos = 1")
+        Venta(emp, cli, False, "Faros", 1)
+        Dim enFechas = "ventas WHERE cliente = '" & cli & "' AND fecha = CURDATE()"
         Dim art = CStr(AppFixture.Sql("SELECT id FROM articulos WHERE nombre = 'Faros'"))
         EnVentana("desgloseclientes", Sub()
                                           Dim f = MyProject.Forms.desgloseclientes
@@ -121,8 +127,8 @@ Public Class ReportsTests
                                           f.fecha2.Text = Hoy
                                           Clic(f.Button1)
                                           Dim fila = Vista(f.DataGrid4).Cast(Of DataRowView)().Single(Function(r) CStr(r("Codigo_Cliente")) = cli)
-                                          Assert.Equal("1", fila("Numero_de_Compras"))
-                                          Assert.Equal(CDbl(AppFixture.Sql("SELECT importe FROM ventas WHERE cliente = '" & cli & "' AND n_articulos = 2")), CDbl(fila("Importe_Consumido")))
+                                          Assert.Equal("2", fila("Numero_de_Compras"))
+                                          Assert.Equal(CDbl(AppFixture.Sql("SELECT SUM(importe) FROM " & enFechas)), CDbl(fila("Importe_Consumido")))
                                       End Sub)
         Ui.Run(Sub() F1.DesgloseDeVentasClientesToolStripMenuItem.PerformClick())
         EnVentana("desglosearticulos", Sub()
@@ -131,7 +137,7 @@ Public Class ReportsTests
                                            f.fecha2.Text = Hoy
                                            Clic(f.Button1)
                                            Dim fila = Vista(f.DataGrid4).Cast(Of DataRowView)().Single(Function(r) CStr(r("Codigo_Articulo")) = art)
-                                           Assert.Equal("3", fila("Numero_de_ventas"))
+                                           Assert.Equal("4", fila("Numero_de_ventas"))
                                        End Sub)
         Ui.Run(Sub() F1.DesgloseDeArticulosToolStripMenuItem.PerformClick())
     End Sub

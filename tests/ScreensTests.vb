@@ -40,8 +40,12 @@ Public Class ScreensTests
         EnVentana("forma", Sub()
                                Ui.OnShow("form11") = Sub(f)
                                                          Ui.OnShow.Remove("form11")
-                                                         MyProject.Forms.form11.nivel10.SelectedIndex = 5
-                                                         Clic(MyProject.Forms.form11.Button1)
+                                                         Dim n = MyProject.Forms.form11
+                                                         ' Alta Clientes, Empleados, Comprobacion Empleados, Articulos.
+                                                         For Each c In {n.nivel1, n.nivel3, n.nivel8, n.nivel10}
+                                                             c.SelectedIndex = 5
+                                                         Next
+                                                         Clic(n.Button1)
                                                      End Sub
                                MyProject.Forms.forma.check2.Checked = True
                                Clic(MyProject.Forms.forma.Button2)
@@ -59,7 +63,35 @@ Public Class ScreensTests
                    Assert.Equal(5, MyProject.Forms.form11.nivel10.SelectedIndex)
                End Sub)
         Assert.Equal("No dispone de suficiente nivel de usuario", Ui.Mensajes.Last())
-        AppFixture.Sql("UPDATE accesos SET listado_articulos = '0'")
+        Assert.Equal("0", AppFixture.Sql("SELECT listado_clientes FROM accesos WHERE id = 1"))
+        ' Each menu reads its own level: Listado de Clientes (0) opens, the other two (5) do not.
+        Dim listado = 0
+        Ui.OnShow("usuarios") = Sub(f)
+                                    listado += 1
+                                    f.Hide()
+                                End Sub
+        Ui.OnShow("altacliente") = Sub(f) f.Hide()
+        Dim antes = Ui.Mensajes.Count
+        Ui.Run(Sub()
+                   F1.AltaClientesToolStripMenuItem.PerformClick()
+                   F1.ComprobacionEmpleadosToolStripMenuItem.PerformClick()
+                   Assert.False(F1.cusu.Visible)
+                   F1.ListadoDeClientesToolStripMenuItem.PerformClick()
+               End Sub)
+        Assert.Equal(2, Ui.Mensajes.Skip(antes).Count(Function(m) m = "No dispone de suficiente nivel de usuario"))
+        Assert.Equal(1, listado)
+        ' When the levels cannot be read, the menu is refused.
+        AppFixture.Sql("RENAME TABLE accesos TO accesos_fuera")
+        Try
+            Ui.Run(Sub() F1.ListadoDeClientesToolStripMenuItem.PerformClick(), errorEsperado:=True)
+        Finally
+            AppFixture.Sql("RENAME TABLE accesos_fuera TO accesos")
+            Ui.OnShow.Remove("usuarios")
+            Ui.OnShow.Remove("altacliente")
+        End Try
+        Assert.Equal(1, listado)
+        Assert.Equal("No dispone de suficiente nivel de usuario", Ui.Mensajes.Last())
+        AppFixture.Sql("UPDATE accesos SET alta_clientes = '0', empleados = '0', comprobacion_empleados = '0', listado_articulos = '0'")
     End Sub
 
     <Fact>
@@ -90,6 +122,38 @@ Public Class ScreensTests
                               End Sub)
         Ui.Run(Sub() F1.ListadoDeClientesToolStripMenuItem.PerformClick())
         Assert.Equal("600111222", AppFixture.Sql("SELECT telefono FROM usuarios WHERE id = " & codigo))
+    End Sub
+
+    <Fact>
+    Public Sub RowsClickedWhenTheServerRefusesThePasswordShowItAndLoadNothing()
+        Dim emp = AltaEmpleado("Clave", "clave-indice", 1)
+        Dim cli = AltaCliente("Clave", Nothing)
+        Articulo("Limpieza", "8", "5", "0", False)
+        Dim id = NuevoServicio(emp, cli)
+        Dim clave = ""
+        Ui.Run(Sub()
+                   clave = F1.password.Text
+                   F1.password.Text = "mal"
+               End Sub)
+        Try
+            EnVentana("usuarios", Sub()
+                                      Dim u = MyProject.Forms.usuarios
+                                      Fila(u.DataGrid1, cli)
+                                      Assert.NotEqual(cli, u.cod.Text)
+                                  End Sub)
+            Ui.Run(Sub() F1.ListadoDeClientesToolStripMenuItem.PerformClick())
+            For Each evento In {"OnCellClick", "OnCellDoubleClick"}
+                EnVentana("form3", Sub()
+                                       Dim v = MyProject.Forms.form3
+                                       Fila(v.DataGrid1, id, evento)
+                                       Assert.False(v.frame3.Visible)
+                                   End Sub)
+                Ui.Run(Sub() Clic(F1.Button2))
+            Next
+        Finally
+            Ui.Run(Sub() F1.password.Text = clave)
+        End Try
+        Assert.Equal(3, Ui.Mensajes.Where(Function(m) m.StartsWith("Access denied")).Count())
     End Sub
 End Class
 

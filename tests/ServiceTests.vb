@@ -8,14 +8,17 @@ Public Class ServiceTests
         Dim emp = AltaEmpleado("Taller", "taller-indice", 1)
         Dim cli = AltaCliente("Marta", Nothing)
         Articulo("Vapor", "8,25", "5", "0", False)
+        Articulo("Ozono", "8,25", "5", "0", False)
         Dim id = NuevoServicio(emp, cli, "Vapor")
         Assert.Equal(16.5, AppFixture.Sql("SELECT importe FROM servicios WHERE id = " & id))
         EnServicio(id, Sub(v)
                            Assert.Equal("Marta", v.ncli2.Text)
                            v.Text10.Text = "Llaves en recepcion"
+                           v.Combo4.SelectedItem = "Ozono"
                            Clic(v.guarser)
                        End Sub)
         Assert.Equal("Llaves en recepcion", AppFixture.Sql("SELECT observaciones FROM servicios WHERE id = " & id))
+        Assert.Equal(CStr(AppFixture.Sql("SELECT id FROM articulos WHERE nombre = 'Ozono'")), CStr(AppFixture.Sql("SELECT articulo FROM servicios WHERE id = " & id)))
         Assert.Equal(16.5, AppFixture.Sql("SELECT importe FROM servicios WHERE id = " & id))
         Ui.Respuesta = DialogResult.Cancel
         EnServicio(id, Sub(v) Clic(v.finser))
@@ -46,7 +49,15 @@ Public Class ServiceTests
         Articulo("Limpieza", "8", "5", "0", False)
         Dim id = NuevoServicio(emp, cli)
         AppFixture.Sql("UPDATE servicios SET hora = '" & Format(Now.AddMinutes(-90), "HH:mm:ss") & "', fecha = '" & Format(Now.AddMinutes(-90), "yyyy-MM-dd") & "' WHERE id = " & id)
+        ' A client with no vehicle left keeps the placeholder in a new service.
+        AppFixture.Sql("DELETE FROM tv" & cli)
         EnVentana("form3", Sub()
+                               Dim v = MyProject.Forms.form3
+                               Clic(v.Button11)
+                               Codigo("form15", cli)
+                               Clic(v.isButton11)
+                               Assert.Equal(1, v.Combo6.Items.Count)
+                               Clic(v.isButton5)
                            End Sub)
         Ui.Run(Sub() Clic(F1.Button2))
         Assert.InRange(CInt(AppFixture.Sql("SELECT t_retraso FROM servicios WHERE id = " & id)), 89, 91)
