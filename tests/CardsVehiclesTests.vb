@@ -104,9 +104,10 @@ Public Class CardsVehiclesTests
                                      Dim a = MyProject.Forms.altacliente
                                      a.Check1.Checked = True
                                      a.Text3.Text = "11111111" : a.Text4.Text = "43" : a.Text5.Text = "08"
+                                     Dim antes = Ui.Mensajes.Count
                                      Clic(a.Button1)
                                      Assert.Equal("1", a.sin_usar.Text)
-                                     Assert.Equal("La tarjeta ya fue utilizada", Ui.Mensajes.Last())
+                                     Assert.Equal({"La tarjeta ya fue utilizada"}, Ui.Mensajes.Skip(antes))
                                      a.Text3.Text = "33333333"
                                      Clic(a.Button1)
                                      Assert.Equal("Plata", a.tipot.Text)

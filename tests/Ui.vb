@@ -47,7 +47,9 @@ Public Module Ui
                                         Try
                                             accion(f)
                                         Catch ex As Exception
+                                            ' The window closes, so a failed step ends its dialog.
                                             fallo = ex
+                                            f.Hide()
                                         Finally
                                             atendidos.Remove(f)
                                         End Try
