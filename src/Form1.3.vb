@@ -186,15 +186,19 @@ Partial Public Class Form1
             Exit Function
         End Try
         Do While dr.Read
-            ' Assigning a NULL nif (DBNull) to Text throws, so that read alone is allowed to fail
-            ' and the field is left unchanged.
+            ' Assigning a NULL nif or direccion (DBNull, as the schema upgrade leaves them) to Text
+            ' throws, so those reads alone are allowed to fail and the field is left unchanged.
             Try
                 form3.nifcli2.Text = dr("nif")
             Catch ex As Exception
 
             End Try
 
-            form3.direccli2.Text = dr("direccion")
+            Try
+                form3.direccli2.Text = dr("direccion")
+            Catch ex As Exception
+
+            End Try
             form3.emailcli2.Text = dr("email")
             form3.telcli2.Text = dr("telefono")
             form3.ncli2.Text = dr("nombre")
@@ -231,13 +235,16 @@ Partial Public Class Form1
         End Try
         Do While dr.Read
             Try
-                ' A NULL nif is skipped. A failure on any later column shows the error and returns
-                ' False, but the fields already filled stay filled.
+                ' A NULL nif or direccion is skipped. A failure on any later column shows the error
+                ' and returns False, but the fields already filled stay filled.
                 Try
                     form3.nifcli.Text = dr("nif")
                 Catch
                 End Try
-                form3.direccli.Text = dr("direccion")
+                Try
+                    form3.direccli.Text = dr("direccion")
+                Catch
+                End Try
                 form3.emailcli.Text = dr("email")
                 form3.telcli.Text = dr("telefono")
                 form3.ncli.Text = dr("nombre")

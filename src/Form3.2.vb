@@ -153,6 +153,7 @@ Partial Public Class form3
         e.Graphics.DrawString("JALRENOR - Velnenix Sistema de Puntos Version " & Form1.ver.Text & " - Velnenix Biometria - www.velnenix.com", font2, Brushes.Black, 90, 1090)
         ' Everything fits on one page, so printing stops after this page.
         e.HasMorePages = False
+        PrintFont.Dispose() : font.Dispose() : font2.Dispose()
     End Sub
     ''' <summary>
     ''' Draws the invoice using the sale fields (codemp, codcli, Combo1, costepreciot and the points
@@ -288,6 +289,7 @@ Partial Public Class form3
 
         e.Graphics.DrawString("JALRENOR - Velnenix Sistema de Puntos Version " & Form1.ver.Text & " - Velnenix Biometria - www.velnenix.com", font2, Brushes.Black, 90, 1090)
         e.HasMorePages = False
+        PrintFont.Dispose() : font.Dispose() : font2.Dispose()
     End Sub
 
 

@@ -99,7 +99,7 @@ Partial Public Class form3
         nemp2.Text = ""
         codcli2.Text = ""
         ncli2.Text = ""
-        Combo4.SelectedIndex = 1
+        If Combo4.Items.Count > 1 Then Combo4.SelectedIndex = 1
         Combo5.SelectedIndex = 0
         Combo6.Items.Clear()
         Text9.Text = ""
@@ -113,7 +113,7 @@ Partial Public Class form3
         nemp2.Text = ""
         codcli2.Text = ""
         ncli2.Text = ""
-        Combo4.SelectedIndex = 1
+        If Combo4.Items.Count > 1 Then Combo4.SelectedIndex = 1
         Combo5.SelectedIndex = 0
         Combo6.Items.Clear()
         Text9.Text = ""

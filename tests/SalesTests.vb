@@ -22,6 +22,30 @@ Public Class SalesTests
     End Sub
 
     <Fact>
+    Public Sub AClientWithNoAddressFromTheSchemaUpgradeIsFoundForSalesAndServices()
+        Dim cli = AltaCliente("Antiguo", Nothing)
+        AppFixture.Sql("ALTER TABLE usuarios MODIFY direccion varchar(160) NULL")
+        AppFixture.Sql("UPDATE usuarios SET direccion = NULL WHERE id = " & cli)
+        Try
+            EnVentana("form3", Sub()
+                                   Dim v = MyProject.Forms.form3
+                                   Codigo("form13", cli)
+                                   Clic(v.isButton7)
+                                   Assert.Equal("Antiguo", v.ncli.Text)
+                                   Clic(v.Button11)
+                                   Codigo("form15", cli)
+                                   Clic(v.isButton11)
+                                   Assert.Equal("Antiguo", v.ncli2.Text)
+                                   Clic(v.isButton5)
+                               End Sub)
+            Ui.Run(Sub() Clic(F1.Button2))
+        Finally
+            AppFixture.Sql("UPDATE usuarios SET direccion = '' WHERE direccion IS NULL")
+            AppFixture.Sql("ALTER TABLE usuarios MODIFY direccion varchar(160) NOT NULL DEFAULT ''")
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub UnknownCodeShowsDashes()
         Ui.Mensajes.Clear()
         EnVentana("form3", Sub()
