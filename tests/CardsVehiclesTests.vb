@@ -98,8 +98,9 @@ Public Class CardsVehiclesTests
         Assert.Equal(8.0, AppFixture.Sql("SELECT puntos FROM usuarios WHERE id = " & cli))
         Venta(emp, cli, False, "Llantas", 1, tarjeta:={"11111111", "43", "08"})
         Assert.Contains("La tarjeta ya fue utilizada", Ui.Mensajes)
-        Venta(emp, cli, False, "Llantas", 1, tarjeta:={"22222222", "99", "08"})
+        Venta(emp, cli, False, "Llantas", 1, tarjeta:={"44444444", "43", "08", "22222222", "99", "08"})
         Assert.Equal(0L, AppFixture.Sql("SELECT COUNT(*) FROM tarjetas_utilizadas WHERE numero = '222222229908'"))
+        Assert.Equal(0.0, AppFixture.Sql("SELECT descuento FROM ventas WHERE numero_tarjeta = '222222229908'"))
         EnVentana("altacliente", Sub()
                                      Dim a = MyProject.Forms.altacliente
                                      a.Check1.Checked = True

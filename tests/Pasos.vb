@@ -121,11 +121,12 @@ Public Module Pasos
                                End If
                                v.Combo1.SelectedItem = articulo
                                v.Combo2.SelectedIndex = cantidad
-                               If tarjeta IsNot Nothing Then
+                               ' Each three values are one card, entered in turn.
+                               For i = 0 To If(tarjeta Is Nothing, -1, tarjeta.Length - 1) Step 3
                                    Clic(v.isButton12)
-                                   v.Numeroini.Text = tarjeta(0) : v.tipot.Text = tarjeta(1) : v.locali.Text = tarjeta(2)
+                                   v.Numeroini.Text = tarjeta(i) : v.tipot.Text = tarjeta(i + 1) : v.locali.Text = tarjeta(i + 2)
                                    Clic(v.isButton14)
-                               End If
+                               Next
                                Clic(v.Button9)
                            End Sub)
         Ui.Run(Sub() Clic(F1.Button2))
