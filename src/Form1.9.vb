@@ -313,7 +313,7 @@ Partial Public Class Form1
         ' nivelusu and Nivelmin unchanged.
         Dim nivelusu, Nivelmin As Integer
         nivelusu = nivel.Text
-        SHOWacceso(10)
+        SHOWacceso(9)
         Nivelmin = Val(nacceso)
         If nivelusu >= Nivelmin Then
             Form17.ShowDialog()

@@ -64,12 +64,13 @@ Public Class ScreensTests
                End Sub)
         Assert.Equal("No dispone de suficiente nivel de usuario", Ui.Mensajes.Last())
         Assert.Equal("0", AppFixture.Sql("SELECT listado_clientes FROM accesos WHERE id = 1"))
-        ' Each menu reads its own level: Listado de Clientes (0) opens, the other two (5) do not.
-        Dim listado = 0
+        ' Each menu reads its own level: Listado de Clientes and Tarjetas (0) open, the other two (5) do not.
+        Dim abiertos = 0
         Ui.OnShow("usuarios") = Sub(f)
-                                    listado += 1
+                                    abiertos += 1
                                     f.Hide()
                                 End Sub
+        EnVentana("Form17", Sub() abiertos += 10)
         Ui.OnShow("altacliente") = Sub(f) f.Hide()
         Dim antes = Ui.Mensajes.Count
         Ui.Run(Sub()
@@ -77,9 +78,10 @@ Public Class ScreensTests
                    F1.ComprobacionEmpleadosToolStripMenuItem.PerformClick()
                    Assert.False(F1.cusu.Visible)
                    F1.ListadoDeClientesToolStripMenuItem.PerformClick()
+                   F1.ToolStripSplitButton3.PerformClick()
                End Sub)
         Assert.Equal(2, Ui.Mensajes.Skip(antes).Count(Function(m) m = "No dispone de suficiente nivel de usuario"))
-        Assert.Equal(1, listado)
+        Assert.Equal(11, abiertos)
         ' When the levels cannot be read, the menu is refused.
         AppFixture.Sql("RENAME TABLE accesos TO accesos_fuera")
         Try
@@ -89,7 +91,7 @@ Public Class ScreensTests
             Ui.OnShow.Remove("usuarios")
             Ui.OnShow.Remove("altacliente")
         End Try
-        Assert.Equal(1, listado)
+        Assert.Equal(11, abiertos)
         Assert.Equal("No dispone de suficiente nivel de usuario", Ui.Mensajes.Last())
         AppFixture.Sql("UPDATE accesos SET alta_clientes = '0', empleados = '0', comprobacion_empleados = '0', listado_articulos = '0'")
     End Sub
