@@ -507,7 +507,7 @@ Partial Public Class Form1
 
         Dim sUserId As String
         ' An empty result means no enrolled fingerprint matched.
-        sUserId = NSDK.NDSK_IdentifyUser(sUserFIR, 5)
+        sUserId = NSDK.NSDK_IdentifyUser(sUserFIR, 5)
         If sUserId <> "" Then
             textcompro.BackColor = Color.DarkGreen
             sUserId = sUserId
@@ -533,7 +533,7 @@ Partial Public Class Form1
 
         Dim UFIR As String
         Dim sUserId As String
-        sUserId = NSDK.NDSK_IdentifyUser(sUserFIR, 5)
+        sUserId = NSDK.NSDK_IdentifyUser(sUserFIR, 5)
         If sUserId <> "" Then
             textcompro.BackColor = Color.DarkGreen
             sUserId = sUserId

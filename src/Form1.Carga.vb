@@ -31,7 +31,7 @@ Partial Public Class Form1
         Dim sIDValue As String
         Dim Umuchacha As String
 
-        sIDValue = NDSK_IdentifyUser(sUserFIR, 5)
+        sIDValue = NSDK_IdentifyUser(sUserFIR, 5)
 
         If sIDValue <> "" Then
             textcompro.BackColor = Color.DarkGreen

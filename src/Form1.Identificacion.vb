@@ -99,7 +99,7 @@ Partial Public Class Form1
         On Error GoTo 0
     End Sub
     Public Function UserIdentify7(ByVal sUserFIR As String) As String
-        Dim id As String = NSDK.NDSK_IdentifyUser(sUserFIR, 5)
+        Dim id As String = NSDK.NSDK_IdentifyUser(sUserFIR, 5)
         If id <> "" Then
             formap.Textcompro.BackColor = Color.DarkGreen
             id = id

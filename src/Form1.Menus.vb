@@ -125,7 +125,7 @@ Partial Public Class Form1
         textcompro.BackColor = Color.White
         textcompro.Text = ""
         Dim strHuella, estado As String
-        strHuella = NSDK.NDSK_GetHuella()
+        strHuella = NSDK.NSDK_GetHuella()
         estado = UserIdentify(strHuella)
         comprobando = False
 
@@ -138,7 +138,7 @@ Partial Public Class Form1
     Public Function UserIdentify(ByVal sUserFIR As String) As String
         Dim xSearch As String
         Dim idusu As String
-        xSearch = NSDK.NDSK_IdentifyUser(sUserFIR, 5)
+        xSearch = NSDK.NSDK_IdentifyUser(sUserFIR, 5)
         If xSearch <> "" Then
             textcompro.BackColor = Color.Green
             xSearch = Mid$(xSearch, 1, 4)

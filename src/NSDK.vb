@@ -22,7 +22,7 @@ Public Module NSDK
         Return lector.Capture()
     End Function
 
-    Public Function NDSK_GetHuella() As String
+    Public Function NSDK_GetHuella() As String
         Return lector.Capture()
     End Function
 
@@ -36,7 +36,7 @@ Public Module NSDK
         Return 0
     End Function
 
-    Public Function NDSK_IdentifyUser(ByVal fir As String, ByVal nivel As Integer) As String
+    Public Function NSDK_IdentifyUser(ByVal fir As String, ByVal nivel As Integer) As String
         If fir = "" Then Return ""
         Return lista.Identify(fir, nivel)
     End Function

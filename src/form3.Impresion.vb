@@ -369,7 +369,7 @@ Partial Public Class form3
         nemp.Text = ""
 
         Dim str, str2 As String
-        str2 = NSDK.NDSK_GetHuella()
+        str2 = NSDK.NSDK_GetHuella()
         str = Form1.UserIdentify2(str2)
     End Sub
     Private Sub isButton7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles isButton7.Click
@@ -384,7 +384,7 @@ Partial Public Class form3
         Dim str, str2 As String
         ' SHOWDATA6 reads codcli.Text after identification, so it depends on UserIdentify3 having
         ' filled that field.
-        str2 = NSDK.NDSK_GetHuella()
+        str2 = NSDK.NSDK_GetHuella()
         str = Form1.UserIdentify3(str2)
 
         Form1.SHOWDATA6(codcli.Text)

@@ -179,7 +179,7 @@ Partial Public Class form3
         Form1.cmdLoadDB_Click()
         codcli.Text = ""
         ncli.Text = ""
-        verify2 = NSDK.NDSK_GetHuella()
+        verify2 = NSDK.NSDK_GetHuella()
         ua = Form1.UserIdentify3(verify2)
         Form1.SHOWDATA6(codcli.Text)
 
@@ -197,7 +197,7 @@ Partial Public Class form3
         Form1.cmdLoadDB_Click2()
         codemp2.Text = ""
         nemp2.Text = ""
-        verify2 = NSDK.NDSK_GetHuella()
+        verify2 = NSDK.NSDK_GetHuella()
         ua = Form1.UserIdentify4(verify2)
 
     End Sub

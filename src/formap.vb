@@ -51,7 +51,7 @@ Public Class formap
         Form1.cmdLoadDB_Click2()
 
         Dim h, GG As String
-        h = NSDK.NDSK_GetHuella()
+        h = NSDK.NSDK_GetHuella()
 
 
         GG = Form1.UserIdentify7(h)
