@@ -12,29 +12,29 @@ Public Class altacliente
         End If
     End Sub
 
-    Private Sub TextBox7_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles local.KeyPress
+    Private Sub local_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles local.KeyPress
         ' Replacing the typed character with Nothing discards keystrokes, so this box is filled
         ' only by code.
         e.KeyChar = Nothing
     End Sub
 
-    Private Sub TextBox7_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles local.TextChanged
+    Private Sub local_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles local.TextChanged
 
     End Sub
 
-    Private Sub TextBox8_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles tipot.KeyPress
+    Private Sub tipot_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles tipot.KeyPress
         e.KeyChar = Nothing
     End Sub
 
-    Private Sub TextBox8_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tipot.TextChanged
+    Private Sub tipot_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tipot.TextChanged
 
     End Sub
 
-    Private Sub TextBox9_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles dto.KeyPress
+    Private Sub dto_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles dto.KeyPress
         e.KeyChar = Nothing
     End Sub
 
-    Private Sub TextBox9_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles dto.TextChanged
+    Private Sub dto_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles dto.TextChanged
 
     End Sub
 

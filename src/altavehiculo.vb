@@ -3,19 +3,19 @@ Imports System.Data
 
 Public Class altavehiculo
 
-    Private Sub TextBox3_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles cli.KeyPress
+    Private Sub cli_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles cli.KeyPress
         e.KeyChar = ""
     End Sub
 
-    Private Sub TextBox3_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cli.TextChanged
+    Private Sub cli_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cli.TextChanged
 
     End Sub
 
-    Private Sub TextBox4_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles ref.KeyPress
+    Private Sub ref_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles ref.KeyPress
         e.KeyChar = ""
     End Sub
 
-    Private Sub TextBox4_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ref.TextChanged
+    Private Sub ref_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ref.TextChanged
 
     End Sub
 

@@ -18,21 +18,21 @@ Public Class desglosearticulos
         Button2.Enabled = True
     End Sub
 
-    Private Sub TextBox1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles fecha1.Click
+    Private Sub fecha1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles fecha1.Click
         MC1.Visible = True
     End Sub
 
-    Private Sub TextBox1_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles fecha1.KeyPress
+    Private Sub fecha1_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles fecha1.KeyPress
         ' Dropping every key means the date text comes only from the calendar, always in
         ' yyyy-MM-dd form, or stays empty if no day is picked.
         e.KeyChar = Nothing
     End Sub
 
-    Private Sub fechalistados1_SystemColorsChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles fecha1.SystemColorsChanged
+    Private Sub fecha1_SystemColorsChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles fecha1.SystemColorsChanged
 
     End Sub
 
-    Private Sub TextBox1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles fecha1.TextChanged
+    Private Sub fecha1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles fecha1.TextChanged
 
     End Sub
 
@@ -48,15 +48,15 @@ Public Class desglosearticulos
         fecha2.Text = e.Start.ToString("yyyy-MM-dd")
     End Sub
 
-    Private Sub fechalistados2_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles fecha2.Click
+    Private Sub fecha2_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles fecha2.Click
         MC2.Visible = True
     End Sub
 
-    Private Sub fechalistados2_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles fecha2.KeyPress
+    Private Sub fecha2_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles fecha2.KeyPress
         e.KeyChar = Nothing
     End Sub
 
-    Private Sub TextBox2_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles fecha2.TextChanged
+    Private Sub fecha2_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles fecha2.TextChanged
 
     End Sub
 

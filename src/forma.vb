@@ -8,7 +8,7 @@ Public Class forma
     ''' Fires on any change, including one made from code, and each time writes the setting as "1"
     ''' or "0".
     ''' </summary>
-    Private Sub CheckBox1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles check1.CheckedChanged
+    Private Sub check1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles check1.CheckedChanged
         Dim cha As String
         If check1.Checked = True Then
             cha = "1"
