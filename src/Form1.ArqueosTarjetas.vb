@@ -85,8 +85,6 @@ Partial Public Class Form1
             ' Index 1 is the first vehicle because index 0 holds the placeholder; with no vehicle
             ' the placeholder stays.
             If Form3.Combo6.Items.Count > 1 Then Form3.Combo6.SelectedIndex = 1
-
-            myReader = Nothing
         End If
     End Sub
 

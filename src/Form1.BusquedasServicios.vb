@@ -510,7 +510,6 @@ Partial Public Class Form1
         sUserId = NSDK.NSDK_IdentifyUser(sUserFIR, 5)
         If sUserId <> "" Then
             textcompro.BackColor = Color.DarkGreen
-            sUserId = sUserId
             UserIdentify4 = sUserId
             ' Mid keeps the first four characters, so 0012AB becomes 0012. A shorter id is kept
             ' whole.
@@ -519,11 +518,9 @@ Partial Public Class Form1
         Else
             form3.codemp2.Text = "----"
         End If
-        Dim codes As String
-        codes = UserIdentify4
         ' Receives the full id, not the four-character code, or Nothing when nothing matched.
         CodeSearch5(UserIdentify4)
-        Return codes
+        Return UserIdentify4
     End Function
     ''' <summary>
     ''' Same as UserIdentify4, but writes to codemp and returns and passes on only the
@@ -536,7 +533,6 @@ Partial Public Class Form1
         sUserId = NSDK.NSDK_IdentifyUser(sUserFIR, 5)
         If sUserId <> "" Then
             textcompro.BackColor = Color.DarkGreen
-            sUserId = sUserId
             sUserId = Mid(sUserId, 1, 4)
             form3.codemp.Text = sUserId
             ' UFIR is set only on a match. Otherwise it stays Nothing, and that is what is
@@ -545,10 +541,8 @@ Partial Public Class Form1
         Else
             form3.codemp.Text = "----"
         End If
-        Dim codes As String
-        codes = UFIR
         CodeSearch3(UFIR)
-        Return codes
+        Return UFIR
     End Function
 
 End Class

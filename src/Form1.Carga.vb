@@ -29,15 +29,12 @@ Partial Public Class Form1
     Public Function UserIdentify3(ByVal sUserFIR As String) As String
 
         Dim sIDValue As String
-        Dim Umuchacha As String
 
         sIDValue = NSDK_IdentifyUser(sUserFIR, 5)
 
         If sIDValue <> "" Then
             textcompro.BackColor = Color.DarkGreen
             UserIdentify3 = sIDValue
-
-            Umuchacha = UserIdentify3
             ' Mid keeps at most four characters, so "0012A" becomes "0012", and a shorter ID
             ' passes whole.
             sIDValue = Mid(sIDValue, 1, 4)
@@ -536,8 +533,6 @@ silleg1:
     End Sub
     Private Sub Conexion()
 
-        Dim hayerror As Boolean = True
-
         bd = "JALRENOR"
         usu = "root"
         ' All three connections use the same server, database and root account on port 3306. In
@@ -553,7 +548,6 @@ silleg1:
             ' Any MySQL error while opening shows the database-creation dialog. Connections opened
             ' before the failure stay open.
             crearbd.ShowDialog()
-            hayerror = False
 
         End Try
 
@@ -563,7 +557,6 @@ silleg1:
     Sub cmdSaveDB_Click()
 
         Dim fname As String
-        fname = ""
         fname = "c:\infodsp\DSPhubc.fdb"
 
 
@@ -584,7 +577,6 @@ silleg1:
         On Error Resume Next
 
         Dim fname As String
-        fname = ""
 
         fname = "c:\infodsp\DSPhubc.fdb"
 
@@ -605,7 +597,6 @@ silleg1:
         On Error Resume Next
 
         Dim fname As String
-        fname = ""
 
         fname = "c:\infodsp\DSPhubc2.fdb"
 

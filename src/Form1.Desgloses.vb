@@ -308,7 +308,6 @@ Partial Public Class Form1
     Sub cmdSaveDB_Click2()
 
         Dim New_Store As String
-        New_Store = ""
         New_Store = "c:\infodsp\DSPhubc2.fdb"
 
         If New_Store <> "" Then
@@ -401,7 +400,6 @@ Partial Public Class Form1
         Catch
 
         End Try
-        myDR = Nothing
 
     End Sub
     Public Sub SHOWDATA6(ByVal cliente As String)

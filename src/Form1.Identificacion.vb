@@ -81,7 +81,6 @@ Partial Public Class Form1
         ' The reader is closed so DBCon can run the next command.
         dr.Close()
         dr = Nothing
-        Dim ua As Integer
     End Sub
     Private Sub comprobar_registro()
         On Error Resume Next
@@ -102,7 +101,6 @@ Partial Public Class Form1
         Dim id As String = NSDK.NSDK_IdentifyUser(sUserFIR, 5)
         If id <> "" Then
             formap.Textcompro.BackColor = Color.DarkGreen
-            id = id
             ' Only the first four characters of the SDK result are kept as the id. For example,
             ' "0012ABC" becomes "0012", and a shorter result is kept whole.
             id = Mid(id, 1, 4)

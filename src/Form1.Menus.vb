@@ -124,9 +124,9 @@ Partial Public Class Form1
         comprobando = True
         textcompro.BackColor = Color.White
         textcompro.Text = ""
-        Dim strHuella, estado As String
+        Dim strHuella As String
         strHuella = NSDK.NSDK_GetHuella()
-        estado = UserIdentify(strHuella)
+        UserIdentify(strHuella)
         comprobando = False
 
     End Sub
@@ -163,7 +163,6 @@ Partial Public Class Form1
         Return idusu
     End Function
     Private Function CodeSearch2(ByVal xSearch As String) As Boolean
-        Dim sqlTmp As String
         Dim rs As IDataReader
 
         If textcompro.Text = "----" Then
@@ -198,7 +197,6 @@ Partial Public Class Form1
     ''' so "12ab" becomes 12.
     ''' </summary>
     Private Function CodeSearch(ByVal xSearch As String) As Boolean
-        Dim sqlTmp As String
         Dim rs As IDataReader
         If textcompro.Text = "----" Then
             textcompro2.Text = "Usuario No Identificado"

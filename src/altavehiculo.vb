@@ -48,7 +48,7 @@ Public Class altavehiculo
         ' returns before any query runs.
         Try : DBCon.Open()
         Catch myerror As MySQLDriverCS.MySQLException
-            MsgBox(myerror.Message.ToString)
+            MsgBox(myerror.Message)
             connected = False
         End Try
         If Not connected Then Exit Sub
@@ -83,7 +83,7 @@ Public Class altavehiculo
         Dim DBCon As New MySQLDriverCS.MySQLConnection(New MySQLDriverCS.MySQLConnectionString(Form1.server.Text, "JALRENOR", "root", Form1.password.Text, 3306).AsString)
         Try : DBCon.Open()
         Catch myerror As MySQLDriverCS.MySQLException
-            MsgBox(myerror.Message.ToString)
+            MsgBox(myerror.Message)
             connected = False
         End Try
         If Not connected Then Exit Sub
@@ -264,7 +264,7 @@ Public Class altavehiculo
         Dim DBCon As New MySQLDriverCS.MySQLConnection(New MySQLDriverCS.MySQLConnectionString(Form1.server.Text, "JALRENOR", "root", Form1.password.Text, 3306).AsString)
         Try : DBCon.Open()
         Catch myerror As MySQLDriverCS.MySQLException
-            MsgBox(myerror.Message.ToString)
+            MsgBox(myerror.Message)
             connected = False
         End Try
         If Not connected Then Exit Sub
@@ -294,7 +294,7 @@ Public Class altavehiculo
         Dim DBCon As New MySQLDriverCS.MySQLConnection(New MySQLDriverCS.MySQLConnectionString(Form1.server.Text, "JALRENOR", "root", Form1.password.Text, 3306).AsString)
         Try : DBCon.Open()
         Catch myerror As MySQLDriverCS.MySQLException
-            MsgBox(myerror.Message.ToString)
+            MsgBox(myerror.Message)
             connected = False
         End Try
         If Not connected Then Exit Sub

@@ -43,11 +43,9 @@ Partial Public Class form3
     Private Sub prt_PrintPage(ByVal sender As System.Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs)
         Dim x As Single = e.MarginBounds.Top
         Dim fh As Single
-        Dim iCPL As Integer
         Dim fnt As Font
         Dim PrintFont As Font = New Font("Arial", 9, FontStyle.Regular)
         Dim Variable As String = ""
-        Dim leftmargin As Single = e.MarginBounds.Left
         fnt = PrintFont
 
 
@@ -162,11 +160,9 @@ Partial Public Class form3
     Private Sub prt_Printticket(ByVal sender As System.Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs)
         Dim x As Single = e.MarginBounds.Top
         Dim fh As Single
-        Dim iCPL As Integer
         Dim fnt As Font
         Dim PrintFont As Font = New Font("Arial", 9, FontStyle.Regular)
         Dim Variable As String = ""
-        Dim leftmargin As Single = e.MarginBounds.Left
         fnt = PrintFont
 
 
@@ -311,8 +307,6 @@ Partial Public Class form3
         ElseIf Combo6.Text = "Seleccione vehiculo" Then
             MsgBox("Seleccione vehiculo")
         Else
-            Dim fechaact As String = Format(Now, "dd/MM/yyyy HH:mm")
-            Dim tiempo As Integer = DateDiff("n", Label63.Text, fechaact)
             ' Minutes from the start time in Label63 to now. DateDiff "n" counts minute boundaries
             ' crossed, so 10:05:50 to 10:06:10 counts as 1. Label63 must hold a parseable date or
             ' this throws.
@@ -368,9 +362,9 @@ Partial Public Class form3
         codemp.Text = ""
         nemp.Text = ""
 
-        Dim str, str2 As String
+        Dim str2 As String
         str2 = NSDK.NSDK_GetHuella()
-        str = Form1.UserIdentify2(str2)
+        Form1.UserIdentify2(str2)
     End Sub
     Private Sub isButton7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles isButton7.Click
         form13.ShowDialog()
@@ -381,11 +375,11 @@ Partial Public Class form3
         codcli.Text = ""
         ncli.Text = ""
 
-        Dim str, str2 As String
+        Dim str2 As String
         ' SHOWDATA6 reads codcli.Text after identification, so it depends on UserIdentify3 having
         ' filled that field.
         str2 = NSDK.NSDK_GetHuella()
-        str = Form1.UserIdentify3(str2)
+        Form1.UserIdentify3(str2)
 
         Form1.SHOWDATA6(codcli.Text)
 
@@ -546,10 +540,8 @@ Partial Public Class form3
     End Sub
 
     Private Sub Combo1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Combo1.SelectedIndexChanged
-        Dim str As String
-        str = Combo1.Text
         ' precioa runs before the copies below, which read precio, cp and po after it.
-        Form1.precioa(str)
+        Form1.precioa(Combo1.Text)
 
         If Combo1.Text <> "Seleccione Articulo" Then
             nomart.Text = (Combo1.Text)

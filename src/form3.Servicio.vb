@@ -12,7 +12,7 @@ Partial Public Class form3
             Try
                 conec.Open()
             Catch ex As MySQLDriverCS.MySQLException
-                MsgBox(ex.Message.ToString)
+                MsgBox(ex.Message)
                 corecto = False
             End Try
             If Not corecto Then Exit Sub
@@ -88,7 +88,7 @@ Partial Public Class form3
             Try
                 conec.Open()
             Catch ex As MySQLDriverCS.MySQLException
-                MsgBox(ex.Message.ToString)
+                MsgBox(ex.Message)
                 corecto = False
             End Try
             If Not corecto Then Exit Sub
@@ -154,9 +154,9 @@ Partial Public Class form3
     End Sub
 
     Private Sub aser_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles aser.Click
-        Dim loco As Integer = MsgBox("¿ Esta seguro de querer Anular este servicio ?", MsgBoxStyle.OkCancel, _
+        Dim respuesta As Integer = MsgBox("¿ Esta seguro de querer Anular este servicio ?", MsgBoxStyle.OkCancel, _
         "JALRENOR - Anular Servicio?")
-        If loco = vbOK Then
+        If respuesta = vbOK Then
             guarser.Enabled = False
             finser.Enabled = False
             aser.Enabled = False
@@ -192,17 +192,17 @@ Partial Public Class form3
         End If
         ' Ticket reference text, for example "Servicio-57".
         Dim ocs As String = "Servicio-" & nservicio.Text
-        Dim loco As Integer = MsgBox("¿ Esta seguro de querer finalizar este servicio ?", MsgBoxStyle.OkCancel, _
+        Dim respuesta As Integer = MsgBox("¿ Esta seguro de querer finalizar este servicio ?", MsgBoxStyle.OkCancel, _
    "JALRENOR - Finalizar Servicio Sesion")
-        If loco = vbOK Then
-            Form1.act_puntos_usuario(codcli2.Text, CStr(ACTUALIZAR))
+        If respuesta = vbOK Then
+            Form1.act_puntos_usuario(codcli2.Text, ACTUALIZAR)
             guarser.Enabled = False
             finser.Enabled = False
             Dim stato As Integer = 0
             Form1.fin_servicio(codcli2.Text, ncli2.Text, Combo5.Text, Combo4.Text, codart2.Text, Combo6.Text, tipo2, Label64.Text, Label66.Text, Label69.Text, Text9.Text, Text10.Text, Text1.Text, Text11.Text, stato, nservicio.Text, "1")
 
-            Dim fecha2 As String = Format(Now.Now, "yyyy/MM/dd")
-            Dim hora2 As String = Format(Now.Now, "HH:mm:ss")
+            Dim fecha2 As String = Format(Now, "yyyy/MM/dd")
+            Dim hora2 As String = Format(Now, "HH:mm:ss")
             Form1.cerrar_ticket_servicio(nsesion.Text, nticket.Text, fecha2, hora2, codemp2.Text, codcli2.Text, Combo5.Text, codart2.Text, Combo6.Text, tipo2, Label64.Text, Label66.Text, Label69.Text, ocs)
 
             ' aqui actualiza los datos de la sesion
@@ -289,9 +289,9 @@ Partial Public Class form3
     End Sub
 
     Private Sub isButton13_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles isButton13.Click
-        Dim loco As Integer = MsgBox("¿ Esta seguro de querer cerrar Sesion y Arquear ?", MsgBoxStyle.OkCancel, _
+        Dim respuesta As Integer = MsgBox("¿ Esta seguro de querer cerrar Sesion y Arquear ?", MsgBoxStyle.OkCancel, _
         "JALRENOR - Cerrar Sesion")
-        If loco = vbOK Then
+        If respuesta = vbOK Then
             Form1.arqueo(nsesion.Text)
             'buscar todos los vales utilizados
             Form1.recuento_tarjetas(nsesion.Text)
@@ -299,8 +299,8 @@ Partial Public Class form3
             ' either box is empty or non-numeric.
             totalefectivo.Text = CStr(CDbl(vmetalico.Text) + CDbl(vtarjeta.Text))
             'guarda el arqueo
-            Dim fecha2 As String = Format(Now.Now, "yyyy/MM/dd")
-            Dim hora2 As String = Format(Now.Now, "HH:mm:ss")
+            Dim fecha2 As String = Format(Now, "yyyy/MM/dd")
+            Dim hora2 As String = Format(Now, "HH:mm:ss")
             Form1.Guardar_arqueo(vmetalico.Text, vtarjeta.Text, vpuntos.Text, pregalados.Text, prestados.Text, fecha2, hora2, tarjetas.Text, nventas.Text, totalefectivo.Text)
             'aqui actualiza los datos de la sesion
             nsesion.Text = Val(nsesion.Text) + 1

@@ -71,8 +71,6 @@ Partial Public Class form3
     End Sub
 
     Private Sub Combo3_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Combo3.SelectedIndexChanged
-        Dim a As String = Combo3.Text
-
         If Combo3.Text <> "Seleccione vehiculo" Then
             nomveh.Text = Combo3.Text
             nomveh.ForeColor = Color.DarkGreen
@@ -122,10 +120,6 @@ Partial Public Class form3
         Text11.Text = ""
         nservicio.Text = ""
         codart2.Text = ""
-        Text9.Text = ""
-        Text10.Text = ""
-        Text1.Text = ""
-        Text11.Text = ""
 
     End Sub
 
@@ -150,7 +144,6 @@ Partial Public Class form3
         guarser.Enabled = False
         finser.Enabled = False
         aser.Enabled = False
-        Dim ua As Integer
 
 
     End Sub
@@ -174,13 +167,12 @@ Partial Public Class form3
     End Sub
 
     Private Sub isButton2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles isButton2.Click
-        Dim ua As String
         Dim verify2 As String
         Form1.cmdLoadDB_Click()
         codcli.Text = ""
         ncli.Text = ""
         verify2 = NSDK.NSDK_GetHuella()
-        ua = Form1.UserIdentify3(verify2)
+        Form1.UserIdentify3(verify2)
         Form1.SHOWDATA6(codcli.Text)
 
     End Sub
@@ -192,13 +184,12 @@ Partial Public Class form3
 
     Private Sub isButton10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles isButton10.Click
 
-        Dim ua As String
         Dim verify2 As String
         Form1.cmdLoadDB_Click2()
         codemp2.Text = ""
         nemp2.Text = ""
         verify2 = NSDK.NSDK_GetHuella()
-        ua = Form1.UserIdentify4(verify2)
+        Form1.UserIdentify4(verify2)
 
     End Sub
 
@@ -253,19 +244,17 @@ Partial Public Class form3
                         Else
                             Dim re As String
                             Dim fech, hora As String
-                            Dim patata As String
-                            Dim kk As String
-                            Dim jj As String
+                            Dim saldopuntos As String
                             If tipo = "Puntos" Then
-                                kk = puntosobrantes.Text - costepuntost.Text
-                                If kk < 0 Then
+                                saldopuntos = puntosobrantes.Text - costepuntost.Text
+                                If saldopuntos < 0 Then
                                     MsgBox("El Cliente no dispone de suficientes puntos", MsgBoxStyle.OkOnly)
                                     Exit Sub
                                 End If
-                                Form1.act_puntos_usuario(codcli.Text, kk)
+                                Form1.act_puntos_usuario(codcli.Text, saldopuntos)
                             Else
-                                kk = CDbl(puntos.Text) + CDbl(puntosregalo.Text)
-                                Form1.act_puntos_usuario(codcli.Text, kk)
+                                saldopuntos = CDbl(puntos.Text) + CDbl(puntosregalo.Text)
+                                Form1.act_puntos_usuario(codcli.Text, saldopuntos)
                             End If
 
                             re = "Venta"
@@ -355,9 +344,9 @@ Partial Public Class form3
             costepreciot.Text = Val(numart.Text) * costeprecio.Text
             puntosregalo.Text = Val(numart.Text) * po.Text
             If Not (dtoventa.Text = "0") Then
-                Dim trofeo As Double
-                trofeo = costepreciot.Text * (dtoventa.Text / 100)
-                costepreciot.Text = costepreciot.Text - trofeo
+                Dim descuento As Double
+                descuento = costepreciot.Text * (dtoventa.Text / 100)
+                costepreciot.Text = costepreciot.Text - descuento
             Else
             End If
 
@@ -380,9 +369,7 @@ Partial Public Class form3
     End Sub
 
     Private Sub Combo4_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Combo4.SelectedIndexChanged
-        Dim a As String = Combo4.Text
-
-        Form1.precioa2(a)
+        Form1.precioa2(Combo4.Text)
 
 
     End Sub
@@ -398,7 +385,7 @@ Partial Public Class form3
             connection.Open()
 
         Catch ex As MySQLException
-            MsgBox(ex.Message.ToString())
+            MsgBox(ex.Message)
             conectado = False
         End Try
         If Not conectado Then Exit Sub
@@ -466,7 +453,7 @@ Partial Public Class form3
             connection.Open()
 
         Catch ex As MySQLException
-            MsgBox(ex.Message.ToString())
+            MsgBox(ex.Message)
             conectado = False
         End Try
         If Not conectado Then Exit Sub

@@ -33,7 +33,7 @@ Public Class usuarios
             Try
                 mDBCon.Open()
             Catch myConnectionException As MySQLException
-                MsgBox(myConnectionException.Message.ToString)
+                MsgBox(myConnectionException.Message)
                 mConnectionOk = False
             End Try
             If Not mConnectionOk Then Exit Sub
@@ -99,7 +99,7 @@ Public Class usuarios
             Try
                 mDBCon.Open()
             Catch myConnectionException As MySQLException
-                MsgBox(myConnectionException.Message.ToString)
+                MsgBox(myConnectionException.Message)
                 mConnectionOk = False
             End Try
             If Not mConnectionOk Then Exit Sub
@@ -156,7 +156,7 @@ Public Class usuarios
             Try
                 mDBCon.Open()
             Catch myConnectionException As MySQLException
-                MsgBox(myConnectionException.Message.ToString)
+                MsgBox(myConnectionException.Message)
                 mConnectionOk = False
             End Try
             If Not mConnectionOk Then Exit Sub
@@ -214,7 +214,7 @@ Public Class usuarios
             Try
                 mDBCon.Open()
             Catch myConnectionException As MySQLException
-                MsgBox(myConnectionException.Message.ToString)
+                MsgBox(myConnectionException.Message)
                 mConnectionOk = False
             End Try
             If Not mConnectionOk Then Exit Sub
