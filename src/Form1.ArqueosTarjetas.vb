@@ -2,16 +2,6 @@ Imports MySQLDriverCS
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
-    ''' <summary>
-    ''' Escapes a value so it can sit inside single quotes in the SQL text built by the routines
-    ''' below.
-    ''' </summary>
-    Private Shared Function texto_sql(ByVal valor As String) As String
-        ' Backslashes must be doubled before quotes are escaped. In the other order the added \'
-        ' would become \\', which leaves the quote bare. Example: it's\a becomes it\'s\\a.
-        Return Replace(Replace(valor, "\", "\\"), "'", "\'")
-    End Function
-
     'Para rellenar los datos del precio sobre el combo de seleccion del articulo -2
     Public Sub precioa(ByVal tipo As String)
         'limpia los precios e id 
@@ -25,7 +15,7 @@ Partial Public Class Form1
             Dim cmd As MySQLCommand
             cmd = New MySQLCommand
             cmd.Connection = DBCon
-            cmd.CommandText = "SELECT * FROM ARTICULOS where nombre= '" & texto_sql(tipo) & "' "
+            cmd.CommandText = "SELECT * FROM ARTICULOS where nombre= '" & EscaparSQL(tipo) & "' "
             Try
                 myReader = cmd.ExecuteReader
             Catch
@@ -98,7 +88,7 @@ Partial Public Class Form1
             Dim cmd As MySQLCommand
             cmd = New MySQLCommand
             cmd.Connection = DBCon
-            cmd.CommandText = "SELECT * FROM ARTICULOS where nombre= '" & texto_sql(tipo) & "';"
+            cmd.CommandText = "SELECT * FROM ARTICULOS where nombre= '" & EscaparSQL(tipo) & "';"
             Try
                 myReader = cmd.ExecuteReader
             Catch
@@ -130,7 +120,7 @@ Partial Public Class Form1
         Dim cmd As MySQLCommand
         cmd = New MySQLCommand
         cmd.Connection = DBCon
-        cmd.CommandText = "SELECT NOMBRE FROM ARTICULOS where T_cobro= '" & texto_sql(tipo) & "'"
+        cmd.CommandText = "SELECT NOMBRE FROM ARTICULOS where T_cobro= '" & EscaparSQL(tipo) & "'"
         Try
             myReader = cmd.ExecuteReader
         Catch
@@ -165,7 +155,7 @@ Partial Public Class Form1
         Dim cmd As MySQLCommand
         cmd = New MySQLCommand
         cmd.Connection = DBCon
-        cmd.CommandText = "SELECT * FROM ventas where n_serie= '" & texto_sql(sesion) & "'"
+        cmd.CommandText = "SELECT * FROM ventas where n_serie= '" & EscaparSQL(sesion) & "'"
         Try
             myReader = cmd.ExecuteReader
         Catch
@@ -206,7 +196,7 @@ Partial Public Class Form1
         Dim cmd As MySQLCommand
         cmd = New MySQLCommand
         cmd.Connection = DBCon
-        cmd.CommandText = "SELECT * FROM tarjetas_utilizadas where sesion= '" & texto_sql(sesion) & "'"
+        cmd.CommandText = "SELECT * FROM tarjetas_utilizadas where sesion= '" & EscaparSQL(sesion) & "'"
         Try
             myReader = cmd.ExecuteReader
         Catch
@@ -267,7 +257,7 @@ Partial Public Class Form1
 
         Dim cmd As MySQLCommand
 
-        query = "INSERT INTO arqueos(ventas_metalico, ventas_tarjeta, ventas_puntos, puntos_regalado, puntos_restados, fecha, hora, tarjetas_promocion_utilizadas, numero_De_ventas, total_venta_efectivo) values('" & texto_sql(ventas_metalico) & "','" & texto_sql(ventas_tarjeta) & "','" & texto_sql(ventas_puntos) & "','" & texto_sql(puntos_regalados) & "','" & texto_sql(puntos_restados) & "','" & texto_sql(fecha) & "','" & texto_sql(hora) & "','" & texto_sql(tarjetas_promocion) & "','" & texto_sql(numero_ventas) & "','" & texto_sql(total_efectivo) & "')"
+        query = "INSERT INTO arqueos(ventas_metalico, ventas_tarjeta, ventas_puntos, puntos_regalado, puntos_restados, fecha, hora, tarjetas_promocion_utilizadas, numero_De_ventas, total_venta_efectivo) values('" & EscaparSQL(ventas_metalico) & "','" & EscaparSQL(ventas_tarjeta) & "','" & EscaparSQL(ventas_puntos) & "','" & EscaparSQL(puntos_regalados) & "','" & EscaparSQL(puntos_restados) & "','" & EscaparSQL(fecha) & "','" & EscaparSQL(hora) & "','" & EscaparSQL(tarjetas_promocion) & "','" & EscaparSQL(numero_ventas) & "','" & EscaparSQL(total_efectivo) & "')"
 
 
         cmd = New MySQLCommand()
@@ -288,7 +278,7 @@ Partial Public Class Form1
             cmd = New MySQLCommand
             cmd.Connection = DBCon
             ' The dates are sent as yyyy-MM-dd, and BETWEEN includes both ends.
-            cmd.CommandText = "SELECT * FROM ventas where (articulo = '" & texto_sql(tipo) & "') and (fecha between '" & Format(fecha1, "yyyy-MM-dd") & "' And '" & Format(fecha2, "yyyy-MM-dd") & "')"
+            cmd.CommandText = "SELECT * FROM ventas where (articulo = '" & EscaparSQL(tipo) & "') and (fecha between '" & Format(fecha1, "yyyy-MM-dd") & "' And '" & Format(fecha2, "yyyy-MM-dd") & "')"
             Try
                 myReader = cmd.ExecuteReader
             Catch
@@ -382,7 +372,7 @@ Partial Public Class Form1
 
         ' The target columns are varchar(5), (40), (5), (8) and (8), and every value goes in as
         ' text, so it has to fit those lengths.
-        query = "INSERT INTO temporal_desglose (Codigo_Articulo,nombre,Numero_de_Ventas,Importe_cobrado,puntos_cobrados) values('" & texto_sql(codigo) & "','" & texto_sql(nombre) & "','" & texto_sql(cantidad) & "','" & texto_sql(importe) & "','" & texto_sql(Puntos) & "')"
+        query = "INSERT INTO temporal_desglose (Codigo_Articulo,nombre,Numero_de_Ventas,Importe_cobrado,puntos_cobrados) values('" & EscaparSQL(codigo) & "','" & EscaparSQL(nombre) & "','" & EscaparSQL(cantidad) & "','" & EscaparSQL(importe) & "','" & EscaparSQL(Puntos) & "')"
 
         cmd = New MySQLCommand()
         cmd.CommandText = query
@@ -415,7 +405,7 @@ Partial Public Class Form1
 
         Dim cmd As MySQLCommand
 
-        query = "INSERT INTO asociacion_local(nombre,numero) values('" & texto_sql(nombre) & "','" & texto_sql(numero) & "')"
+        query = "INSERT INTO asociacion_local(nombre,numero) values('" & EscaparSQL(nombre) & "','" & EscaparSQL(numero) & "')"
 
         cmd = New MySQLCommand()
         cmd.CommandText = query
@@ -468,7 +458,7 @@ Partial Public Class Form1
 
         ' numero is an Integer and goes in without escaping. Descuento has already had its comma
         ' turned into a point.
-        query = "INSERT INTO tipos_tarjeta(nombre,descuento,numero) values('" & texto_sql(nombre) & "','" & texto_sql(Descuento) & "','" & numero & "')"
+        query = "INSERT INTO tipos_tarjeta(nombre,descuento,numero) values('" & EscaparSQL(nombre) & "','" & EscaparSQL(Descuento) & "','" & numero & "')"
 
         cmd = New MySQLCommand()
         cmd.CommandText = query

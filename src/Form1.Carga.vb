@@ -14,14 +14,6 @@ Partial Public Class Form1
 
 
     ''' <summary>
-    ''' Makes text fit inside a single-quoted MySQL literal: each backslash is doubled and each
-    ''' quote is doubled, so O'Neil\B becomes O''Neil\\B. It does not touch % or _.
-    ''' </summary>
-    Private Function TextoSql(ByVal valor As String) As String
-        Return Strings.Replace(Strings.Replace(valor, "\", "\\"), "'", "''")
-    End Function
-
-    ''' <summary>
     ''' The full ID from the fingerprint match is returned. Only its first four characters go to the
     ''' client code box. With no match the box shows "----", and the function returns Nothing
     ''' because no value is assigned.
@@ -79,7 +71,7 @@ Partial Public Class Form1
         Impo = Strings.Replace(Impo, ",", ".")
         Pr = Strings.Replace(Pr, ",", ".")
         Ps = Strings.Replace(Ps, ",", ".")
-        Dim sqlString As String = "INSERT INTO servicios(n_serie,n_servicio,fecha,hora,vendedor, cliente,nombre_cliente ,n_articulos,nombre_articulo,vehiculo, T_cobro,importe , P_restados,P_sumados,direccion, observaciones, telefono, empleado,T_retraso,cerrado) values('" & TextoSql(nsesion) & "','" & TextoSql(nservicio) & "','" & TextoSql(fecha) & "','" & TextoSql(hora) & "','" & TextoSql(Cven) & "','" & TextoSql(ccli) & "','" & TextoSql(ncliente) & "','" & TextoSql(nart) & "','" & TextoSql(narticulo) & "','" & TextoSql(nveh) & "','" & TextoSql(TipoC) & "','" & TextoSql(Impo) & "','" & TextoSql(Pr) & "','" & TextoSql(Ps) & "','" & TextoSql(direcc) & "','" & TextoSql(obs) & "','" & TextoSql(tel) & "','" & TextoSql(emp) & "','" & t_retraso & "','0')"
+        Dim sqlString As String = "INSERT INTO servicios(n_serie,n_servicio,fecha,hora,vendedor, cliente,nombre_cliente ,n_articulos,nombre_articulo,vehiculo, T_cobro,importe , P_restados,P_sumados,direccion, observaciones, telefono, empleado,T_retraso,cerrado) values('" & EscaparSQL(nsesion) & "','" & EscaparSQL(nservicio) & "','" & EscaparSQL(fecha) & "','" & EscaparSQL(hora) & "','" & EscaparSQL(Cven) & "','" & EscaparSQL(ccli) & "','" & EscaparSQL(ncliente) & "','" & EscaparSQL(nart) & "','" & EscaparSQL(narticulo) & "','" & EscaparSQL(nveh) & "','" & EscaparSQL(TipoC) & "','" & EscaparSQL(Impo) & "','" & EscaparSQL(Pr) & "','" & EscaparSQL(Ps) & "','" & EscaparSQL(direcc) & "','" & EscaparSQL(obs) & "','" & EscaparSQL(tel) & "','" & EscaparSQL(emp) & "','" & t_retraso & "','0')"
         Dim sqlComand2 As New MySQLCommand()
         sqlComand2.CommandText = sqlString
         sqlComand2.CommandType = CommandType.Text
@@ -90,7 +82,7 @@ Partial Public Class Form1
     ByVal npuntos As String)
         ' Turns a locale comma decimal into the dot MySQL expects: "12,5" becomes "12.5".
         npuntos = Strings.Replace(npuntos, ",", ".")
-        Dim sqlString As String = "update USUARIOS set  pUNTOS= '" & TextoSql(npuntos) & "' Where ID = '" & TextoSql(id) & "'"
+        Dim sqlString As String = "update USUARIOS set  pUNTOS= '" & EscaparSQL(npuntos) & "' Where ID = '" & EscaparSQL(id) & "'"
 
         Dim sqlComand2 As New MySQLCommand()
         sqlComand2.CommandText = sqlString
@@ -112,7 +104,7 @@ Partial Public Class Form1
         Descuento = Strings.Replace(Descuento, ",", ".")
         ' Only the discount is changed from comma to dot; every other field is stored exactly as
         ' passed in.
-        Dim sqlString As String = "INSERT INTO tarjetas_utilizadas(numero,tipo,descuento,cliente,vendedor,fecha,hora,ticket,sesion) values('" & TextoSql(numtarjeta) & "','" & TextoSql(tipo) & "','" & TextoSql(Descuento) & "','" & TextoSql(cliente) & "','" & TextoSql(vendedor) & "','" & TextoSql(fecha) & "','" & TextoSql(hora) & "','" & TextoSql(ticket) & "','" & TextoSql(sesion) & "')"
+        Dim sqlString As String = "INSERT INTO tarjetas_utilizadas(numero,tipo,descuento,cliente,vendedor,fecha,hora,ticket,sesion) values('" & EscaparSQL(numtarjeta) & "','" & EscaparSQL(tipo) & "','" & EscaparSQL(Descuento) & "','" & EscaparSQL(cliente) & "','" & EscaparSQL(vendedor) & "','" & EscaparSQL(fecha) & "','" & EscaparSQL(hora) & "','" & EscaparSQL(ticket) & "','" & EscaparSQL(sesion) & "')"
         Dim sqlComand2 As New MySQLCommand()
         sqlComand2.CommandText = sqlString
         sqlComand2.CommandType = CommandType.Text
@@ -145,7 +137,7 @@ Partial Public Class Form1
         Pr = Strings.Replace(Pr, ",", ".")
 
         ' A sale is written already closed (cerrado = '1'), while services start open.
-        Dim sqlString As String = "INSERT INTO ventas(n_serie,n_ticket,fecha,hora,vendedor, cliente, n_articulos,articulo,vehiculo, T_cobro,importe , P_restados,P_sumados,T_operacion,numero_tarjeta,local,descuento,cerrado) values('" & TextoSql(nserie) & "','" & TextoSql(nticket) & "','" & TextoSql(fecha) & "','" & TextoSql(hora) & "','" & TextoSql(Cven) & "','" & TextoSql(ccli) & "','" & TextoSql(nart) & "','" & TextoSql(cart) & "','" & TextoSql(nveh) & "','" & TextoSql(TipoC) & "','" & TextoSql(impor) & "','" & TextoSql(Pr) & "','" & TextoSql(Ps) & "','" & TextoSql(toperacion) & "','" & TextoSql(numero_tarjeta) & "','" & TextoSql(alocal) & "','" & TextoSql(Descuento) & "','1')"
+        Dim sqlString As String = "INSERT INTO ventas(n_serie,n_ticket,fecha,hora,vendedor, cliente, n_articulos,articulo,vehiculo, T_cobro,importe , P_restados,P_sumados,T_operacion,numero_tarjeta,local,descuento,cerrado) values('" & EscaparSQL(nserie) & "','" & EscaparSQL(nticket) & "','" & EscaparSQL(fecha) & "','" & EscaparSQL(hora) & "','" & EscaparSQL(Cven) & "','" & EscaparSQL(ccli) & "','" & EscaparSQL(nart) & "','" & EscaparSQL(cart) & "','" & EscaparSQL(nveh) & "','" & EscaparSQL(TipoC) & "','" & EscaparSQL(impor) & "','" & EscaparSQL(Pr) & "','" & EscaparSQL(Ps) & "','" & EscaparSQL(toperacion) & "','" & EscaparSQL(numero_tarjeta) & "','" & EscaparSQL(alocal) & "','" & EscaparSQL(Descuento) & "','1')"
 
         Dim sqlComand2 As New MySQLCommand()
         sqlComand2.CommandText = sqlString
@@ -636,7 +628,7 @@ silleg1:
         sqlCommand.Connection = DBCon
         ' This is a prefix match, so "Ana" also finds "Anabel". A % or _ typed by the user still
         ' acts as a wildcard.
-        sqlCommand.CommandText = "SELECT * FROM USUARIOS WHERE NOMBRE like '" & TextoSql(nombre) & "%'"
+        sqlCommand.CommandText = "SELECT * FROM USUARIOS WHERE NOMBRE like '" & EscaparSQL(nombre) & "%'"
         sqlCommand.CommandType = CommandType.Text
         sqlCommand.Connection = DBCon
 
@@ -658,7 +650,7 @@ silleg1:
 
 
         sqlCommand.Connection = DBCon
-        sqlCommand.CommandText = "SELECT * FROM USUARIOS WHERE apellidoS like '" & TextoSql(nombre) & "%'"
+        sqlCommand.CommandText = "SELECT * FROM USUARIOS WHERE apellidoS like '" & EscaparSQL(nombre) & "%'"
         sqlCommand.CommandType = CommandType.Text
         sqlCommand.Connection = DBCon
 

@@ -16,7 +16,7 @@ Partial Public Class Form1
             myDBCmd.Connection = DBCon
 
 
-            myDBCmd.CommandText = ("SELECT nombre FROM usuarios where id = '" & textoSql(tipo) & "';")
+            myDBCmd.CommandText = ("SELECT nombre FROM usuarios where id = '" & EscaparSQL(tipo) & "';")
 
             Try
                 myDR = myDBCmd.ExecuteReader()
@@ -46,7 +46,7 @@ Partial Public Class Form1
             myDBCmd.Connection = DBCon
 
 
-            myDBCmd.CommandText = ("SELECT nombre FROM articulos where id = '" & textoSql(tipo) & "';")
+            myDBCmd.CommandText = ("SELECT nombre FROM articulos where id = '" & EscaparSQL(tipo) & "';")
 
             Try
                 myDR = myDBCmd.ExecuteReader()
@@ -75,7 +75,7 @@ Partial Public Class Form1
 
             myDBCmd.Connection = DBCon
 
-            myDBCmd.CommandText = ("SELECT * FROM ventas where (cliente = '" & textoSql(tipo) & "') and (fecha between '" & Format(fecha1, "yyyy-MM-dd") & "' And '" & Format(fecha2, "yyyy-MM-dd") & "')")
+            myDBCmd.CommandText = ("SELECT * FROM ventas where (cliente = '" & EscaparSQL(tipo) & "') and (fecha between '" & Format(fecha1, "yyyy-MM-dd") & "' And '" & Format(fecha2, "yyyy-MM-dd") & "')")
 
             Try
                 myDR = myDBCmd.ExecuteReader()
@@ -138,7 +138,7 @@ Partial Public Class Form1
     Public Sub nuevos_datos_desglose_clientes(ByVal codigo As String, ByVal nombre As String, ByVal cantidad As String, ByVal importe As String, ByVal Puntos As String)
         Dim strSQL As String
         Dim MyDBCmd As MySQLDriverCS.MySQLCommand
-        strSQL = ("INSERT INTO temporal_desglose_clientes (Codigo_cliente,nombre,Numero_de_Compras,Importe_consumido,puntos_consumidos) values('" & textoSql(codigo) & "','" & textoSql(nombre) & "','" & textoSql(cantidad) & "','" & textoSql(importe) & "','" & textoSql(Puntos) & "')")
+        strSQL = ("INSERT INTO temporal_desglose_clientes (Codigo_cliente,nombre,Numero_de_Compras,Importe_consumido,puntos_consumidos) values('" & EscaparSQL(codigo) & "','" & EscaparSQL(nombre) & "','" & EscaparSQL(cantidad) & "','" & EscaparSQL(importe) & "','" & EscaparSQL(Puntos) & "')")
 
         MyDBCmd = New MySQLDriverCS.MySQLCommand()
         MyDBCmd.CommandText = strSQL
@@ -281,7 +281,7 @@ Partial Public Class Form1
                     cmdSaveDB_Click2()
                     ' Values map by position, so nLAVADOS receives nivele (0) and nivel receives
                     ' Combo1's text.
-                    strSQL = ("INSERT INTO empleados(nombre,apellidos,telefono,fechaalta,EMAIL,ANACIMIENTO, PUNTOS,SALDO, nLAVADOS,ACTIVO ,nivel) values('" & textoSql(.nombrealtae.Text) & "','" & textoSql(.apellidosaltae.Text) & "','" & textoSql(.telefonoaltae.Text) & "','" & textoSql(.fechaaltae.Text) & "','" & textoSql(.emailaltae.Text) & "','" & textoSql(.ANACIMIENTOALTAe.Text) & "','" & textoSql(.puntose.Text) & "','" & textoSql(.saldoe.Text) & "','" & nivele & "','" & activoe & "','" & textoSql(.Combo1.Text) & "')")
+                    strSQL = ("INSERT INTO empleados(nombre,apellidos,telefono,fechaalta,EMAIL,ANACIMIENTO, PUNTOS,SALDO, nLAVADOS,ACTIVO ,nivel) values('" & EscaparSQL(.nombrealtae.Text) & "','" & EscaparSQL(.apellidosaltae.Text) & "','" & EscaparSQL(.telefonoaltae.Text) & "','" & EscaparSQL(.fechaaltae.Text) & "','" & EscaparSQL(.emailaltae.Text) & "','" & EscaparSQL(.ANACIMIENTOALTAe.Text) & "','" & EscaparSQL(.puntose.Text) & "','" & EscaparSQL(.saldoe.Text) & "','" & nivele & "','" & activoe & "','" & EscaparSQL(.Combo1.Text) & "')")
                     MyDBCmd = New MySQLDriverCS.MySQLCommand()
                     MyDBCmd.CommandText = strSQL
                     MyDBCmd.CommandType = CommandType.Text
@@ -336,7 +336,7 @@ Partial Public Class Form1
 
             ' BETWEEN includes both ends, and the dates are compared exactly as the caller
             ' formatted them.
-            myDBCmd.CommandText = ("SELECT * FROM SERVICIOS where( cerrado = '" & textoSql(tipo) & "') and (fecha between '" & textoSql(fecha1) & "' And '" & textoSql(fecha2) & "')")
+            myDBCmd.CommandText = ("SELECT * FROM SERVICIOS where( cerrado = '" & EscaparSQL(tipo) & "') and (fecha between '" & EscaparSQL(fecha1) & "' And '" & EscaparSQL(fecha2) & "')")
 
             Try
                 myDR = myDBCmd.ExecuteReader()
@@ -378,7 +378,7 @@ Partial Public Class Form1
 
         myDBCmd.Connection = DBCon
 
-        myDBCmd.CommandText = "SELECT NOMBRE FROM ARTICULOS where T_cobro= '" & textoSql(tipo) & "';"
+        myDBCmd.CommandText = "SELECT NOMBRE FROM ARTICULOS where T_cobro= '" & EscaparSQL(tipo) & "';"
         Try
             myDR = myDBCmd.ExecuteReader()
 
@@ -458,7 +458,7 @@ Partial Public Class Form1
             myDBCmd.Connection = DBCon
 
 
-            myDBCmd.CommandText = ("SELECT * FROM SERVICIOS where fecha between '" & textoSql(fecha1) & "' And '" & textoSql(fecha2) & "'")
+            myDBCmd.CommandText = ("SELECT * FROM SERVICIOS where fecha between '" & EscaparSQL(fecha1) & "' And '" & EscaparSQL(fecha2) & "'")
 
             Try
                 myDR = myDBCmd.ExecuteReader()
