@@ -50,11 +50,11 @@ Public Class formap
     Sub comprobacion_huella()
         Form1.cmdLoadDB_Click2()
 
-        Dim h, GG As String
+        Dim h As String
         h = NSDK.NSDK_GetHuella()
 
 
-        GG = Form1.UserIdentify7(h)
+        Form1.UserIdentify7(h)
         ' An empty code or "----" counts as no match. Timer2 is then never started and the form
         ' stays open.
         If String.IsNullOrEmpty(Textcompro.Text) OrElse Textcompro.Text = "----" Then
