@@ -23,7 +23,7 @@ Partial Class Form1
         Me.ToolStripButton3 = New System.Windows.Forms.ToolStripSplitButton()
         Me.ArticulosToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.DesgloseDeArticulosToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ToolStripSplitButton3 = New System.Windows.Forms.ToolStripLabel()
+        Me.ToolStripLabel1 = New System.Windows.Forms.ToolStripLabel()
         Me.ToolStripSplitButton4 = New System.Windows.Forms.ToolStripSplitButton()
         Me.VentasDelDiaToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.BusquedaVentasPorFechaToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
@@ -57,7 +57,7 @@ Partial Class Form1
         Me.server = New System.Windows.Forms.TextBox()
         Me.StatusStrip1 = New System.Windows.Forms.StatusStrip()
         Me.ToolStripStatusLabel1 = New System.Windows.Forms.ToolStripStatusLabel()
-        Me.ToolStripProgressBar1 = New System.Windows.Forms.ToolStripStatusLabel()
+        Me.ToolStripStatusLabel2 = New System.Windows.Forms.ToolStripStatusLabel()
         Me.Label9 = New System.Windows.Forms.Label()
         Me.Label4 = New System.Windows.Forms.Label()
         Me.PictureBox1 = New System.Windows.Forms.PictureBox()
@@ -92,7 +92,7 @@ Partial Class Form1
         '
         'ToolStrip1
         '
-        Me.ToolStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripButton1, Me.ToolStripSplitButton1, Me.ToolStripButton2, Me.ToolStripSplitButton2, Me.ToolStripButton3, Me.ToolStripSplitButton3, Me.ToolStripSplitButton4, Me.ToolStripSplitButton5})
+        Me.ToolStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripButton1, Me.ToolStripSplitButton1, Me.ToolStripButton2, Me.ToolStripSplitButton2, Me.ToolStripButton3, Me.ToolStripLabel1, Me.ToolStripSplitButton4, Me.ToolStripSplitButton5})
         Me.ToolStrip1.Location = New System.Drawing.Point(0, 0)
         Me.ToolStrip1.Name = "ToolStrip1"
         Me.ToolStrip1.Size = New System.Drawing.Size(1015, 25)
@@ -204,13 +204,13 @@ Partial Class Form1
         Me.DesgloseDeArticulosToolStripMenuItem.Size = New System.Drawing.Size(187, 22)
         Me.DesgloseDeArticulosToolStripMenuItem.Text = "Desglose de Articulos"
         '
-        'ToolStripSplitButton3
+        'ToolStripLabel1
         '
-        Me.ToolStripSplitButton3.Image = CType(resources.GetObject("ToolStripSplitButton3.Image"), System.Drawing.Image)
-        Me.ToolStripSplitButton3.ImageTransparentColor = System.Drawing.Color.Magenta
-        Me.ToolStripSplitButton3.Name = "ToolStripSplitButton3"
-        Me.ToolStripSplitButton3.Size = New System.Drawing.Size(130, 22)
-        Me.ToolStripSplitButton3.Text = "Tarjetas de Promocion"
+        Me.ToolStripLabel1.Image = CType(resources.GetObject("ToolStripLabel1.Image"), System.Drawing.Image)
+        Me.ToolStripLabel1.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.ToolStripLabel1.Name = "ToolStripLabel1"
+        Me.ToolStripLabel1.Size = New System.Drawing.Size(130, 22)
+        Me.ToolStripLabel1.Text = "Tarjetas de Promocion"
         '
         'ToolStripSplitButton4
         '
@@ -491,7 +491,7 @@ Partial Class Form1
         '
         'StatusStrip1
         '
-        Me.StatusStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripStatusLabel1, Me.ToolStripProgressBar1})
+        Me.StatusStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripStatusLabel1, Me.ToolStripStatusLabel2})
         Me.StatusStrip1.Location = New System.Drawing.Point(0, 620)
         Me.StatusStrip1.Name = "StatusStrip1"
         Me.StatusStrip1.Size = New System.Drawing.Size(1015, 22)
@@ -505,11 +505,11 @@ Partial Class Form1
         Me.ToolStripStatusLabel1.Size = New System.Drawing.Size(59, 17)
         Me.ToolStripStatusLabel1.Text = "Sin datos."
         '
-        'ToolStripProgressBar1
+        'ToolStripStatusLabel2
         '
-        Me.ToolStripProgressBar1.Name = "ToolStripProgressBar1"
-        Me.ToolStripProgressBar1.Size = New System.Drawing.Size(69, 17)
-        Me.ToolStripProgressBar1.Text = "Conexion OK"
+        Me.ToolStripStatusLabel2.Name = "ToolStripStatusLabel2"
+        Me.ToolStripStatusLabel2.Size = New System.Drawing.Size(69, 17)
+        Me.ToolStripStatusLabel2.Text = "Conexion OK"
         '
         'Label9
         '

@@ -52,11 +52,7 @@ Partial Public Class Form1
     Friend WithEvents ToolStripButton3 As System.Windows.Forms.ToolStripSplitButton
     Friend WithEvents ArticulosToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents DesgloseDeArticulosToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    ''' <summary>
-    ''' Despite its name, this is a ToolStripLabel, not a split button, so it has no drop-down
-    ''' items.
-    ''' </summary>
-    Friend WithEvents ToolStripSplitButton3 As System.Windows.Forms.ToolStripLabel
+    Friend WithEvents ToolStripLabel1 As System.Windows.Forms.ToolStripLabel
     Friend WithEvents ToolStripSplitButton4 As System.Windows.Forms.ToolStripSplitButton
     Friend WithEvents VentasDelDiaToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents BusquedaVentasPorFechaToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
@@ -87,10 +83,7 @@ Partial Public Class Form1
     Friend WithEvents server As System.Windows.Forms.TextBox
     Friend WithEvents StatusStrip1 As System.Windows.Forms.StatusStrip
     Friend WithEvents ToolStripStatusLabel1 As System.Windows.Forms.ToolStripStatusLabel
-    ''' <summary>
-    ''' Despite its name, this is a status label, so it shows text and has no progress value.
-    ''' </summary>
-    Friend WithEvents ToolStripProgressBar1 As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents ToolStripStatusLabel2 As System.Windows.Forms.ToolStripStatusLabel
     Friend WithEvents Label9 As System.Windows.Forms.Label
     Friend WithEvents Label4 As System.Windows.Forms.Label
     Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox

@@ -90,7 +90,7 @@ Public Class CardsVehiclesTests
                                 Clic(t.Button2)
                                 Assert.Contains(t.DataGrid1.Rows.Cast(Of DataGridViewRow)(), Function(r) CStr(r.Cells("nombre").Value) = "Plata")
                             End Sub)
-        Ui.Run(Sub() F1.ToolStripSplitButton3.PerformClick())
+        Ui.Run(Sub() F1.ToolStripLabel1.PerformClick())
         Venta(emp, cli, False, "Llantas", 1, credito:=True, tarjeta:={"11111111", "43", "08"})
         Assert.Equal(7.5, AppFixture.Sql("SELECT descuento FROM tarjetas_utilizadas WHERE numero = '111111114308'"))
         Assert.Equal(7.5, AppFixture.Sql("SELECT descuento FROM ventas WHERE numero_tarjeta = '111111114308'"))

@@ -78,7 +78,7 @@ Public Class ScreensTests
                    F1.ComprobacionEmpleadosToolStripMenuItem.PerformClick()
                    Assert.False(F1.cusu.Visible)
                    F1.ListadoDeClientesToolStripMenuItem.PerformClick()
-                   F1.ToolStripSplitButton3.PerformClick()
+                   F1.ToolStripLabel1.PerformClick()
                End Sub)
         Assert.Equal(2, Ui.Mensajes.Skip(antes).Count(Function(m) m = "No dispone de suficiente nivel de usuario"))
         Assert.Equal(11, abiertos)
