@@ -162,8 +162,8 @@ Partial Public Class Form1
         End Try
         Do While my_reader.Read()
             With form3
-                .text3.Text = my_reader("Descuento")
-                .text8.Text = my_reader.Item("nombre")
+                .dtotarjeta.Text = my_reader("Descuento")
+                .tipotarjeta.Text = my_reader.Item("nombre")
             End With
         Loop
         my_reader.Close()
@@ -195,8 +195,8 @@ Partial Public Class Form1
 
     End Sub
     ''' <summary>
-    ''' When several rows match, the last one read wins. When none match, text4 keeps its previous
-    ''' text.
+    ''' When several rows match, the last one read wins. When none match, localtarjeta keeps its
+    ''' previous text.
     ''' </summary>
     Public Sub buscar_asociacion_local(ByVal num As Integer)
         Dim my_com As New MySQLCommand
@@ -211,7 +211,7 @@ Partial Public Class Form1
         End Try
         Do While my_reader.Read()
             With form3
-                .text4.Text = my_reader.Item("nombre")
+                .localtarjeta.Text = my_reader.Item("nombre")
             End With
         Loop
         my_reader.Close()

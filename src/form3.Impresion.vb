@@ -334,10 +334,10 @@ Partial Public Class form3
     End Sub
 
     Private Sub Timer2_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer2.Tick
-        If text3.Text <> "--" And text3.Text <> "" Then
+        If dtotarjeta.Text <> "--" And dtotarjeta.Text <> "" Then
             ' Round-tripping through CDbl normalises the number's text, e.g. "05" becomes "5".
             ' Text other than "--", empty or a number makes CDbl throw on every tick.
-            dtoventa.Text = CStr(CDbl(text3.Text))
+            dtoventa.Text = CStr(CDbl(dtotarjeta.Text))
         End If
 
     End Sub

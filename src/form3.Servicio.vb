@@ -342,9 +342,9 @@ Partial Public Class form3
 
         'buscar tipo tarjeta y asociacion al local
 
-        text2.Text = num_tarjeta.Text
+        tarjetaventa.Text = num_tarjeta.Text
         ' An earlier card's type and shop are cleared, so a card not found keeps none of them.
-        text3.Text = "" : text4.Text = "" : text8.Text = ""
+        dtotarjeta.Text = "" : localtarjeta.Text = "" : tipotarjeta.Text = ""
 
 
         Form1.buscar_tipo_tarjeta(Val(tipot.Text))

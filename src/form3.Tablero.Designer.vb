@@ -15,13 +15,13 @@ Partial Class form3
     Friend WithEvents Label91 As System.Windows.Forms.Label
     Friend WithEvents Panel18 As System.Windows.Forms.Panel
     Friend WithEvents isButton12 As System.Windows.Forms.Button
-    Friend WithEvents text3 As System.Windows.Forms.Label
+    Friend WithEvents dtotarjeta As System.Windows.Forms.Label
     Friend WithEvents Label99 As System.Windows.Forms.Label
-    Friend WithEvents text4 As System.Windows.Forms.Label
+    Friend WithEvents localtarjeta As System.Windows.Forms.Label
     Friend WithEvents Label97 As System.Windows.Forms.Label
-    Friend WithEvents text8 As System.Windows.Forms.Label
+    Friend WithEvents tipotarjeta As System.Windows.Forms.Label
     Friend WithEvents Label95 As System.Windows.Forms.Label
-    Friend WithEvents text2 As System.Windows.Forms.Label
+    Friend WithEvents tarjetaventa As System.Windows.Forms.Label
     Friend WithEvents Label93 As System.Windows.Forms.Label
     Friend WithEvents Label92 As System.Windows.Forms.Label
     Friend WithEvents Panel19 As System.Windows.Forms.Panel

@@ -261,10 +261,10 @@ Partial Public Class form3
                             fech = Format(Now, "yyyy/MM/dd")
                             hora = Format(Now, "HH:mm:ss")
 
-                            Form1.cerrar_ticket(nsesion.Text, nticket.Text, fech, hora, codemp.Text, codcli.Text, Combo2.Text, codart.Text, nomveh.Text, tipo, costepuntost.Text, puntosregalo.Text, re, text2.Text, text4.Text, text8.Text, costepreciot.Text, text3.Text)
+                            Form1.cerrar_ticket(nsesion.Text, nticket.Text, fech, hora, codemp.Text, codcli.Text, Combo2.Text, codart.Text, nomveh.Text, tipo, costepuntost.Text, puntosregalo.Text, re, tarjetaventa.Text, localtarjeta.Text, tipotarjeta.Text, costepreciot.Text, dtotarjeta.Text)
 
-                            If Not (text3.Text = "") Then
-                                Form1.Guardar_tarjeta_utilizada(text2.Text, tipo, text3.Text, ncli.Text, nemp.Text, fech, hora, nticket.Text, nsesion.Text)
+                            If Not (dtotarjeta.Text = "") Then
+                                Form1.Guardar_tarjeta_utilizada(tarjetaventa.Text, tipo, dtotarjeta.Text, ncli.Text, nemp.Text, fech, hora, nticket.Text, nsesion.Text)
                             End If
                             If option3.Checked = True Then
                                 imprimir_ticket()
@@ -280,10 +280,10 @@ Partial Public Class form3
                             Combo2.SelectedIndex = 0
                             Combo3.Items.Clear()
                             puntos.Text = ""
-                            text2.Text = ""
-                            text3.Text = ""
-                            text4.Text = ""
-                            text8.Text = ""
+                            tarjetaventa.Text = ""
+                            dtotarjeta.Text = ""
+                            localtarjeta.Text = ""
+                            tipotarjeta.Text = ""
                             nticket.Text = Val(nticket.Text) + 1
                             Form1.UPDATE_CONFIGURACION(nticket.Text, 4)
                             Form1.UPDATE_CONFIGURACION(0, 5)

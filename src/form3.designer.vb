@@ -180,13 +180,13 @@ Partial Class form3
         Me.Label91 = New System.Windows.Forms.Label()
         Me.Panel18 = New System.Windows.Forms.Panel()
         Me.isButton12 = New System.Windows.Forms.Button()
-        Me.text3 = New System.Windows.Forms.Label()
+        Me.dtotarjeta = New System.Windows.Forms.Label()
         Me.Label99 = New System.Windows.Forms.Label()
-        Me.text4 = New System.Windows.Forms.Label()
+        Me.localtarjeta = New System.Windows.Forms.Label()
         Me.Label97 = New System.Windows.Forms.Label()
-        Me.text8 = New System.Windows.Forms.Label()
+        Me.tipotarjeta = New System.Windows.Forms.Label()
         Me.Label95 = New System.Windows.Forms.Label()
-        Me.text2 = New System.Windows.Forms.Label()
+        Me.tarjetaventa = New System.Windows.Forms.Label()
         Me.Label93 = New System.Windows.Forms.Label()
         Me.Label92 = New System.Windows.Forms.Label()
         Me.Panel19 = New System.Windows.Forms.Panel()
@@ -1965,13 +1965,13 @@ Partial Class form3
         Me.Panel18.BackColor = System.Drawing.Color.Firebrick
         Me.Panel18.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.Panel18.Controls.Add(Me.isButton12)
-        Me.Panel18.Controls.Add(Me.text3)
+        Me.Panel18.Controls.Add(Me.dtotarjeta)
         Me.Panel18.Controls.Add(Me.Label99)
-        Me.Panel18.Controls.Add(Me.text4)
+        Me.Panel18.Controls.Add(Me.localtarjeta)
         Me.Panel18.Controls.Add(Me.Label97)
-        Me.Panel18.Controls.Add(Me.text8)
+        Me.Panel18.Controls.Add(Me.tipotarjeta)
         Me.Panel18.Controls.Add(Me.Label95)
-        Me.Panel18.Controls.Add(Me.text2)
+        Me.Panel18.Controls.Add(Me.tarjetaventa)
         Me.Panel18.Controls.Add(Me.Label93)
         Me.Panel18.Controls.Add(Me.Label92)
         Me.Panel18.ForeColor = System.Drawing.Color.White
@@ -1990,14 +1990,14 @@ Partial Class form3
         Me.isButton12.Text = "Introducir Tarjeta"
         Me.isButton12.UseVisualStyleBackColor = True
         '
-        'text3
+        'dtotarjeta
         '
-        Me.text3.AutoSize = True
-        Me.text3.Location = New System.Drawing.Point(374, 46)
-        Me.text3.Name = "text3"
-        Me.text3.Size = New System.Drawing.Size(13, 13)
-        Me.text3.TabIndex = 8
-        Me.text3.Text = ""
+        Me.dtotarjeta.AutoSize = True
+        Me.dtotarjeta.Location = New System.Drawing.Point(374, 46)
+        Me.dtotarjeta.Name = "dtotarjeta"
+        Me.dtotarjeta.Size = New System.Drawing.Size(13, 13)
+        Me.dtotarjeta.TabIndex = 8
+        Me.dtotarjeta.Text = ""
         '
         'Label99
         '
@@ -2008,14 +2008,14 @@ Partial Class form3
         Me.Label99.TabIndex = 7
         Me.Label99.Text = "Descuento:"
         '
-        'text4
+        'localtarjeta
         '
-        Me.text4.AutoSize = True
-        Me.text4.Location = New System.Drawing.Point(238, 47)
-        Me.text4.Name = "text4"
-        Me.text4.Size = New System.Drawing.Size(13, 13)
-        Me.text4.TabIndex = 6
-        Me.text4.Text = ""
+        Me.localtarjeta.AutoSize = True
+        Me.localtarjeta.Location = New System.Drawing.Point(238, 47)
+        Me.localtarjeta.Name = "localtarjeta"
+        Me.localtarjeta.Size = New System.Drawing.Size(13, 13)
+        Me.localtarjeta.TabIndex = 6
+        Me.localtarjeta.Text = ""
         '
         'Label97
         '
@@ -2026,14 +2026,14 @@ Partial Class form3
         Me.Label97.TabIndex = 5
         Me.Label97.Text = "Local:"
         '
-        'text8
+        'tipotarjeta
         '
-        Me.text8.AutoSize = True
-        Me.text8.Location = New System.Drawing.Point(128, 45)
-        Me.text8.Name = "text8"
-        Me.text8.Size = New System.Drawing.Size(13, 13)
-        Me.text8.TabIndex = 4
-        Me.text8.Text = ""
+        Me.tipotarjeta.AutoSize = True
+        Me.tipotarjeta.Location = New System.Drawing.Point(128, 45)
+        Me.tipotarjeta.Name = "tipotarjeta"
+        Me.tipotarjeta.Size = New System.Drawing.Size(13, 13)
+        Me.tipotarjeta.TabIndex = 4
+        Me.tipotarjeta.Text = ""
         '
         'Label95
         '
@@ -2044,14 +2044,14 @@ Partial Class form3
         Me.Label95.TabIndex = 3
         Me.Label95.Text = "Tipo:"
         '
-        'text2
+        'tarjetaventa
         '
-        Me.text2.AutoSize = True
-        Me.text2.Location = New System.Drawing.Point(28, 45)
-        Me.text2.Name = "text2"
-        Me.text2.Size = New System.Drawing.Size(57, 13)
-        Me.text2.TabIndex = 2
-        Me.text2.Text = ""
+        Me.tarjetaventa.AutoSize = True
+        Me.tarjetaventa.Location = New System.Drawing.Point(28, 45)
+        Me.tarjetaventa.Name = "tarjetaventa"
+        Me.tarjetaventa.Size = New System.Drawing.Size(57, 13)
+        Me.tarjetaventa.TabIndex = 2
+        Me.tarjetaventa.Text = ""
         '
         'Label93
         '
