@@ -306,7 +306,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub ToolStripSplitButton3_Click(sender As Object, e As EventArgs) Handles ToolStripLabel1.Click
+    Private Sub ToolStripLabel1_Click(sender As Object, e As EventArgs) Handles ToolStripLabel1.Click
         ' These locals hide the form fields of the same names, so this check leaves the form-level
         ' nivelusu and Nivelmin unchanged.
         Dim nivelusu, Nivelmin As Integer
