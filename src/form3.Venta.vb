@@ -107,18 +107,7 @@ Partial Public Class form3
         nservicio.Text = ""
     End Sub
     Public Sub limpiar_servicios()
-        codemp2.Text = ""
-        nemp2.Text = ""
-        codcli2.Text = ""
-        ncli2.Text = ""
-        If Combo4.Items.Count > 1 Then Combo4.SelectedIndex = 1
-        Combo5.SelectedIndex = 0
-        Combo6.Items.Clear()
-        Text9.Text = ""
-        Text10.Text = ""
-        Text1.Text = ""
-        Text11.Text = ""
-        nservicio.Text = ""
+        limpiar_servicios2()
         codart2.Text = ""
 
     End Sub
